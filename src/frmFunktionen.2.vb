@@ -1,0 +1,9 @@
+Partial Public Class frmFunktionen
+    Inherits System.Windows.Forms.Form
+
+
+#Region " Vom Windows Form Designer generierter Code "
+
+#End Region
+
+End Class

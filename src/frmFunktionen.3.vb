@@ -1,0 +1,4 @@
+Partial Public Class frmFunktionen
+    Inherits System.Windows.Forms.Form
+
+End Class

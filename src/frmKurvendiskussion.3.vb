@@ -1,0 +1,4 @@
+Partial Public Class frmKurvendiskussion
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,66 @@
+Partial Class frmKurvendiskussion
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btSGN As System.Windows.Forms.Button
+    Friend WithEvents btSIN As System.Windows.Forms.Button
+    Friend WithEvents btCOS As System.Windows.Forms.Button
+    Friend WithEvents btTAN As System.Windows.Forms.Button
+    Friend WithEvents btABS As System.Windows.Forms.Button
+    Friend WithEvents btKZ As System.Windows.Forms.Button
+    Friend WithEvents btKA As System.Windows.Forms.Button
+    Friend WithEvents btSQR As System.Windows.Forms.Button
+    Friend WithEvents btMal As System.Windows.Forms.Button
+    Friend WithEvents btPlus As System.Windows.Forms.Button
+    Friend WithEvents btLOG As System.Windows.Forms.Button
+    Friend WithEvents btDurch As System.Windows.Forms.Button
+    Friend WithEvents btMinus As System.Windows.Forms.Button
+    Friend WithEvents btEXP As System.Windows.Forms.Button
+    Friend WithEvents btHoch As System.Windows.Forms.Button
+    Friend WithEvents btVarX As System.Windows.Forms.Button
+    Friend WithEvents bt9 As System.Windows.Forms.Button
+    Friend WithEvents bt8 As System.Windows.Forms.Button
+    Friend WithEvents bt7 As System.Windows.Forms.Button
+    Friend WithEvents bt6 As System.Windows.Forms.Button
+    Friend WithEvents bt5 As System.Windows.Forms.Button
+    Friend WithEvents bt4 As System.Windows.Forms.Button
+    Friend WithEvents bt3 As System.Windows.Forms.Button
+    Friend WithEvents bt2 As System.Windows.Forms.Button
+    Friend WithEvents bt1 As System.Windows.Forms.Button
+    Friend WithEvents btKom As System.Windows.Forms.Button
+    Friend WithEvents bt0 As System.Windows.Forms.Button
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents btHelp As System.Windows.Forms.Button
+    Friend WithEvents btCHG As System.Windows.Forms.Button
+    Friend WithEvents btZHG As System.Windows.Forms.Button
+    Friend WithEvents obF5 As System.Windows.Forms.RadioButton
+    Friend WithEvents btCF4 As System.Windows.Forms.Button
+    Friend WithEvents btZ4 As System.Windows.Forms.Button
+    Friend WithEvents obF4 As System.Windows.Forms.RadioButton
+    Friend WithEvents btCF3 As System.Windows.Forms.Button
+    Friend WithEvents btZ3 As System.Windows.Forms.Button
+    Friend WithEvents obF3 As System.Windows.Forms.RadioButton
+    Friend WithEvents btCF2 As System.Windows.Forms.Button
+    Friend WithEvents btZ2 As System.Windows.Forms.Button
+    Friend WithEvents obF2 As System.Windows.Forms.RadioButton
+    Friend WithEvents btCF1 As System.Windows.Forms.Button
+    Friend WithEvents btF1 As System.Windows.Forms.Button
+    Friend WithEvents obF1 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents lblPo As System.Windows.Forms.Label
+    Friend WithEvents lblBG As System.Windows.Forms.PictureBox
+    Friend WithEvents lblZoom As System.Windows.Forms.Label
+    Friend WithEvents lblZ As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents btReset As System.Windows.Forms.Button
+    Friend WithEvents ColorDialog As System.Windows.Forms.ColorDialog
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+
+End Class

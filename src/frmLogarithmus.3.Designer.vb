@@ -1,0 +1,57 @@
+Partial Class frmLogarithmus
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtFKT4 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF4 As System.Windows.Forms.Label
+    Friend WithEvents btCF3 As System.Windows.Forms.Button
+    Friend WithEvents btF3 As System.Windows.Forms.Button
+    Friend WithEvents txtFKT3 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF3 As System.Windows.Forms.Label
+    Friend WithEvents btCF2 As System.Windows.Forms.Button
+    Friend WithEvents btF2 As System.Windows.Forms.Button
+    Friend WithEvents txtFKT2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF2 As System.Windows.Forms.Label
+    Friend WithEvents btCF1 As System.Windows.Forms.Button
+    Friend WithEvents btF1 As System.Windows.Forms.Button
+    Friend WithEvents txtFKT1 As System.Windows.Forms.TextBox
+    Friend WithEvents lblF1 As System.Windows.Forms.Label
+    Friend WithEvents lblBG As System.Windows.Forms.PictureBox
+    Friend WithEvents txtYA As System.Windows.Forms.ComboBox
+    Friend WithEvents txtXA As System.Windows.Forms.ComboBox
+    Friend WithEvents btHilfslinien As System.Windows.Forms.Button
+    Friend WithEvents txtIY1 As System.Windows.Forms.ComboBox
+    Friend WithEvents lblFHA As System.Windows.Forms.Label
+    Friend WithEvents lblHGF As System.Windows.Forms.Label
+    Friend WithEvents cbAHC As Button
+    Friend WithEvents cbBackC As Button
+    Friend WithEvents rbF As RadioButton
+    Friend WithEvents Label14 As Label
+    Friend WithEvents rbC As RadioButton
+    Friend WithEvents Label15 As Label
+    Friend WithEvents rbA As RadioButton
+    Friend WithEvents Label16 As Label
+    Friend WithEvents rbG As RadioButton
+    Friend WithEvents Label13 As Label
+    Friend WithEvents rbD As RadioButton
+    Friend WithEvents Label12 As Label
+    Friend WithEvents ColorDialog As ColorDialog
+    Friend WithEvents rbB As RadioButton
+    Friend WithEvents Label9 As Label
+    Friend WithEvents btPid4 As Button
+    Friend WithEvents bt2Pi As Button
+    Friend WithEvents btPiPi As Button
+    Friend WithEvents btPid3 As Button
+    Friend WithEvents btPid2 As Button
+    Friend WithEvents bt2E As Button
+    Friend WithEvents btEE As Button
+    Friend WithEvents bt99 As Button
+    Friend WithEvents bt88 As Button
+    Friend WithEvents bt77 As Button
+    Friend WithEvents bt66 As Button
+    Friend WithEvents bt55 As Button
+    Friend WithEvents bt44 As Button
+    Friend WithEvents bt33 As Button
+    Friend WithEvents bt22 As Button
+    Friend WithEvents bt11 As Button
+    Friend WithEvents btKomKom As Button
+End Class

@@ -1,0 +1,62 @@
+Partial Class frmParameter
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtIY2 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtIY1 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtIX2 As System.Windows.Forms.ComboBox
+    Friend WithEvents lblFHA As System.Windows.Forms.Label
+    Friend WithEvents btReset As System.Windows.Forms.Button
+    Friend WithEvents lblHGF As System.Windows.Forms.Label
+    Friend WithEvents cbAHC As System.Windows.Forms.Button
+    Friend WithEvents cbBackC As System.Windows.Forms.Button
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents txtStrich As System.Windows.Forms.ComboBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents txtIntervall As System.Windows.Forms.ComboBox
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents btVarB As System.Windows.Forms.Button
+    Friend WithEvents btVarA As System.Windows.Forms.Button
+    Friend WithEvents btVarC As System.Windows.Forms.Button
+    Friend WithEvents btVarG As System.Windows.Forms.Button
+    Friend WithEvents btVarF As System.Windows.Forms.Button
+    Friend WithEvents btC As System.Windows.Forms.Button
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents rbF As System.Windows.Forms.RadioButton
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents rbC As System.Windows.Forms.RadioButton
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents rbA As System.Windows.Forms.RadioButton
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents rbG As System.Windows.Forms.RadioButton
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents rbD As System.Windows.Forms.RadioButton
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents rbB As System.Windows.Forms.RadioButton
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents btPI As System.Windows.Forms.Button
+    Friend WithEvents btE As System.Windows.Forms.Button
+    Friend WithEvents btINT As System.Windows.Forms.Button
+    Friend WithEvents btFIX As System.Windows.Forms.Button
+    Friend WithEvents btBS As System.Windows.Forms.Button
+    Friend WithEvents btATN As System.Windows.Forms.Button
+    Friend WithEvents btSGN As System.Windows.Forms.Button
+    Friend WithEvents btSIN As System.Windows.Forms.Button
+    Friend WithEvents btCOS As System.Windows.Forms.Button
+    Friend WithEvents btTAN As System.Windows.Forms.Button
+    Friend WithEvents btABS As System.Windows.Forms.Button
+    Friend WithEvents btKZ As System.Windows.Forms.Button
+    Friend WithEvents btKA As System.Windows.Forms.Button
+    Friend WithEvents btSQR As System.Windows.Forms.Button
+    Friend WithEvents btMal As System.Windows.Forms.Button
+    Friend WithEvents btPlus As System.Windows.Forms.Button
+    Friend WithEvents btLOG As System.Windows.Forms.Button
+    Friend WithEvents btDurch As System.Windows.Forms.Button
+    Friend WithEvents btMinus As System.Windows.Forms.Button
+    Friend WithEvents btEXP As System.Windows.Forms.Button
+    Friend WithEvents btHoch As System.Windows.Forms.Button
+    Friend WithEvents btVarT As System.Windows.Forms.Button
+    Friend WithEvents bt9 As System.Windows.Forms.Button
+    Friend WithEvents bt8 As System.Windows.Forms.Button
+    Friend WithEvents bt7 As System.Windows.Forms.Button
+
+End Class
