@@ -307,8 +307,8 @@ Partial Public Class frmKurvendiskussion
 
             strX1A = QuadGlei(dC, dD, dF)
             X5 = InStr(1, strX1A, "|")
-            strX1E = CDbl(Mid(strX1A, 1, X5 - 1))
-            strX2E = CDbl(Mid(strX1A, X5 + 1, Len(strX1A) - X5))
+            strX1E = Mid(strX1A, 1, X5 - 1)
+            strX2E = Mid(strX1A, X5 + 1, Len(strX1A) - X5)
 
             If strX1E = "" Then
                 txtP01X.Text = ""

@@ -5,7 +5,6 @@ Option Explicit On
 Partial Public Class frmFunktionen
     Inherits System.Windows.Forms.Form
 
-    Public y0max As Integer
 
     Private Sub frmFunktionen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -175,6 +174,7 @@ errHilfslinien:
         On Error GoTo errGTK
         ' Refresh wipes earlier drawings before the axes are drawn.
         Me.Refresh()
+        Application.DoEvents()
         If txtIX1.Text = "" Or txtIX2.Text = "" Or txtIY1.Text = "" Or txtIY2.Text = "" Then Exit Sub
         XMin = CDbl(txtIX1.Text)
         XMax = CDbl(txtIX2.Text)
@@ -196,7 +196,7 @@ errHilfslinien:
         ' Pixel column of x = 0. For XMin = -10, XMax = 10 and X0max = 400, X0 = 200. With XMin =
         ' 0 it is 0 and no y-axis is drawn.
         X0 = CLng(-1 * (XMin * X0max / (XMax - XMin)))
-        If X0 > 0 And Y0 < X0max Then zeichnen.DrawLine(myPen, CSng(CDbl(X0)), CSng(0), CSng(CDbl(X0)), CSng(X0max))
+        If X0 > 0 And X0 < X0max Then zeichnen.DrawLine(myPen, CSng(CDbl(X0)), CSng(0), CSng(CDbl(X0)), CSng(X0max))
 
         Exit Sub
 errGTK:
@@ -335,6 +335,7 @@ errXYEin:
 
         ' Clears the grid and leaves only the axes.
         Me.Refresh()
+        Application.DoEvents()
         Gitterkreuz()
 
     End Sub

@@ -28,9 +28,9 @@ Partial Public Class frmFunktionen
 
         Dim Contree As Guid = New Guid("0E59F1D5-1FBE-11D0-8FF2-00A0D10038BC")
 
-        ' The script engine is created late-bound from its CLSID. Error 91 is reported below as a
+        ' The script engine is created anew on each click. Error 91 is reported below as a
         ' registration problem with msscript.ocx.
-        Berechnung = Activator.CreateInstance(Marshal.GetTypeFromCLSID(Contree))
+        Berechnung = New MSScriptControl.ScriptControl
 
         S = UCase(txtFKT2.Text)
 
@@ -234,7 +234,7 @@ Fehler:
 
         Dim Contree As Guid = New Guid("0E59F1D5-1FBE-11D0-8FF2-00A0D10038BC")
 
-        Berechnung = Activator.CreateInstance(Marshal.GetTypeFromCLSID(Contree))
+        Berechnung = New MSScriptControl.ScriptControl
 
         S = UCase(txtFKT3.Text)
 

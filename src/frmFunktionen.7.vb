@@ -31,7 +31,7 @@ Partial Public Class frmFunktionen
 
 		Dim dwHostClsid As New System.Guid("0E59F1D5-1FBE-11D0-8FF2-00A0D10038BC")
 		' A new script engine is made on every click; its Language must be set before Eval.
-		Scriptmsg = System.Activator.CreateInstance(System.Runtime.InteropServices.Marshal.GetTypeFromCLSID(dwHostClsid))
+		Scriptmsg = New MSScriptControl.ScriptControl
 
 		' Upper case so the "(X)", "(PI)" and parameter patterns match whatever case was typed.
 		Fkt = UCase(Me.txtFKT4.Text)
@@ -204,7 +204,7 @@ ERROR1:
 		Dim p As Pen
 
 		Dim dwHostClsid As New System.Guid("0E59F1D5-1FBE-11D0-8FF2-00A0D10038BC")
-		Scriptmsg = System.Activator.CreateInstance(System.Runtime.InteropServices.Marshal.GetTypeFromCLSID(dwHostClsid))
+		Scriptmsg = New MSScriptControl.ScriptControl
 
 		Fkt = UCase(Me.txtFKT5.Text)
 

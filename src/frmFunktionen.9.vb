@@ -335,7 +335,7 @@ Fehler:
         ' without gaps.
         arrFunk = cbFunktionen.Items.IndexOf(cbFunktionen.Text)
 
-        Antwort = MsgBox("Wollen Sie wirklich die Funktion " & CStr(arrFKTP(arrFunk, 1)) & " löschen?", MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical, "Funktion löschen")
+        Antwort = MsgBox("Wollen Sie wirklich die Funktion " & CStr(arrFKT(arrFunk, 1)) & " löschen?", MsgBoxStyle.OkCancel Or MsgBoxStyle.Critical, "Funktion löschen")
 
         ' Cancel leaves the array, the list and the file unchanged.
         If Antwort = MsgBoxResult.Cancel Then
@@ -395,7 +395,7 @@ Fehler:
 
     End Sub
 
-    Private Sub btHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btHelp.Click
+    Private Sub btHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btHelp.Click, btHilfe.Click
         frmHelpFunktionen.Show()
     End Sub
 

@@ -16,6 +16,7 @@ Partial Public Class frmIntegral
         ' Repaints the form first, so earlier CreateGraphics drawing is wiped before the axes are
         ' drawn; anything drawn before this call is lost.
         Refresh()
+        Application.DoEvents()
 
         If txtIX1.Text = "" Or txtIX2.Text = "" Or txtIY1.Text = "" Or txtIY2.Text = "" Then Exit Sub
 

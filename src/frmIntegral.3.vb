@@ -104,6 +104,7 @@ Fehler_Zeichnen:
     Private Sub XYAus()
         'Hilfslinien ausblenden
         Call Me.Refresh()
+        Application.DoEvents()
         Call Gitterkreuz()
     End Sub
 

@@ -376,7 +376,7 @@ Fehler:
     ' The combo position equals the array row, because the combo is always rebuilt in row order
     ' starting at row 0.
     index = cbFunktionen.Items.IndexOf(cbFunktionen.Text)
-    i = MsgBox("Wollen Sie wirklich die Funktion " & arrFKTP(index, 1) & " löschen?", MsgBoxStyle.Critical Or MsgBoxStyle.OkCancel, "Funktion löschen")
+    i = MsgBox("Wollen Sie wirklich die Funktion " & arrFKT(index, 1) & " löschen?", MsgBoxStyle.Critical Or MsgBoxStyle.OkCancel, "Funktion löschen")
     ' MsgBox returns vbCancel when the user clicks Cancel, and in that case nothing is changed.
     If i = vbCancel Then Exit Sub
 
@@ -432,7 +432,7 @@ Fehler:
 
   End Sub
 
-  Private Sub btHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btHelp.Click
+  Private Sub btHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btHelp.Click, btHilfe.Click
 
     ' Show opens the help window without blocking this form.
     frmHelpIntegral.Show()

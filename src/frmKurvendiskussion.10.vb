@@ -8,7 +8,7 @@ Partial Public Class frmKurvendiskussion
    ''' </summary>
    Private Sub GFEinlesen()
       On Error GoTo errhandler
-      Dim dd As Double
+      Dim dZahl As Double
       Dim dblMantisse As Double
       Dim dblExponent As Double
       Dim dblM1 As Double
@@ -217,23 +217,23 @@ Partial Public Class frmKurvendiskussion
       ' divided by 10^5 and reformatted as "+0.000012*(X)^2". Len - pos - 7 skips "E-" and the
       ' six-character suffix "*(X)^2".
       If InStr(sA, "E-") > 0 Then
-         dd = CDbl(Mid(sA, 1, InStr(sA, "E-") - 1))
+         dZahl = CDbl(Mid(sA, 1, InStr(sA, "E-") - 1))
          dblM1 = CDbl(Mid(sA, InStr(sA, "E-") + 2, Len(sA) - InStr(sA, "E-") - 7))
-         dblMantisse = dd / 10 ^ dblM1
+         dblMantisse = dZahl / 10 ^ dblM1
          ' The first character keeps the sign. For a negative term the formatted mantissa also
          ' carries a minus, and the "--" replacement reduces the pair to one.
          sA = Mid(sA, 1, 1) & CStr(Format(dblMantisse, "0.###################")) & "*(X)^2"
       End If
       If InStr(sB, "E-") > 0 Then
-         dd = CDbl(Mid(sB, 1, InStr(sB, "E-") - 1))
+         dZahl = CDbl(Mid(sB, 1, InStr(sB, "E-") - 1))
          dblM1 = CDbl(Mid(sB, InStr(sB, "E-") + 2, 2))
-         dblExponent = dd / 10 ^ dblM1
+         dblExponent = dZahl / 10 ^ dblM1
          sB = Mid(sB, 1, 1) & CStr(Format(dblExponent, "0.###################")) & "*(X)"
       End If
       If InStr(sC, "E-") > 0 Then
-         dd = CDbl(Mid(sC, 1, InStr(sC, "E-") - 1))
+         dZahl = CDbl(Mid(sC, 1, InStr(sC, "E-") - 1))
          dblM1 = CDbl(Mid(sC, InStr(sC, "E-") + 2, Len(sC) - InStr(sC, "E-")))
-         dx = dd / 10 ^ dblM1
+         dx = dZahl / 10 ^ dblM1
          sC = Mid(sC, 1, 1) & CStr(Format(dx, "0.###################"))
       End If
       txtFKT3.Text = sA & sB & sC
@@ -268,16 +268,16 @@ Partial Public Class frmKurvendiskussion
       End If
 
       If InStr(sA, "E-") > 0 Then
-         dd = CDbl(Mid(sA, 1, InStr(sA, "E-") - 1))
+         dZahl = CDbl(Mid(sA, 1, InStr(sA, "E-") - 1))
          ' Here the suffix is "*(X)", four characters, hence Len - pos - 5.
          dblM1 = CDbl(Mid(sA, InStr(sA, "E-") + 2, Len(sA) - InStr(sA, "E-") - 5))
-         dblMantisse = dd / 10 ^ dblM1
+         dblMantisse = dZahl / 10 ^ dblM1
          sA = CStr(Format(dblMantisse, "0.###################")) & "*(X)"
       End If
       If InStr(sB, "E-") > 0 Then
-         dd = CDbl(Mid(sB, 1, InStr(sB, "E-") - 1))
+         dZahl = CDbl(Mid(sB, 1, InStr(sB, "E-") - 1))
          dblM1 = CDbl(Mid(sB, InStr(sB, "E-") + 2, Len(sB) - InStr(sB, "E-")))
-         dblExponent = dd / 10 ^ dblM1
+         dblExponent = dZahl / 10 ^ dblM1
          If CDbl(sB) > 0 Then
             sB = "+" & CStr(Format(dblExponent, "0.###################"))
          Else
@@ -339,9 +339,9 @@ Partial Public Class frmKurvendiskussion
          End If
          'wenn jeweils Exponent nicht leer, dann:
          If InStr(sHA, "E-") > 0 Then
-            dd = CDbl(Mid(sHA, 1, InStr(sHA, "E-") - 1))
+            dZahl = CDbl(Mid(sHA, 1, InStr(sHA, "E-") - 1))
             dblM1 = CDbl(Mid(sHA, InStr(sHA, "E-") + 2, Len(sHA) - InStr(sHA, "E-") - 7))
-            dblMantisse = dd / 10 ^ dblM1
+            dblMantisse = dZahl / 10 ^ dblM1
             If dblMantisse >= 0 Then
                sHA = "+" & CStr(Format(Math.Abs(dblMantisse), "0.###################")) & "*(X)^3"
             Else
@@ -350,9 +350,9 @@ Partial Public Class frmKurvendiskussion
          End If
          '
          If InStr(sHB, "E-") > 0 Then
-            dd = CDbl(Mid(sHB, 1, InStr(sHB, "E") - 1))
+            dZahl = CDbl(Mid(sHB, 1, InStr(sHB, "E") - 1))
             dblM1 = CDbl(Mid(sHB, InStr(sHB, "E") + 2, Len(sHB) - InStr(sHB, "E") - 7))
-            dblExponent = dd / 10 ^ dblM1
+            dblExponent = dZahl / 10 ^ dblM1
             If dblExponent >= 0 Then
                sHB = "+" & CStr(Format(Math.Abs(dblExponent), "0.###################")) & "*(X)^2"
             Else
@@ -361,9 +361,9 @@ Partial Public Class frmKurvendiskussion
          End If
          '
          If InStr(sHC, "E-") > 0 Then
-            dd = CDbl(Mid(sHC, 1, InStr(sHC, "E-") - 1))
+            dZahl = CDbl(Mid(sHC, 1, InStr(sHC, "E-") - 1))
             dblM1 = CDbl(Mid(sHC, InStr(sHC, "E-") + 2, Len(sHC) - InStr(sHC, "E-") - 5))
-            dx = dd / 10 ^ dblM1
+            dx = dZahl / 10 ^ dblM1
             If dx >= 0 Then
                sHC = "+" & CStr(Format(Math.Abs(dx), "0.###################")) & "*(X)"
             Else
@@ -372,9 +372,9 @@ Partial Public Class frmKurvendiskussion
          End If
          '
          If InStr(sHD, "E-") > 0 Then
-            dd = CDbl(Mid(sHD, 1, InStr(sHD, "E-") - 1))
+            dZahl = CDbl(Mid(sHD, 1, InStr(sHD, "E-") - 1))
             dblM1 = CDbl(Mid(sHD, InStr(sHD, "E-") + 2, Len(sHD) - InStr(sHD, "E-")))
-            dy = dd / 10 ^ dblM1
+            dy = dZahl / 10 ^ dblM1
             If dy >= 0 Then
                sHD = "+" & CStr(Format(Math.Abs(dy), "0.###################"))
             Else

@@ -219,6 +219,7 @@ L0:
         '    +++ Löschen des Gitters +++
         '    +---+
         Refresh()
+        Application.DoEvents()
 
         '--- +--------------------+
         '    +++ Def- Wertebreich +++
@@ -471,6 +472,7 @@ L0:
         '    +++ Löschen des Gitters +++
         '    +--------------+
         Refresh()
+        Application.DoEvents()
 
         '--- > +-----+
         '    +++ Neuzeichnen +++

@@ -17,9 +17,9 @@ Partial Public Class frmKurvendiskussion
         Dim Hilfstext1, Hilfstext2, Hilfstext3 As String
         Dim ScriptEngine As MSScriptControl.ScriptControl
         Dim ClassID As New Guid("0E59F1D5-1FBE-11D0-8FF2-00A0D10038BC")
-        ' The engine is created late-bound from its COM class id. If creation fails, Resume Next
+        ' The engine is created anew on each click. If creation fails, Resume Next
         ' leaves ScriptEngine as Nothing, and every later member call on it raises error 91.
-        ScriptEngine = System.Activator.CreateInstance(System.Type.GetTypeFromCLSID(ClassID))
+        ScriptEngine = New MSScriptControl.ScriptControl
         Dim Formelx_1, Formelx_2, ueberpruefe As String
         Dim AnzeigeXErstellen As Integer
 
@@ -160,7 +160,7 @@ FehlerBerechnungF3:
         Dim Hilfstext1, Hilfstext2, Hilfstext3 As String
         Dim ScriptEngine As MSScriptControl.ScriptControl
         Dim ClassID As New Guid("0E59F1D5-1FBE-11D0-8FF2-00A0D10038BC")
-        ScriptEngine = System.Activator.CreateInstance(System.Type.GetTypeFromCLSID(ClassID))
+        ScriptEngine = New MSScriptControl.ScriptControl
         Dim Formelx_1, Formelx_2, ueberpruefe As String
         Dim AnzeigeXErstellen As Integer
 
@@ -253,7 +253,7 @@ FehlerBerechnungF4:
         Dim Hilfstext1, Hilfstext2, Hilfstext3 As String
         Dim ScriptEngine As MSScriptControl.ScriptControl
         Dim ClassID As New Guid("0E59F1D5-1FBE-11D0-8FF2-00A0D10038BC")
-        ScriptEngine = System.Activator.CreateInstance(System.Type.GetTypeFromCLSID(ClassID))
+        ScriptEngine = New MSScriptControl.ScriptControl
         Dim Formelx_1, Formelx_2, ueberpruefe As String
         Dim AnzeigeXErstellen As Integer
 

@@ -263,8 +263,8 @@ Partial Public Class frmKurvendiskussion
         nTasteCode = Asc(e.KeyChar)
 
         If nTasteCode = 13 Then ' Wechsel mit Return zum nächsten Eingabefeld
-            txtB.Focus()
-            txtB.Text = ""
+            txtC.Focus()
+            txtC.Text = ""
             nTasteCode = 0
         ElseIf nTasteCode = 8 Then
             Exit Sub
@@ -309,8 +309,8 @@ Partial Public Class frmKurvendiskussion
         nTasteCode = Asc(e.KeyChar)
 
         If nTasteCode = 13 Then ' Wechsel mit Return zum nächsten Eingabefeld
-            txtB.Focus()
-            txtB.Text = ""
+            txtD.Focus()
+            txtD.Text = ""
             nTasteCode = 0
         ElseIf nTasteCode = 8 Then
             Exit Sub
@@ -355,8 +355,8 @@ Partial Public Class frmKurvendiskussion
         nTasteCode = Asc(e.KeyChar)
 
         If nTasteCode = 13 Then ' Wechsel mit Return zum nächsten Eingabefeld
-            txtB.Focus()
-            txtB.Text = ""
+            txtE.Focus()
+            txtE.Text = ""
             nTasteCode = 0
         ElseIf nTasteCode = 8 Then
             Exit Sub
@@ -401,8 +401,8 @@ Partial Public Class frmKurvendiskussion
         nTasteCode = Asc(e.KeyChar)
 
         If nTasteCode = 13 Then ' Wechsel mit Return zum nächsten Eingabefeld
-            txtB.Focus()
-            txtB.Text = ""
+            txtP01X.Focus()
+            txtP01X.Text = ""
             nTasteCode = 0
         ElseIf nTasteCode = 8 Then
             Exit Sub
@@ -493,8 +493,8 @@ Partial Public Class frmKurvendiskussion
         nTasteCode = Asc(e.KeyChar)
 
         If nTasteCode = 13 Then ' Wechsel mit Return zum nächsten Eingabefeld
-            txtB.Focus()
-            txtB.Text = ""
+            txtA.Focus()
+            txtA.Text = ""
             nTasteCode = 0
         ElseIf nTasteCode = 8 Then
             Exit Sub
@@ -561,7 +561,7 @@ Partial Public Class frmKurvendiskussion
         txtF.Text = "P04Y = " + txtP04Y.Text
     End Sub
     '
-    Private Sub btHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btHelp.Click
+    Private Sub btHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btHelp.Click, btHilfe.Click
         frmHelpKD.Show()
     End Sub
     '
@@ -606,4 +606,9 @@ Partial Public Class frmKurvendiskussion
         txtF.Text = "PYY = " + txtPYY.Text
     End Sub
     '
+    Private Sub lblErgebnis_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblErgebnis.DoubleClick
+        ' Double-clicking the result copies it into the variable field.
+        txtX.Text = lblErgebnis.Text
+        txtX.Select(Len(txtX.Text), 1)
+    End Sub
 End Class

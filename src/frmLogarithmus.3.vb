@@ -45,15 +45,15 @@ Partial Public Class frmLogarithmus
                         ' every line runs the full height from y = 0 to y = 429. A linear range is
                         ' cut into tenths of 42.9 px, so the k-th line sits at 42.9 * k. For
                         ' example the fifth line, value 0,005, is at 214.5.
-                        grafik.DrawLine(stift, 42.9, 0, 42.9, 429)      '0,001
-                        grafik.DrawLine(stift, 85.8, 0, 85.8, 429)      '0,002
-                        grafik.DrawLine(stift, 128.7, 0, 128.7, 429)    '0,003
-                        grafik.DrawLine(stift, 171.6, 0, 171.6, 429)    '0,004
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '0,005
-                        grafik.DrawLine(stift, 257.4, 0, 257.4, 429)    '0,006
-                        grafik.DrawLine(stift, 300.3, 0, 300.3, 429)    '0,007
-                        grafik.DrawLine(stift, 343.2, 0, 343.2, 429)    '0,008
-                        grafik.DrawLine(stift, 386.1, 0, 386.1, 429)    '0,009
+                        grafik.DrawLine(stift, 42.9F, 0, 42.9F, 429)      '0,001
+                        grafik.DrawLine(stift, 85.8F, 0, 85.8F, 429)      '0,002
+                        grafik.DrawLine(stift, 128.7F, 0, 128.7F, 429)    '0,003
+                        grafik.DrawLine(stift, 171.6F, 0, 171.6F, 429)    '0,004
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '0,005
+                        grafik.DrawLine(stift, 257.4F, 0, 257.4F, 429)    '0,006
+                        grafik.DrawLine(stift, 300.3F, 0, 300.3F, 429)    '0,007
+                        grafik.DrawLine(stift, 343.2F, 0, 343.2F, 429)    '0,008
+                        grafik.DrawLine(stift, 386.1F, 0, 386.1F, 429)    '0,009
                         ' No case ever draws a line at x = 0 or x = 429. The edges are marked only
                         ' by lblXmin and lblXmax.
                         lblXmin.Text = "0"
@@ -66,10 +66,10 @@ Partial Public Class frmLogarithmus
                     ' Spacing "2" keeps every second tenth, 85.8 px apart. The fifth tenth at
                     ' 214.5 is not among them, so lblXhalb is cleared.
                     Case "2"
-                        grafik.DrawLine(stift, 86, 0, 85.8, 429)        '0,002
-                        grafik.DrawLine(stift, 171.6, 0, 171.6, 429)    '0,004
-                        grafik.DrawLine(stift, 257.4, 0, 257.4, 429)    '0,006
-                        grafik.DrawLine(stift, 343.2, 0, 343.2, 429)    '0,008
+                        grafik.DrawLine(stift, 86, 0, 85.8F, 429)        '0,002
+                        grafik.DrawLine(stift, 171.6F, 0, 171.6F, 429)    '0,004
+                        grafik.DrawLine(stift, 257.4F, 0, 257.4F, 429)    '0,006
+                        grafik.DrawLine(stift, 343.2F, 0, 343.2F, 429)    '0,008
                         lblXmin.Text = "0"
                         lblX13.Text = ""
                         lblXhalb.Text = ""
@@ -77,7 +77,7 @@ Partial Public Class frmLogarithmus
                         lblXmax.Text = "0,01"
                     ' Spacing "5" leaves a single line at the middle, 429 / 2 = 214.5.
                     Case "5"
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '0,005
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '0,005
                         lblXmin.Text = "0"
                         lblX13.Text = ""
                         lblXhalb.Text = "0,005"
@@ -96,32 +96,32 @@ Partial Public Class frmLogarithmus
                 stift.Width = 1
                 Select Case txtXA.Text
                     Case "1"
-                        grafik.DrawLine(stift, 42.9, 0, 42.9, 429)      '0,010
-                        grafik.DrawLine(stift, 85.8, 0, 85.8, 429)      '0,020
-                        grafik.DrawLine(stift, 128.7, 0, 128.7, 429)    '0,030
-                        grafik.DrawLine(stift, 171.6, 0, 171.6, 429)    '0,040
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '0,050
-                        grafik.DrawLine(stift, 257.4, 0, 257.4, 429)    '0,060
-                        grafik.DrawLine(stift, 300.3, 0, 300.3, 429)    '0,070
-                        grafik.DrawLine(stift, 343.2, 0, 343.2, 429)    '0,080
-                        grafik.DrawLine(stift, 386.1, 0, 386.1, 429)    '0,090
+                        grafik.DrawLine(stift, 42.9F, 0, 42.9F, 429)      '0,010
+                        grafik.DrawLine(stift, 85.8F, 0, 85.8F, 429)      '0,020
+                        grafik.DrawLine(stift, 128.7F, 0, 128.7F, 429)    '0,030
+                        grafik.DrawLine(stift, 171.6F, 0, 171.6F, 429)    '0,040
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '0,050
+                        grafik.DrawLine(stift, 257.4F, 0, 257.4F, 429)    '0,060
+                        grafik.DrawLine(stift, 300.3F, 0, 300.3F, 429)    '0,070
+                        grafik.DrawLine(stift, 343.2F, 0, 343.2F, 429)    '0,080
+                        grafik.DrawLine(stift, 386.1F, 0, 386.1F, 429)    '0,090
                         lblXmin.Text = "0"
                         lblX13.Text = ""
                         lblXhalb.Text = "0,05"
                         lblX23.Text = ""
                         lblXmax.Text = "0,1"
                     Case "2"
-                        grafik.DrawLine(stift, 86, 0, 85.8, 429)        '0,020
-                        grafik.DrawLine(stift, 171.6, 0, 171.6, 429)    '0,040
-                        grafik.DrawLine(stift, 257.4, 0, 257.4, 429)    '0,060
-                        grafik.DrawLine(stift, 343.2, 0, 343.2, 429)    '0,080
+                        grafik.DrawLine(stift, 86, 0, 85.8F, 429)        '0,020
+                        grafik.DrawLine(stift, 171.6F, 0, 171.6F, 429)    '0,040
+                        grafik.DrawLine(stift, 257.4F, 0, 257.4F, 429)    '0,060
+                        grafik.DrawLine(stift, 343.2F, 0, 343.2F, 429)    '0,080
                         lblXmin.Text = "0"
                         lblX13.Text = ""
                         lblXhalb.Text = ""
                         lblX23.Text = ""
                         lblXmax.Text = "0,1"
                     Case "5"
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '0,050
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '0,050
                         lblXmin.Text = "0"
                         lblX13.Text = ""
                         lblXhalb.Text = "0,05"
@@ -138,32 +138,32 @@ Partial Public Class frmLogarithmus
                 stift.Width = 1
                 Select Case txtXA.Text
                     Case "1"
-                        grafik.DrawLine(stift, 42.9, 0, 42.9, 429)      '0,1
-                        grafik.DrawLine(stift, 85.8, 0, 85.8, 429)      '0,2
-                        grafik.DrawLine(stift, 128.7, 0, 128.7, 429)    '0,3
-                        grafik.DrawLine(stift, 171.6, 0, 171.6, 429)    '0,4
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '0,5
-                        grafik.DrawLine(stift, 257.4, 0, 257.4, 429)    '0,6
-                        grafik.DrawLine(stift, 300.3, 0, 300.3, 429)    '0,7
-                        grafik.DrawLine(stift, 343.2, 0, 343.2, 429)    '0,8
-                        grafik.DrawLine(stift, 386.1, 0, 386.1, 429)    '0,9
+                        grafik.DrawLine(stift, 42.9F, 0, 42.9F, 429)      '0,1
+                        grafik.DrawLine(stift, 85.8F, 0, 85.8F, 429)      '0,2
+                        grafik.DrawLine(stift, 128.7F, 0, 128.7F, 429)    '0,3
+                        grafik.DrawLine(stift, 171.6F, 0, 171.6F, 429)    '0,4
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '0,5
+                        grafik.DrawLine(stift, 257.4F, 0, 257.4F, 429)    '0,6
+                        grafik.DrawLine(stift, 300.3F, 0, 300.3F, 429)    '0,7
+                        grafik.DrawLine(stift, 343.2F, 0, 343.2F, 429)    '0,8
+                        grafik.DrawLine(stift, 386.1F, 0, 386.1F, 429)    '0,9
                         lblXmin.Text = "0"
                         lblX13.Text = ""
                         lblXhalb.Text = "0,5"
                         lblX23.Text = ""
                         lblXmax.Text = "1"
                     Case "2"
-                        grafik.DrawLine(stift, 86, 0, 85.8, 429)        '0,2
-                        grafik.DrawLine(stift, 171.6, 0, 171.6, 429)    '0,4
-                        grafik.DrawLine(stift, 257.4, 0, 257.4, 429)    '0,6
-                        grafik.DrawLine(stift, 343.2, 0, 343.2, 429)    '0,8
+                        grafik.DrawLine(stift, 86, 0, 85.8F, 429)        '0,2
+                        grafik.DrawLine(stift, 171.6F, 0, 171.6F, 429)    '0,4
+                        grafik.DrawLine(stift, 257.4F, 0, 257.4F, 429)    '0,6
+                        grafik.DrawLine(stift, 343.2F, 0, 343.2F, 429)    '0,8
                         lblXmin.Text = "0"
                         lblX13.Text = ""
                         lblXhalb.Text = ""
                         lblX23.Text = ""
                         lblXmax.Text = "1"
                     Case "5"
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '0,5
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '0,5
                         lblXmin.Text = "0"
                         lblX13.Text = ""
                         lblXhalb.Text = "0,5"
@@ -182,32 +182,32 @@ Partial Public Class frmLogarithmus
                 stift.Width = 1
                 Select Case txtXA.Text
                     Case "1"
-                        grafik.DrawLine(stift, 42.9, 0, 42.9, 429)      '1
-                        grafik.DrawLine(stift, 85.8, 0, 85.8, 429)      '2
-                        grafik.DrawLine(stift, 128.7, 0, 128.7, 429)    '3
-                        grafik.DrawLine(stift, 171.6, 0, 171.6, 429)    '4
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '5
-                        grafik.DrawLine(stift, 257.4, 0, 257.4, 429)    '6
-                        grafik.DrawLine(stift, 300.3, 0, 300.3, 429)    '7
-                        grafik.DrawLine(stift, 343.2, 0, 343.2, 429)    '8
-                        grafik.DrawLine(stift, 386.1, 0, 386.1, 429)    '9
+                        grafik.DrawLine(stift, 42.9F, 0, 42.9F, 429)      '1
+                        grafik.DrawLine(stift, 85.8F, 0, 85.8F, 429)      '2
+                        grafik.DrawLine(stift, 128.7F, 0, 128.7F, 429)    '3
+                        grafik.DrawLine(stift, 171.6F, 0, 171.6F, 429)    '4
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '5
+                        grafik.DrawLine(stift, 257.4F, 0, 257.4F, 429)    '6
+                        grafik.DrawLine(stift, 300.3F, 0, 300.3F, 429)    '7
+                        grafik.DrawLine(stift, 343.2F, 0, 343.2F, 429)    '8
+                        grafik.DrawLine(stift, 386.1F, 0, 386.1F, 429)    '9
                         lblXmin.Text = "0"
                         lblX13.Text = ""
                         lblXhalb.Text = "5"
                         lblX23.Text = ""
                         lblXmax.Text = "10"
                     Case "2"
-                        grafik.DrawLine(stift, 86, 0, 85.8, 429)        '2
-                        grafik.DrawLine(stift, 171.6, 0, 171.6, 429)    '4
-                        grafik.DrawLine(stift, 257.4, 0, 257.4, 429)    '6
-                        grafik.DrawLine(stift, 343.2, 0, 343.2, 429)    '8
+                        grafik.DrawLine(stift, 86, 0, 85.8F, 429)        '2
+                        grafik.DrawLine(stift, 171.6F, 0, 171.6F, 429)    '4
+                        grafik.DrawLine(stift, 257.4F, 0, 257.4F, 429)    '6
+                        grafik.DrawLine(stift, 343.2F, 0, 343.2F, 429)    '8
                         lblXmin.Text = "0"
                         lblX13.Text = ""
                         lblXhalb.Text = ""
                         lblX23.Text = ""
                         lblXmax.Text = "10"
                     Case "5"
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '5
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '5
                         lblXmin.Text = "0"
                         lblX13.Text = ""
                         lblXhalb.Text = "5"
@@ -226,32 +226,32 @@ Partial Public Class frmLogarithmus
                 stift.Width = 1
                 Select Case txtXA.Text
                     Case "1"
-                        grafik.DrawLine(stift, 42.9, 0, 42.9, 429)      '10
-                        grafik.DrawLine(stift, 85.8, 0, 85.8, 429)      '20
-                        grafik.DrawLine(stift, 128.7, 0, 128.7, 429)    '30
-                        grafik.DrawLine(stift, 171.6, 0, 171.6, 429)    '40
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '50
-                        grafik.DrawLine(stift, 257.4, 0, 257.4, 429)    '60
-                        grafik.DrawLine(stift, 300.3, 0, 300.3, 429)    '70
-                        grafik.DrawLine(stift, 343.2, 0, 343.2, 429)    '80
-                        grafik.DrawLine(stift, 386.1, 0, 386.1, 429)    '90
+                        grafik.DrawLine(stift, 42.9F, 0, 42.9F, 429)      '10
+                        grafik.DrawLine(stift, 85.8F, 0, 85.8F, 429)      '20
+                        grafik.DrawLine(stift, 128.7F, 0, 128.7F, 429)    '30
+                        grafik.DrawLine(stift, 171.6F, 0, 171.6F, 429)    '40
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '50
+                        grafik.DrawLine(stift, 257.4F, 0, 257.4F, 429)    '60
+                        grafik.DrawLine(stift, 300.3F, 0, 300.3F, 429)    '70
+                        grafik.DrawLine(stift, 343.2F, 0, 343.2F, 429)    '80
+                        grafik.DrawLine(stift, 386.1F, 0, 386.1F, 429)    '90
                         lblXmin.Text = "0"
                         lblX13.Text = ""
                         lblXhalb.Text = "50"
                         lblX23.Text = ""
                         lblXmax.Text = "100"
                     Case "2"
-                        grafik.DrawLine(stift, 86, 0, 85.8, 429)        '20
-                        grafik.DrawLine(stift, 171.6, 0, 171.6, 429)    '40
-                        grafik.DrawLine(stift, 257.4, 0, 257.4, 429)    '60
-                        grafik.DrawLine(stift, 343.2, 0, 343.2, 429)    '80
+                        grafik.DrawLine(stift, 86, 0, 85.8F, 429)        '20
+                        grafik.DrawLine(stift, 171.6F, 0, 171.6F, 429)    '40
+                        grafik.DrawLine(stift, 257.4F, 0, 257.4F, 429)    '60
+                        grafik.DrawLine(stift, 343.2F, 0, 343.2F, 429)    '80
                         lblXmin.Text = "0"
                         lblX13.Text = ""
                         lblXhalb.Text = ""
                         lblX23.Text = ""
                         lblXmax.Text = "100"
                     Case "5"
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '50
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '50
                         lblXmin.Text = "0"
                         lblX13.Text = ""
                         lblXhalb.Text = "50"
@@ -269,32 +269,32 @@ Partial Public Class frmLogarithmus
                 stift.Width = 1
                 Select Case txtXA.Text
                     Case "1"
-                        grafik.DrawLine(stift, 42.9, 0, 42.9, 429)      '100
-                        grafik.DrawLine(stift, 85.8, 0, 85.8, 429)      '200
-                        grafik.DrawLine(stift, 128.7, 0, 128.7, 429)    '300
-                        grafik.DrawLine(stift, 171.6, 0, 171.6, 429)    '400
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '500
-                        grafik.DrawLine(stift, 257.4, 0, 257.4, 429)    '600
-                        grafik.DrawLine(stift, 300.3, 0, 300.3, 429)    '700
-                        grafik.DrawLine(stift, 343.2, 0, 343.2, 429)    '800
-                        grafik.DrawLine(stift, 386.1, 0, 386.1, 429)    '900
+                        grafik.DrawLine(stift, 42.9F, 0, 42.9F, 429)      '100
+                        grafik.DrawLine(stift, 85.8F, 0, 85.8F, 429)      '200
+                        grafik.DrawLine(stift, 128.7F, 0, 128.7F, 429)    '300
+                        grafik.DrawLine(stift, 171.6F, 0, 171.6F, 429)    '400
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '500
+                        grafik.DrawLine(stift, 257.4F, 0, 257.4F, 429)    '600
+                        grafik.DrawLine(stift, 300.3F, 0, 300.3F, 429)    '700
+                        grafik.DrawLine(stift, 343.2F, 0, 343.2F, 429)    '800
+                        grafik.DrawLine(stift, 386.1F, 0, 386.1F, 429)    '900
                         lblXmin.Text = "0"
                         lblX13.Text = ""
                         lblXhalb.Text = "500"
                         lblX23.Text = ""
                         lblXmax.Text = "1000"
                     Case "2"
-                        grafik.DrawLine(stift, 86, 0, 85.8, 429)        '200
-                        grafik.DrawLine(stift, 171.6, 0, 171.6, 429)    '400
-                        grafik.DrawLine(stift, 257.4, 0, 257.4, 429)    '600
-                        grafik.DrawLine(stift, 343.2, 0, 343.2, 429)    '800
+                        grafik.DrawLine(stift, 86, 0, 85.8F, 429)        '200
+                        grafik.DrawLine(stift, 171.6F, 0, 171.6F, 429)    '400
+                        grafik.DrawLine(stift, 257.4F, 0, 257.4F, 429)    '600
+                        grafik.DrawLine(stift, 343.2F, 0, 343.2F, 429)    '800
                         lblXmin.Text = "0"
                         lblX13.Text = ""
                         lblXhalb.Text = ""
                         lblX23.Text = ""
                         lblXmax.Text = "1000"
                     Case "5"
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '500
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '500
                         lblXmin.Text = "0"
                         lblX13.Text = ""
                         lblXhalb.Text = "500"
@@ -320,14 +320,14 @@ Partial Public Class frmLogarithmus
                         ' example 2 * xmin gives 429 * 0.30103 = 129.1, and 9 * xmin gives 429 *
                         ' 0.95424 = 409.4. Only the ratio to xmin matters, which is why one table
                         ' serves all six ranges.
-                        grafik.DrawLine(stift, 129.1, 0, 129.1, 429)
-                        grafik.DrawLine(stift, 204.7, 0, 204.7, 429)
-                        grafik.DrawLine(stift, 258.3, 0, 258.3, 429)
-                        grafik.DrawLine(stift, 299.9, 0, 299.9, 429)
-                        grafik.DrawLine(stift, 333.8, 0, 333.8, 429)
-                        grafik.DrawLine(stift, 362.5, 0, 362.5, 429)
-                        grafik.DrawLine(stift, 387.4, 0, 387.4, 429)
-                        grafik.DrawLine(stift, 409.4, 0, 409.4, 429)
+                        grafik.DrawLine(stift, 129.1F, 0, 129.1F, 429)
+                        grafik.DrawLine(stift, 204.7F, 0, 204.7F, 429)
+                        grafik.DrawLine(stift, 258.3F, 0, 258.3F, 429)
+                        grafik.DrawLine(stift, 299.9F, 0, 299.9F, 429)
+                        grafik.DrawLine(stift, 333.8F, 0, 333.8F, 429)
+                        grafik.DrawLine(stift, 362.5F, 0, 362.5F, 429)
+                        grafik.DrawLine(stift, 387.4F, 0, 387.4F, 429)
+                        grafik.DrawLine(stift, 409.4F, 0, 409.4F, 429)
                         ' lblXhalb stays empty in every one-decade case. The middle of the axis,
                         ' 214.5, corresponds to xmin * 10^0.5, about 3.16 * xmin, where no grid
                         ' line falls.
@@ -339,10 +339,10 @@ Partial Public Class frmLogarithmus
                     ' Spacing "2" keeps the lines for 2, 4, 6 and 8 times xmin: 129.1, 258.3,
                     ' 333.8 and 387.4.
                     Case "2"
-                        grafik.DrawLine(stift, 129.1, 0, 129.1, 429)
-                        grafik.DrawLine(stift, 258.3, 0, 258.3, 429)
-                        grafik.DrawLine(stift, 333.8, 0, 333.8, 429)
-                        grafik.DrawLine(stift, 387.4, 0, 387.4, 429)
+                        grafik.DrawLine(stift, 129.1F, 0, 129.1F, 429)
+                        grafik.DrawLine(stift, 258.3F, 0, 258.3F, 429)
+                        grafik.DrawLine(stift, 333.8F, 0, 333.8F, 429)
+                        grafik.DrawLine(stift, 387.4F, 0, 387.4F, 429)
                         lblXmin.Text = "0,001"
                         lblX13.Text = ""
                         lblXhalb.Text = ""
@@ -350,7 +350,7 @@ Partial Public Class frmLogarithmus
                         lblXmax.Text = "0,01"
                     ' Spacing "5" keeps only the line for 5 * xmin, at 429 * log10(5) = 299.9.
                     Case "5"
-                        grafik.DrawLine(stift, 299.9, 0, 299.9, 429)
+                        grafik.DrawLine(stift, 299.9F, 0, 299.9F, 429)
                         lblXmin.Text = "0,001"
                         lblX13.Text = ""
                         lblXhalb.Text = ""
@@ -370,31 +370,31 @@ Partial Public Class frmLogarithmus
                 stift.Width = 1
                 Select Case txtXA.Text
                     Case "1"
-                        grafik.DrawLine(stift, 129.1, 0, 129.1, 429)
-                        grafik.DrawLine(stift, 204.7, 0, 204.7, 429)
-                        grafik.DrawLine(stift, 258.3, 0, 258.3, 429)
-                        grafik.DrawLine(stift, 299.9, 0, 299.9, 429)
-                        grafik.DrawLine(stift, 333.8, 0, 333.8, 429)
-                        grafik.DrawLine(stift, 362.5, 0, 362.5, 429)
-                        grafik.DrawLine(stift, 387.4, 0, 387.4, 429)
-                        grafik.DrawLine(stift, 409.4, 0, 409.4, 429)
+                        grafik.DrawLine(stift, 129.1F, 0, 129.1F, 429)
+                        grafik.DrawLine(stift, 204.7F, 0, 204.7F, 429)
+                        grafik.DrawLine(stift, 258.3F, 0, 258.3F, 429)
+                        grafik.DrawLine(stift, 299.9F, 0, 299.9F, 429)
+                        grafik.DrawLine(stift, 333.8F, 0, 333.8F, 429)
+                        grafik.DrawLine(stift, 362.5F, 0, 362.5F, 429)
+                        grafik.DrawLine(stift, 387.4F, 0, 387.4F, 429)
+                        grafik.DrawLine(stift, 409.4F, 0, 409.4F, 429)
                         lblXmin.Text = "0,01"
                         lblX13.Text = ""
                         lblXhalb.Text = ""
                         lblX23.Text = ""
                         lblXmax.Text = "0,1"
                     Case "2"
-                        grafik.DrawLine(stift, 129.1, 0, 129.1, 429)
-                        grafik.DrawLine(stift, 258.3, 0, 258.3, 429)
-                        grafik.DrawLine(stift, 333.8, 0, 333.8, 429)
-                        grafik.DrawLine(stift, 387.4, 0, 387.4, 429)
+                        grafik.DrawLine(stift, 129.1F, 0, 129.1F, 429)
+                        grafik.DrawLine(stift, 258.3F, 0, 258.3F, 429)
+                        grafik.DrawLine(stift, 333.8F, 0, 333.8F, 429)
+                        grafik.DrawLine(stift, 387.4F, 0, 387.4F, 429)
                         lblXmin.Text = "0,01"
                         lblX13.Text = ""
                         lblXhalb.Text = ""
                         lblX23.Text = ""
                         lblXmax.Text = "0,1"
                     Case "5"
-                        grafik.DrawLine(stift, 299.9, 0, 299.9, 429)
+                        grafik.DrawLine(stift, 299.9F, 0, 299.9F, 429)
                         lblXmin.Text = "0,01"
                         lblX13.Text = ""
                         lblXhalb.Text = ""
@@ -412,31 +412,31 @@ Partial Public Class frmLogarithmus
                 stift.Width = 1
                 Select Case txtXA.Text
                     Case "1"
-                        grafik.DrawLine(stift, 129.1, 0, 129.1, 429)
-                        grafik.DrawLine(stift, 204.7, 0, 204.7, 429)
-                        grafik.DrawLine(stift, 258.3, 0, 258.3, 429)
-                        grafik.DrawLine(stift, 299.9, 0, 299.9, 429)
-                        grafik.DrawLine(stift, 333.8, 0, 333.8, 429)
-                        grafik.DrawLine(stift, 362.5, 0, 362.5, 429)
-                        grafik.DrawLine(stift, 387.4, 0, 387.4, 429)
-                        grafik.DrawLine(stift, 409.4, 0, 409.4, 429)
+                        grafik.DrawLine(stift, 129.1F, 0, 129.1F, 429)
+                        grafik.DrawLine(stift, 204.7F, 0, 204.7F, 429)
+                        grafik.DrawLine(stift, 258.3F, 0, 258.3F, 429)
+                        grafik.DrawLine(stift, 299.9F, 0, 299.9F, 429)
+                        grafik.DrawLine(stift, 333.8F, 0, 333.8F, 429)
+                        grafik.DrawLine(stift, 362.5F, 0, 362.5F, 429)
+                        grafik.DrawLine(stift, 387.4F, 0, 387.4F, 429)
+                        grafik.DrawLine(stift, 409.4F, 0, 409.4F, 429)
                         lblXmin.Text = "0,1"
                         lblX13.Text = ""
                         lblXhalb.Text = ""
                         lblX23.Text = ""
                         lblXmax.Text = "1"
                     Case "2"
-                        grafik.DrawLine(stift, 129.1, 0, 129.1, 429)
-                        grafik.DrawLine(stift, 258.3, 0, 258.3, 429)
-                        grafik.DrawLine(stift, 333.8, 0, 333.8, 429)
-                        grafik.DrawLine(stift, 387.4, 0, 387.4, 429)
+                        grafik.DrawLine(stift, 129.1F, 0, 129.1F, 429)
+                        grafik.DrawLine(stift, 258.3F, 0, 258.3F, 429)
+                        grafik.DrawLine(stift, 333.8F, 0, 333.8F, 429)
+                        grafik.DrawLine(stift, 387.4F, 0, 387.4F, 429)
                         lblXmin.Text = "0,1"
                         lblX13.Text = ""
                         lblXhalb.Text = ""
                         lblX23.Text = ""
                         lblXmax.Text = "1"
                     Case "5"
-                        grafik.DrawLine(stift, 299.9, 0, 299.9, 429)
+                        grafik.DrawLine(stift, 299.9F, 0, 299.9F, 429)
                         lblXmin.Text = "0,1"
                         lblX13.Text = ""
                         lblXhalb.Text = ""
@@ -454,31 +454,31 @@ Partial Public Class frmLogarithmus
                 stift.Width = 1
                 Select Case txtXA.Text
                     Case "1"
-                        grafik.DrawLine(stift, 129.1, 0, 129.1, 429)
-                        grafik.DrawLine(stift, 204.7, 0, 204.7, 429)
-                        grafik.DrawLine(stift, 258.3, 0, 258.3, 429)
-                        grafik.DrawLine(stift, 299.9, 0, 299.9, 429)
-                        grafik.DrawLine(stift, 333.8, 0, 333.8, 429)
-                        grafik.DrawLine(stift, 362.5, 0, 362.5, 429)
-                        grafik.DrawLine(stift, 387.4, 0, 387.4, 429)
-                        grafik.DrawLine(stift, 409.4, 0, 409.4, 429)
+                        grafik.DrawLine(stift, 129.1F, 0, 129.1F, 429)
+                        grafik.DrawLine(stift, 204.7F, 0, 204.7F, 429)
+                        grafik.DrawLine(stift, 258.3F, 0, 258.3F, 429)
+                        grafik.DrawLine(stift, 299.9F, 0, 299.9F, 429)
+                        grafik.DrawLine(stift, 333.8F, 0, 333.8F, 429)
+                        grafik.DrawLine(stift, 362.5F, 0, 362.5F, 429)
+                        grafik.DrawLine(stift, 387.4F, 0, 387.4F, 429)
+                        grafik.DrawLine(stift, 409.4F, 0, 409.4F, 429)
                         lblXmin.Text = "1"
                         lblX13.Text = ""
                         lblXhalb.Text = ""
                         lblX23.Text = ""
                         lblXmax.Text = "10"
                     Case "2"
-                        grafik.DrawLine(stift, 129.1, 0, 129.1, 429)
-                        grafik.DrawLine(stift, 258.3, 0, 258.3, 429)
-                        grafik.DrawLine(stift, 333.8, 0, 333.8, 429)
-                        grafik.DrawLine(stift, 387.4, 0, 387.4, 429)
+                        grafik.DrawLine(stift, 129.1F, 0, 129.1F, 429)
+                        grafik.DrawLine(stift, 258.3F, 0, 258.3F, 429)
+                        grafik.DrawLine(stift, 333.8F, 0, 333.8F, 429)
+                        grafik.DrawLine(stift, 387.4F, 0, 387.4F, 429)
                         lblXmin.Text = "1"
                         lblX13.Text = ""
                         lblXhalb.Text = ""
                         lblX23.Text = ""
                         lblXmax.Text = "10"
                     Case "5"
-                        grafik.DrawLine(stift, 299.9, 0, 299.9, 429)
+                        grafik.DrawLine(stift, 299.9F, 0, 299.9F, 429)
                         lblXmin.Text = "1"
                         lblX13.Text = ""
                         lblXhalb.Text = ""
@@ -496,31 +496,31 @@ Partial Public Class frmLogarithmus
                 stift.Width = 1
                 Select Case txtXA.Text
                     Case "1"
-                        grafik.DrawLine(stift, 129.1, 0, 129.1, 429)
-                        grafik.DrawLine(stift, 204.7, 0, 204.7, 429)
-                        grafik.DrawLine(stift, 258.3, 0, 258.3, 429)
-                        grafik.DrawLine(stift, 299.9, 0, 299.9, 429)
-                        grafik.DrawLine(stift, 333.8, 0, 333.8, 429)
-                        grafik.DrawLine(stift, 362.5, 0, 362.5, 429)
-                        grafik.DrawLine(stift, 387.4, 0, 387.4, 429)
-                        grafik.DrawLine(stift, 409.4, 0, 409.4, 429)
+                        grafik.DrawLine(stift, 129.1F, 0, 129.1F, 429)
+                        grafik.DrawLine(stift, 204.7F, 0, 204.7F, 429)
+                        grafik.DrawLine(stift, 258.3F, 0, 258.3F, 429)
+                        grafik.DrawLine(stift, 299.9F, 0, 299.9F, 429)
+                        grafik.DrawLine(stift, 333.8F, 0, 333.8F, 429)
+                        grafik.DrawLine(stift, 362.5F, 0, 362.5F, 429)
+                        grafik.DrawLine(stift, 387.4F, 0, 387.4F, 429)
+                        grafik.DrawLine(stift, 409.4F, 0, 409.4F, 429)
                         lblXmin.Text = "10"
                         lblX13.Text = ""
                         lblXhalb.Text = ""
                         lblX23.Text = ""
                         lblXmax.Text = "100"
                     Case "2"
-                        grafik.DrawLine(stift, 129.1, 0, 129.1, 429)
-                        grafik.DrawLine(stift, 258.3, 0, 258.3, 429)
-                        grafik.DrawLine(stift, 333.8, 0, 333.8, 429)
-                        grafik.DrawLine(stift, 387.4, 0, 387.4, 429)
+                        grafik.DrawLine(stift, 129.1F, 0, 129.1F, 429)
+                        grafik.DrawLine(stift, 258.3F, 0, 258.3F, 429)
+                        grafik.DrawLine(stift, 333.8F, 0, 333.8F, 429)
+                        grafik.DrawLine(stift, 387.4F, 0, 387.4F, 429)
                         lblXmin.Text = "10"
                         lblX13.Text = ""
                         lblXhalb.Text = ""
                         lblX23.Text = ""
                         lblXmax.Text = "100"
                     Case "5"
-                        grafik.DrawLine(stift, 299.9, 0, 299.9, 429)
+                        grafik.DrawLine(stift, 299.9F, 0, 299.9F, 429)
                         lblXmin.Text = "10"
                         lblX13.Text = ""
                         lblXhalb.Text = ""
@@ -539,31 +539,31 @@ Partial Public Class frmLogarithmus
                 stift.Width = 1
                 Select Case txtXA.Text
                     Case "1"
-                        grafik.DrawLine(stift, 129.1, 0, 129.1, 429)
-                        grafik.DrawLine(stift, 204.7, 0, 204.7, 429)
-                        grafik.DrawLine(stift, 258.3, 0, 258.3, 429)
-                        grafik.DrawLine(stift, 299.9, 0, 299.9, 429)
-                        grafik.DrawLine(stift, 333.8, 0, 333.8, 429)
-                        grafik.DrawLine(stift, 362.5, 0, 362.5, 429)
-                        grafik.DrawLine(stift, 387.4, 0, 387.4, 429)
-                        grafik.DrawLine(stift, 409.4, 0, 409.4, 429)
+                        grafik.DrawLine(stift, 129.1F, 0, 129.1F, 429)
+                        grafik.DrawLine(stift, 204.7F, 0, 204.7F, 429)
+                        grafik.DrawLine(stift, 258.3F, 0, 258.3F, 429)
+                        grafik.DrawLine(stift, 299.9F, 0, 299.9F, 429)
+                        grafik.DrawLine(stift, 333.8F, 0, 333.8F, 429)
+                        grafik.DrawLine(stift, 362.5F, 0, 362.5F, 429)
+                        grafik.DrawLine(stift, 387.4F, 0, 387.4F, 429)
+                        grafik.DrawLine(stift, 409.4F, 0, 409.4F, 429)
                         lblXmin.Text = "100"
                         lblX13.Text = ""
                         lblXhalb.Text = ""
                         lblX23.Text = ""
                         lblXmax.Text = "1000"
                     Case "2"
-                        grafik.DrawLine(stift, 129.1, 0, 129.1, 429)
-                        grafik.DrawLine(stift, 258.3, 0, 258.3, 429)
-                        grafik.DrawLine(stift, 333.8, 0, 333.8, 429)
-                        grafik.DrawLine(stift, 387.4, 0, 387.4, 429)
+                        grafik.DrawLine(stift, 129.1F, 0, 129.1F, 429)
+                        grafik.DrawLine(stift, 258.3F, 0, 258.3F, 429)
+                        grafik.DrawLine(stift, 333.8F, 0, 333.8F, 429)
+                        grafik.DrawLine(stift, 387.4F, 0, 387.4F, 429)
                         lblXmin.Text = "100"
                         lblX13.Text = ""
                         lblXhalb.Text = ""
                         lblX23.Text = ""
                         lblXmax.Text = "1000"
                     Case "5"
-                        grafik.DrawLine(stift, 299.9, 0, 299.9, 429)
+                        grafik.DrawLine(stift, 299.9F, 0, 299.9F, 429)
                         lblXmin.Text = "100"
                         lblX13.Text = ""
                         lblXhalb.Text = ""
@@ -587,53 +587,53 @@ Partial Public Class frmLogarithmus
                         ' Within a decade a value lies at 214.5 * log10(v / decade start). For
                         ' example 0,002 gives 214.5 * 0.30103 = 64.56, and 0,009 gives 214.5 *
                         ' 0.95424 = 204.68.
-                        grafik.DrawLine(stift, 64.56, 0, 64.56, 429)    '0,002
-                        grafik.DrawLine(stift, 102.34, 0, 102.34, 429)    '0,003
-                        grafik.DrawLine(stift, 129.15, 0, 129.15, 429)    '0,004
-                        grafik.DrawLine(stift, 149.93, 0, 149.93, 429)    '0,005
-                        grafik.DrawLine(stift, 166.92, 0, 166.92, 429)    '0,006
-                        grafik.DrawLine(stift, 181.27, 0, 181.27, 429)    '0,007
-                        grafik.DrawLine(stift, 193.71, 0, 193.71, 429)    '0,008
-                        grafik.DrawLine(stift, 204.68, 0, 204.68, 429)    '0,009
+                        grafik.DrawLine(stift, 64.56F, 0, 64.56F, 429)    '0,002
+                        grafik.DrawLine(stift, 102.34F, 0, 102.34F, 429)    '0,003
+                        grafik.DrawLine(stift, 129.15F, 0, 129.15F, 429)    '0,004
+                        grafik.DrawLine(stift, 149.93F, 0, 149.93F, 429)    '0,005
+                        grafik.DrawLine(stift, 166.92F, 0, 166.92F, 429)    '0,006
+                        grafik.DrawLine(stift, 181.27F, 0, 181.27F, 429)    '0,007
+                        grafik.DrawLine(stift, 193.71F, 0, 193.71F, 429)    '0,008
+                        grafik.DrawLine(stift, 204.68F, 0, 204.68F, 429)    '0,009
 
                         ' The second decade repeats the first shifted by 214.5, so 0,02 lies at
                         ' 214.5 + 64.56 = 279.06.
-                        grafik.DrawLine(stift, 279.06, 0, 279.06, 429)    '0,02
-                        grafik.DrawLine(stift, 316.84, 0, 316.84, 429)    '0,03
-                        grafik.DrawLine(stift, 343.65, 0, 343.65, 429)    '0,04
-                        grafik.DrawLine(stift, 364.43, 0, 364.43, 429)    '0,05
-                        grafik.DrawLine(stift, 381.42, 0, 381.42, 429)    '0,06
-                        grafik.DrawLine(stift, 395.77, 0, 395.77, 429)    '0,07
-                        grafik.DrawLine(stift, 408.21, 0, 408.21, 429)    '0,08
-                        grafik.DrawLine(stift, 419.18, 0, 419.18, 429)    '0,09
+                        grafik.DrawLine(stift, 279.06F, 0, 279.06F, 429)    '0,02
+                        grafik.DrawLine(stift, 316.84F, 0, 316.84F, 429)    '0,03
+                        grafik.DrawLine(stift, 343.65F, 0, 343.65F, 429)    '0,04
+                        grafik.DrawLine(stift, 364.43F, 0, 364.43F, 429)    '0,05
+                        grafik.DrawLine(stift, 381.42F, 0, 381.42F, 429)    '0,06
+                        grafik.DrawLine(stift, 395.77F, 0, 395.77F, 429)    '0,07
+                        grafik.DrawLine(stift, 408.21F, 0, 408.21F, 429)    '0,08
+                        grafik.DrawLine(stift, 419.18F, 0, 419.18F, 429)    '0,09
 
                         ' The width changes only after all thin lines of this spacing are drawn.
                         ' Any line moved below this point would come out 2 px wide.
                         stift.Width = 2
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '0,01
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '0,01
                         lblXmin.Text = "0,001"
                         lblX13.Text = ""
                         lblXhalb.Text = "0,01"
                         lblX23.Text = ""
                         lblXmax.Text = "0,1"
                     Case "2"
-                        grafik.DrawLine(stift, 43.04, 0, 43.04, 429)
-                        grafik.DrawLine(stift, 86.1, 0, 86.1, 429)
-                        grafik.DrawLine(stift, 111.28, 0, 111.28, 429)
-                        grafik.DrawLine(stift, 129.14, 0, 129.14, 429)
-                        grafik.DrawLine(stift, 186.04, 0, 186.04, 429)
-                        grafik.DrawLine(stift, 229.1, 0, 229.1, 429)
-                        grafik.DrawLine(stift, 254.28, 0, 254.28, 429)
-                        grafik.DrawLine(stift, 272.14, 0, 272.14, 429)
+                        grafik.DrawLine(stift, 43.04F, 0, 43.04F, 429)
+                        grafik.DrawLine(stift, 86.1F, 0, 86.1F, 429)
+                        grafik.DrawLine(stift, 111.28F, 0, 111.28F, 429)
+                        grafik.DrawLine(stift, 129.14F, 0, 129.14F, 429)
+                        grafik.DrawLine(stift, 186.04F, 0, 186.04F, 429)
+                        grafik.DrawLine(stift, 229.1F, 0, 229.1F, 429)
+                        grafik.DrawLine(stift, 254.28F, 0, 254.28F, 429)
+                        grafik.DrawLine(stift, 272.14F, 0, 272.14F, 429)
 
-                        grafik.DrawLine(stift, 329.04, 0, 329.04, 429)
-                        grafik.DrawLine(stift, 372.1, 0, 372.1, 429)
-                        grafik.DrawLine(stift, 397.28, 0, 397.28, 429)
-                        grafik.DrawLine(stift, 415.14, 0, 415.14, 429)
+                        grafik.DrawLine(stift, 329.04F, 0, 329.04F, 429)
+                        grafik.DrawLine(stift, 372.1F, 0, 372.1F, 429)
+                        grafik.DrawLine(stift, 397.28F, 0, 397.28F, 429)
+                        grafik.DrawLine(stift, 415.14F, 0, 415.14F, 429)
 
                         stift.Width = 2
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '0,01
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '0,01
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)
 
                         lblXmin.Text = "0,001"
                         lblX13.Text = ""
@@ -642,13 +642,13 @@ Partial Public Class frmLogarithmus
                         lblXmax.Text = "0,1"
 
                     Case "5"
-                        grafik.DrawLine(stift, 99.96, 0, 99.96, 429)
-                        grafik.DrawLine(stift, 242.96, 0, 242.96, 429)
-                        grafik.DrawLine(stift, 385.96, 0, 385.96, 429)
+                        grafik.DrawLine(stift, 99.96F, 0, 99.96F, 429)
+                        grafik.DrawLine(stift, 242.96F, 0, 242.96F, 429)
+                        grafik.DrawLine(stift, 385.96F, 0, 385.96F, 429)
 
                         stift.Width = 2
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '0,01
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '0,01
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)
                         lblXmin.Text = "0,001"
                         lblX13.Text = ""
                         lblXhalb.Text = "0,01"
@@ -656,8 +656,8 @@ Partial Public Class frmLogarithmus
                         lblXmax.Text = "0,1"
                     Case "10"
                         stift.Width = 2
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '0,01
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '0,01
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)
                         lblXmin.Text = "0,001"
                         lblX13.Text = ""
                         lblXhalb.Text = "0,01"
@@ -671,27 +671,27 @@ Partial Public Class frmLogarithmus
                 stift.Width = 1
                 Select Case txtXA.Text
                     Case "1"
-                        grafik.DrawLine(stift, 64.56, 0, 64.56, 429)    '0,02
-                        grafik.DrawLine(stift, 102.34, 0, 102.34, 429)    '0,03
-                        grafik.DrawLine(stift, 129.15, 0, 129.15, 429)    '0,04
-                        grafik.DrawLine(stift, 149.93, 0, 149.93, 429)    '0,05
-                        grafik.DrawLine(stift, 166.92, 0, 166.92, 429)    '0,06
-                        grafik.DrawLine(stift, 181.27, 0, 181.27, 429)    '0,07
-                        grafik.DrawLine(stift, 193.71, 0, 193.71, 429)    '0,08
-                        grafik.DrawLine(stift, 204.68, 0, 204.68, 429)    '0,09
+                        grafik.DrawLine(stift, 64.56F, 0, 64.56F, 429)    '0,02
+                        grafik.DrawLine(stift, 102.34F, 0, 102.34F, 429)    '0,03
+                        grafik.DrawLine(stift, 129.15F, 0, 129.15F, 429)    '0,04
+                        grafik.DrawLine(stift, 149.93F, 0, 149.93F, 429)    '0,05
+                        grafik.DrawLine(stift, 166.92F, 0, 166.92F, 429)    '0,06
+                        grafik.DrawLine(stift, 181.27F, 0, 181.27F, 429)    '0,07
+                        grafik.DrawLine(stift, 193.71F, 0, 193.71F, 429)    '0,08
+                        grafik.DrawLine(stift, 204.68F, 0, 204.68F, 429)    '0,09
 
-                        grafik.DrawLine(stift, 279.06, 0, 279.06, 429)    '0,2
-                        grafik.DrawLine(stift, 316.84, 0, 316.84, 429)    '0,3
-                        grafik.DrawLine(stift, 343.65, 0, 343.65, 429)    '0,4
-                        grafik.DrawLine(stift, 364.43, 0, 364.43, 429)    '0,5
-                        grafik.DrawLine(stift, 381.42, 0, 381.42, 429)    '0,6
-                        grafik.DrawLine(stift, 395.77, 0, 395.77, 429)    '0,7
-                        grafik.DrawLine(stift, 408.21, 0, 408.21, 429)    '0,8
-                        grafik.DrawLine(stift, 419.18, 0, 419.18, 429)    '0,9
+                        grafik.DrawLine(stift, 279.06F, 0, 279.06F, 429)    '0,2
+                        grafik.DrawLine(stift, 316.84F, 0, 316.84F, 429)    '0,3
+                        grafik.DrawLine(stift, 343.65F, 0, 343.65F, 429)    '0,4
+                        grafik.DrawLine(stift, 364.43F, 0, 364.43F, 429)    '0,5
+                        grafik.DrawLine(stift, 381.42F, 0, 381.42F, 429)    '0,6
+                        grafik.DrawLine(stift, 395.77F, 0, 395.77F, 429)    '0,7
+                        grafik.DrawLine(stift, 408.21F, 0, 408.21F, 429)    '0,8
+                        grafik.DrawLine(stift, 419.18F, 0, 419.18F, 429)    '0,9
 
                         stift.Width = 2
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '0,1
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '0,1
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '0,1
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '0,1
 
                         lblXmin.Text = "0,01"
                         lblX13.Text = ""
@@ -701,19 +701,19 @@ Partial Public Class frmLogarithmus
                     Case "2"
                         ' Spacing "2" keeps 2, 4, 6 and 8 times each decade start. For example 0,4
                         ' is at 214.5 + 214.5 * log10(4) = 214.5 + 129.15 = 343.65.
-                        grafik.DrawLine(stift, 64.56, 0, 64.56, 429)     '0,02
-                        grafik.DrawLine(stift, 129.15, 0, 129.15, 429)   '0,04
-                        grafik.DrawLine(stift, 166.92, 0, 166.92, 429)   '0,06
-                        grafik.DrawLine(stift, 193.71, 0, 193.71, 429)   '0,08
-                        grafik.DrawLine(stift, 279.06, 0, 279.06, 429)   '0,2
-                        grafik.DrawLine(stift, 343.65, 0, 343.65, 429)   '0,4
-                        grafik.DrawLine(stift, 381.42, 0, 381.42, 429)   '0,6
-                        grafik.DrawLine(stift, 408.21, 0, 408.21, 429)   '0,8
+                        grafik.DrawLine(stift, 64.56F, 0, 64.56F, 429)     '0,02
+                        grafik.DrawLine(stift, 129.15F, 0, 129.15F, 429)   '0,04
+                        grafik.DrawLine(stift, 166.92F, 0, 166.92F, 429)   '0,06
+                        grafik.DrawLine(stift, 193.71F, 0, 193.71F, 429)   '0,08
+                        grafik.DrawLine(stift, 279.06F, 0, 279.06F, 429)   '0,2
+                        grafik.DrawLine(stift, 343.65F, 0, 343.65F, 429)   '0,4
+                        grafik.DrawLine(stift, 381.42F, 0, 381.42F, 429)   '0,6
+                        grafik.DrawLine(stift, 408.21F, 0, 408.21F, 429)   '0,8
 
                         ' As with spacing "1", the bold width is set only once all thin lines of
                         ' this spacing are done.
                         stift.Width = 2
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '0,1
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '0,1
 
                         lblXmin.Text = "0,01"
                         lblX13.Text = ""
@@ -724,12 +724,12 @@ Partial Public Class frmLogarithmus
                     ' Spacing "5" keeps one line per decade: 149.93 for 0,05, and 214.5 + 149.93 =
                     ' 364.43 for 0,5.
                     Case "5"
-                        grafik.DrawLine(stift, 149.93, 0, 149.93, 429)    '0,05
+                        grafik.DrawLine(stift, 149.93F, 0, 149.93F, 429)    '0,05
 
-                        grafik.DrawLine(stift, 364.43, 0, 364.43, 429)    '0,5
+                        grafik.DrawLine(stift, 364.43F, 0, 364.43F, 429)    '0,5
 
                         stift.Width = 2
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '0,1
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '0,1
                         lblXmin.Text = "0,01"
                         lblX13.Text = ""
                         lblXhalb.Text = "0,1"
@@ -739,7 +739,7 @@ Partial Public Class frmLogarithmus
                     Case "10"
 
                         stift.Width = 2
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '0,1
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '0,1
 
                         lblXmin.Text = "0,01"
                         lblX13.Text = ""
@@ -753,26 +753,26 @@ Partial Public Class frmLogarithmus
                 stift.Width = 1
                 Select Case txtXA.Text
                     Case "1"
-                        grafik.DrawLine(stift, 64.56, 0, 64.56, 429)    '0,2
-                        grafik.DrawLine(stift, 102.34, 0, 102.34, 429)    '0,3
-                        grafik.DrawLine(stift, 129.15, 0, 129.15, 429)    '0,4
-                        grafik.DrawLine(stift, 149.93, 0, 149.93, 429)    '0,5
-                        grafik.DrawLine(stift, 166.92, 0, 166.92, 429)    '0,6
-                        grafik.DrawLine(stift, 181.27, 0, 181.27, 429)    '0,7
-                        grafik.DrawLine(stift, 193.71, 0, 193.71, 429)    '0,8
-                        grafik.DrawLine(stift, 204.68, 0, 204.68, 429)    '0,9
+                        grafik.DrawLine(stift, 64.56F, 0, 64.56F, 429)    '0,2
+                        grafik.DrawLine(stift, 102.34F, 0, 102.34F, 429)    '0,3
+                        grafik.DrawLine(stift, 129.15F, 0, 129.15F, 429)    '0,4
+                        grafik.DrawLine(stift, 149.93F, 0, 149.93F, 429)    '0,5
+                        grafik.DrawLine(stift, 166.92F, 0, 166.92F, 429)    '0,6
+                        grafik.DrawLine(stift, 181.27F, 0, 181.27F, 429)    '0,7
+                        grafik.DrawLine(stift, 193.71F, 0, 193.71F, 429)    '0,8
+                        grafik.DrawLine(stift, 204.68F, 0, 204.68F, 429)    '0,9
 
-                        grafik.DrawLine(stift, 279.06, 0, 279.06, 429)    '2
-                        grafik.DrawLine(stift, 316.84, 0, 316.84, 429)    '3
-                        grafik.DrawLine(stift, 343.65, 0, 343.65, 429)    '4
-                        grafik.DrawLine(stift, 364.43, 0, 364.43, 429)    '5
-                        grafik.DrawLine(stift, 381.42, 0, 381.42, 429)    '6
-                        grafik.DrawLine(stift, 395.77, 0, 395.77, 429)    '7
-                        grafik.DrawLine(stift, 408.21, 0, 408.21, 429)    '8
-                        grafik.DrawLine(stift, 419.18, 0, 419.18, 429)    '9
+                        grafik.DrawLine(stift, 279.06F, 0, 279.06F, 429)    '2
+                        grafik.DrawLine(stift, 316.84F, 0, 316.84F, 429)    '3
+                        grafik.DrawLine(stift, 343.65F, 0, 343.65F, 429)    '4
+                        grafik.DrawLine(stift, 364.43F, 0, 364.43F, 429)    '5
+                        grafik.DrawLine(stift, 381.42F, 0, 381.42F, 429)    '6
+                        grafik.DrawLine(stift, 395.77F, 0, 395.77F, 429)    '7
+                        grafik.DrawLine(stift, 408.21F, 0, 408.21F, 429)    '8
+                        grafik.DrawLine(stift, 419.18F, 0, 419.18F, 429)    '9
 
                         stift.Width = 2
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '1
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '1
 
                         lblXmin.Text = "0,1"
                         lblX13.Text = ""
@@ -781,19 +781,19 @@ Partial Public Class frmLogarithmus
                         lblXmax.Text = "10"
                     Case "2"
 
-                        grafik.DrawLine(stift, 64.56, 0, 64.56, 429)    '0,2
-                        grafik.DrawLine(stift, 129.15, 0, 129.15, 429)    '0,4
-                        grafik.DrawLine(stift, 166.92, 0, 166.92, 429)    '0,6
-                        grafik.DrawLine(stift, 193.71, 0, 193.71, 429)    '0,8
+                        grafik.DrawLine(stift, 64.56F, 0, 64.56F, 429)    '0,2
+                        grafik.DrawLine(stift, 129.15F, 0, 129.15F, 429)    '0,4
+                        grafik.DrawLine(stift, 166.92F, 0, 166.92F, 429)    '0,6
+                        grafik.DrawLine(stift, 193.71F, 0, 193.71F, 429)    '0,8
 
-                        grafik.DrawLine(stift, 279.06, 0, 279.06, 429)    '2
-                        grafik.DrawLine(stift, 343.65, 0, 343.65, 429)    '4
+                        grafik.DrawLine(stift, 279.06F, 0, 279.06F, 429)    '2
+                        grafik.DrawLine(stift, 343.65F, 0, 343.65F, 429)    '4
 
-                        grafik.DrawLine(stift, 381.42, 0, 381.42, 429)    '6
-                        grafik.DrawLine(stift, 408.21, 0, 408.21, 429)    '8
+                        grafik.DrawLine(stift, 381.42F, 0, 381.42F, 429)    '6
+                        grafik.DrawLine(stift, 408.21F, 0, 408.21F, 429)    '8
 
                         stift.Width = 2
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '1
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '1
 
                         lblXmin.Text = "0,1"
                         lblX13.Text = ""
@@ -801,12 +801,12 @@ Partial Public Class frmLogarithmus
                         lblX23.Text = ""
                         lblXmax.Text = "10"
                     Case "5"
-                        grafik.DrawLine(stift, 149.93, 0, 149.93, 429)    '0,5
-                        grafik.DrawLine(stift, 364.43, 0, 364.43, 429)    '5
+                        grafik.DrawLine(stift, 149.93F, 0, 149.93F, 429)    '0,5
+                        grafik.DrawLine(stift, 364.43F, 0, 364.43F, 429)    '5
 
 
                         stift.Width = 2
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '1, halb
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '1, halb
 
                         lblXmin.Text = "0,1"
                         lblX13.Text = ""
@@ -816,7 +816,7 @@ Partial Public Class frmLogarithmus
                     Case "10"
 
                         stift.Width = 2
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '1, halb
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '1, halb
 
                         lblXmin.Text = "0,1"
                         lblX13.Text = ""
@@ -830,26 +830,26 @@ Partial Public Class frmLogarithmus
                 stift.Width = 1
                 Select Case txtXA.Text
                     Case "1"
-                        grafik.DrawLine(stift, 64.56, 0, 64.56, 429)    '2
-                        grafik.DrawLine(stift, 102.34, 0, 102.34, 429)    '3
-                        grafik.DrawLine(stift, 129.15, 0, 129.15, 429)    '4
-                        grafik.DrawLine(stift, 149.93, 0, 149.93, 429)    '5
-                        grafik.DrawLine(stift, 166.92, 0, 166.92, 429)    '6
-                        grafik.DrawLine(stift, 181.27, 0, 181.27, 429)    '7
-                        grafik.DrawLine(stift, 193.71, 0, 193.71, 429)    '8
-                        grafik.DrawLine(stift, 204.68, 0, 204.68, 429)    '9
+                        grafik.DrawLine(stift, 64.56F, 0, 64.56F, 429)    '2
+                        grafik.DrawLine(stift, 102.34F, 0, 102.34F, 429)    '3
+                        grafik.DrawLine(stift, 129.15F, 0, 129.15F, 429)    '4
+                        grafik.DrawLine(stift, 149.93F, 0, 149.93F, 429)    '5
+                        grafik.DrawLine(stift, 166.92F, 0, 166.92F, 429)    '6
+                        grafik.DrawLine(stift, 181.27F, 0, 181.27F, 429)    '7
+                        grafik.DrawLine(stift, 193.71F, 0, 193.71F, 429)    '8
+                        grafik.DrawLine(stift, 204.68F, 0, 204.68F, 429)    '9
 
-                        grafik.DrawLine(stift, 279.06, 0, 279.06, 429)    '20
-                        grafik.DrawLine(stift, 316.84, 0, 316.84, 429)    '30
-                        grafik.DrawLine(stift, 343.65, 0, 343.65, 429)    '40
-                        grafik.DrawLine(stift, 364.43, 0, 364.43, 429)    '50
-                        grafik.DrawLine(stift, 381.42, 0, 381.42, 429)    '60
-                        grafik.DrawLine(stift, 395.77, 0, 395.77, 429)    '70
-                        grafik.DrawLine(stift, 408.21, 0, 408.21, 429)    '80
-                        grafik.DrawLine(stift, 419.18, 0, 419.18, 429)    '90
+                        grafik.DrawLine(stift, 279.06F, 0, 279.06F, 429)    '20
+                        grafik.DrawLine(stift, 316.84F, 0, 316.84F, 429)    '30
+                        grafik.DrawLine(stift, 343.65F, 0, 343.65F, 429)    '40
+                        grafik.DrawLine(stift, 364.43F, 0, 364.43F, 429)    '50
+                        grafik.DrawLine(stift, 381.42F, 0, 381.42F, 429)    '60
+                        grafik.DrawLine(stift, 395.77F, 0, 395.77F, 429)    '70
+                        grafik.DrawLine(stift, 408.21F, 0, 408.21F, 429)    '80
+                        grafik.DrawLine(stift, 419.18F, 0, 419.18F, 429)    '90
 
                         stift.Width = 2
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '10
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '10
 
                         lblXmin.Text = "1"
                         lblX13.Text = ""
@@ -858,19 +858,19 @@ Partial Public Class frmLogarithmus
                         lblXmax.Text = "100"
                     Case "2"
 
-                        grafik.DrawLine(stift, 64.56, 0, 64.56, 429)    '2
-                        grafik.DrawLine(stift, 129.15, 0, 129.15, 429)    '4
-                        grafik.DrawLine(stift, 166.92, 0, 166.92, 429)    '6
-                        grafik.DrawLine(stift, 193.71, 0, 193.71, 429)    '8
+                        grafik.DrawLine(stift, 64.56F, 0, 64.56F, 429)    '2
+                        grafik.DrawLine(stift, 129.15F, 0, 129.15F, 429)    '4
+                        grafik.DrawLine(stift, 166.92F, 0, 166.92F, 429)    '6
+                        grafik.DrawLine(stift, 193.71F, 0, 193.71F, 429)    '8
 
-                        grafik.DrawLine(stift, 279.06, 0, 279.06, 429)    '20
-                        grafik.DrawLine(stift, 343.65, 0, 343.65, 429)    '40
+                        grafik.DrawLine(stift, 279.06F, 0, 279.06F, 429)    '20
+                        grafik.DrawLine(stift, 343.65F, 0, 343.65F, 429)    '40
 
-                        grafik.DrawLine(stift, 381.42, 0, 381.42, 429)    '60
-                        grafik.DrawLine(stift, 408.21, 0, 408.21, 429)    '80
+                        grafik.DrawLine(stift, 381.42F, 0, 381.42F, 429)    '60
+                        grafik.DrawLine(stift, 408.21F, 0, 408.21F, 429)    '80
 
                         stift.Width = 2
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '10
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '10
 
                         lblXmin.Text = "1"
                         lblX13.Text = ""
@@ -878,11 +878,11 @@ Partial Public Class frmLogarithmus
                         lblX23.Text = ""
                         lblXmax.Text = "100"
                     Case "5"
-                        grafik.DrawLine(stift, 149.93, 0, 149.93, 429)    '5
-                        grafik.DrawLine(stift, 364.43, 0, 364.43, 429)    '50
+                        grafik.DrawLine(stift, 149.93F, 0, 149.93F, 429)    '5
+                        grafik.DrawLine(stift, 364.43F, 0, 364.43F, 429)    '50
 
                         stift.Width = 2
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '10, halb
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '10, halb
 
                         lblXmin.Text = "1"
                         lblX13.Text = ""
@@ -891,7 +891,7 @@ Partial Public Class frmLogarithmus
                         lblXmax.Text = "100"
                     Case "10"
                         stift.Width = 2
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '10, halb
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '10, halb
                         lblXmin.Text = "1"
                         lblX13.Text = ""
                         lblXhalb.Text = "10"
@@ -904,26 +904,26 @@ Partial Public Class frmLogarithmus
                 stift.Width = 1
                 Select Case txtXA.Text
                     Case "1"
-                        grafik.DrawLine(stift, 64.56, 0, 64.56, 429)    '20
-                        grafik.DrawLine(stift, 102.34, 0, 102.34, 429)    '30
-                        grafik.DrawLine(stift, 129.15, 0, 129.15, 429)    '40
-                        grafik.DrawLine(stift, 149.93, 0, 149.93, 429)    '50
-                        grafik.DrawLine(stift, 166.92, 0, 166.92, 429)    '60
-                        grafik.DrawLine(stift, 181.27, 0, 181.27, 429)    '70
-                        grafik.DrawLine(stift, 193.71, 0, 193.71, 429)    '80
-                        grafik.DrawLine(stift, 204.68, 0, 204.68, 429)    '90
+                        grafik.DrawLine(stift, 64.56F, 0, 64.56F, 429)    '20
+                        grafik.DrawLine(stift, 102.34F, 0, 102.34F, 429)    '30
+                        grafik.DrawLine(stift, 129.15F, 0, 129.15F, 429)    '40
+                        grafik.DrawLine(stift, 149.93F, 0, 149.93F, 429)    '50
+                        grafik.DrawLine(stift, 166.92F, 0, 166.92F, 429)    '60
+                        grafik.DrawLine(stift, 181.27F, 0, 181.27F, 429)    '70
+                        grafik.DrawLine(stift, 193.71F, 0, 193.71F, 429)    '80
+                        grafik.DrawLine(stift, 204.68F, 0, 204.68F, 429)    '90
 
-                        grafik.DrawLine(stift, 279.06, 0, 279.06, 429)    '200
-                        grafik.DrawLine(stift, 316.84, 0, 316.84, 429)    '300
-                        grafik.DrawLine(stift, 343.65, 0, 343.65, 429)    '400
-                        grafik.DrawLine(stift, 364.43, 0, 364.43, 429)    '500
-                        grafik.DrawLine(stift, 381.42, 0, 381.42, 429)    '600
-                        grafik.DrawLine(stift, 395.77, 0, 395.77, 429)    '700
-                        grafik.DrawLine(stift, 408.21, 0, 408.21, 429)    '800
-                        grafik.DrawLine(stift, 419.18, 0, 419.18, 429)    '900
+                        grafik.DrawLine(stift, 279.06F, 0, 279.06F, 429)    '200
+                        grafik.DrawLine(stift, 316.84F, 0, 316.84F, 429)    '300
+                        grafik.DrawLine(stift, 343.65F, 0, 343.65F, 429)    '400
+                        grafik.DrawLine(stift, 364.43F, 0, 364.43F, 429)    '500
+                        grafik.DrawLine(stift, 381.42F, 0, 381.42F, 429)    '600
+                        grafik.DrawLine(stift, 395.77F, 0, 395.77F, 429)    '700
+                        grafik.DrawLine(stift, 408.21F, 0, 408.21F, 429)    '800
+                        grafik.DrawLine(stift, 419.18F, 0, 419.18F, 429)    '900
 
                         stift.Width = 2
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '100
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '100
 
                         lblXmin.Text = "10"
                         lblX13.Text = ""
@@ -932,19 +932,19 @@ Partial Public Class frmLogarithmus
                         lblXmax.Text = "1000"
                     Case "2"
 
-                        grafik.DrawLine(stift, 64.56, 0, 64.56, 429)    '20
-                        grafik.DrawLine(stift, 129.15, 0, 129.15, 429)    '40
-                        grafik.DrawLine(stift, 166.92, 0, 166.92, 429)    '60
-                        grafik.DrawLine(stift, 193.71, 0, 193.71, 429)    '80
+                        grafik.DrawLine(stift, 64.56F, 0, 64.56F, 429)    '20
+                        grafik.DrawLine(stift, 129.15F, 0, 129.15F, 429)    '40
+                        grafik.DrawLine(stift, 166.92F, 0, 166.92F, 429)    '60
+                        grafik.DrawLine(stift, 193.71F, 0, 193.71F, 429)    '80
 
-                        grafik.DrawLine(stift, 279.06, 0, 279.06, 429)    '200
-                        grafik.DrawLine(stift, 343.65, 0, 343.65, 429)    '400
+                        grafik.DrawLine(stift, 279.06F, 0, 279.06F, 429)    '200
+                        grafik.DrawLine(stift, 343.65F, 0, 343.65F, 429)    '400
 
-                        grafik.DrawLine(stift, 381.42, 0, 381.42, 429)    '600
-                        grafik.DrawLine(stift, 408.21, 0, 408.21, 429)    '800
+                        grafik.DrawLine(stift, 381.42F, 0, 381.42F, 429)    '600
+                        grafik.DrawLine(stift, 408.21F, 0, 408.21F, 429)    '800
 
                         stift.Width = 2
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '100
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '100
 
                         lblXmin.Text = "10"
                         lblX13.Text = ""
@@ -952,11 +952,11 @@ Partial Public Class frmLogarithmus
                         lblX23.Text = ""
                         lblXmax.Text = "1000"
                     Case "5"
-                        grafik.DrawLine(stift, 149.93, 0, 149.93, 429)    '50
-                        grafik.DrawLine(stift, 364.43, 0, 364.43, 429)    '500
+                        grafik.DrawLine(stift, 149.93F, 0, 149.93F, 429)    '50
+                        grafik.DrawLine(stift, 364.43F, 0, 364.43F, 429)    '500
 
                         stift.Width = 2
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '100, halb
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '100, halb
 
                         lblXmin.Text = "10"
                         lblX13.Text = ""
@@ -965,7 +965,7 @@ Partial Public Class frmLogarithmus
                         lblXmax.Text = "1000"
                     Case "10"
                         stift.Width = 2
-                        grafik.DrawLine(stift, 214.5, 0, 214.5, 429)    '100, halb
+                        grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '100, halb
                         lblXmin.Text = "10"
                         lblX13.Text = ""
                         lblXhalb.Text = "100"
@@ -986,40 +986,40 @@ Partial Public Class frmLogarithmus
                         ' Within a decade a value lies at 143 * log10(v / decade start). For
                         ' example 0,002 gives 143 * 0.30103 = 43.04, and 0,009 gives 143 *
                         ' 0.95424, about 136.45.
-                        grafik.DrawLine(stift, 43.04, 0, 43.04, 429)    '0,002
-                        grafik.DrawLine(stift, 68.22, 0, 68.22, 429)    '0,003
+                        grafik.DrawLine(stift, 43.04F, 0, 43.04F, 429)    '0,002
+                        grafik.DrawLine(stift, 68.22F, 0, 68.22F, 429)    '0,003
 
-                        grafik.DrawLine(stift, 86.1, 0, 86.1, 429)    '0,004
-                        grafik.DrawLine(stift, 99.96, 0, 99.96, 429)    '0,005
-                        grafik.DrawLine(stift, 111.28, 0, 111.28, 429)    '0,006
-                        grafik.DrawLine(stift, 120.85, 0, 120.85, 429)    '0,007
-                        grafik.DrawLine(stift, 129.14, 0, 129.14, 429)    '0,008
-                        grafik.DrawLine(stift, 136.45, 0, 136.45, 429)    '0,009
+                        grafik.DrawLine(stift, 86.1F, 0, 86.1F, 429)    '0,004
+                        grafik.DrawLine(stift, 99.96F, 0, 99.96F, 429)    '0,005
+                        grafik.DrawLine(stift, 111.28F, 0, 111.28F, 429)    '0,006
+                        grafik.DrawLine(stift, 120.85F, 0, 120.85F, 429)    '0,007
+                        grafik.DrawLine(stift, 129.14F, 0, 129.14F, 429)    '0,008
+                        grafik.DrawLine(stift, 136.45F, 0, 136.45F, 429)    '0,009
 
 
                         ' The second decade repeats the first shifted by 143, so 0,02 is at 143 +
                         ' 43.04 = 186.04.
-                        grafik.DrawLine(stift, 186.04, 0, 186.04, 429)    '0,02
-                        grafik.DrawLine(stift, 211.22, 0, 211.22, 429)    '0,03
+                        grafik.DrawLine(stift, 186.04F, 0, 186.04F, 429)    '0,02
+                        grafik.DrawLine(stift, 211.22F, 0, 211.22F, 429)    '0,03
 
-                        grafik.DrawLine(stift, 229.1, 0, 229.1, 429)    '0,04
-                        grafik.DrawLine(stift, 242.96, 0, 242.96, 429)    '0,05
-                        grafik.DrawLine(stift, 254.28, 0, 254.28, 429)    '0,06
-                        grafik.DrawLine(stift, 263.85, 0, 263.85, 429)    '0,07
-                        grafik.DrawLine(stift, 272.14, 0, 272.14, 429)    '0,08
-                        grafik.DrawLine(stift, 279.45, 0, 279.45, 429)    '0,09
+                        grafik.DrawLine(stift, 229.1F, 0, 229.1F, 429)    '0,04
+                        grafik.DrawLine(stift, 242.96F, 0, 242.96F, 429)    '0,05
+                        grafik.DrawLine(stift, 254.28F, 0, 254.28F, 429)    '0,06
+                        grafik.DrawLine(stift, 263.85F, 0, 263.85F, 429)    '0,07
+                        grafik.DrawLine(stift, 272.14F, 0, 272.14F, 429)    '0,08
+                        grafik.DrawLine(stift, 279.45F, 0, 279.45F, 429)    '0,09
 
 
                         ' The third decade is shifted by 286, so 0,2 is at 286 + 43.04 = 329.04.
-                        grafik.DrawLine(stift, 329.04, 0, 329.04, 429)    '0,2
-                        grafik.DrawLine(stift, 354.22, 0, 354.22, 429)    '0,3
+                        grafik.DrawLine(stift, 329.04F, 0, 329.04F, 429)    '0,2
+                        grafik.DrawLine(stift, 354.22F, 0, 354.22F, 429)    '0,3
 
-                        grafik.DrawLine(stift, 372.1, 0, 372.1, 429)    '0,4
-                        grafik.DrawLine(stift, 385.96, 0, 385.96, 429)    '0,5
-                        grafik.DrawLine(stift, 397.28, 0, 397.28, 429)    '0,6
-                        grafik.DrawLine(stift, 406.85, 0, 406.85, 429)    '0,7
-                        grafik.DrawLine(stift, 415.14, 0, 415.14, 429)    '0,8
-                        grafik.DrawLine(stift, 422.45, 0, 422.45, 429)    '0,9
+                        grafik.DrawLine(stift, 372.1F, 0, 372.1F, 429)    '0,4
+                        grafik.DrawLine(stift, 385.96F, 0, 385.96F, 429)    '0,5
+                        grafik.DrawLine(stift, 397.28F, 0, 397.28F, 429)    '0,6
+                        grafik.DrawLine(stift, 406.85F, 0, 406.85F, 429)    '0,7
+                        grafik.DrawLine(stift, 415.14F, 0, 415.14F, 429)    '0,8
+                        grafik.DrawLine(stift, 422.45F, 0, 422.45F, 429)    '0,9
 
                         stift.Width = 2
                         ' 143 and 286 are exact thirds of 429 and mark 0,01 and 0,1, the values
@@ -1035,21 +1035,21 @@ Partial Public Class frmLogarithmus
                     Case "2"
                         ' Spacing "2" keeps 2, 4, 6 and 8 times each decade start: 43.04, 86.1,
                         ' 111.28 and 129.14, then the same plus 143 and plus 286.
-                        grafik.DrawLine(stift, 43.04, 0, 43.04, 429)     '0,002
-                        grafik.DrawLine(stift, 86.1, 0, 86.1, 429)    '0,004
-                        grafik.DrawLine(stift, 111.28, 0, 111.28, 429)    '0,006
-                        grafik.DrawLine(stift, 129.14, 0, 129.14, 429)    '0,008
+                        grafik.DrawLine(stift, 43.04F, 0, 43.04F, 429)     '0,002
+                        grafik.DrawLine(stift, 86.1F, 0, 86.1F, 429)    '0,004
+                        grafik.DrawLine(stift, 111.28F, 0, 111.28F, 429)    '0,006
+                        grafik.DrawLine(stift, 129.14F, 0, 129.14F, 429)    '0,008
 
-                        grafik.DrawLine(stift, 186.04, 0, 186.04, 429)    '0,02
-                        grafik.DrawLine(stift, 229.1, 0, 229.1, 429)   '0,04
-                        grafik.DrawLine(stift, 254.28, 0, 254.28, 429)    '0,06
-                        grafik.DrawLine(stift, 272.14, 0, 272.14, 429)    '0,08
+                        grafik.DrawLine(stift, 186.04F, 0, 186.04F, 429)    '0,02
+                        grafik.DrawLine(stift, 229.1F, 0, 229.1F, 429)   '0,04
+                        grafik.DrawLine(stift, 254.28F, 0, 254.28F, 429)    '0,06
+                        grafik.DrawLine(stift, 272.14F, 0, 272.14F, 429)    '0,08
 
 
-                        grafik.DrawLine(stift, 329.04, 0, 329.04, 429)    '0,2
-                        grafik.DrawLine(stift, 372.1, 0, 372.1, 429)    '0,4
-                        grafik.DrawLine(stift, 397.28, 0, 397.28, 429)    '0,6
-                        grafik.DrawLine(stift, 415.14, 0, 415.14, 429)    '0,8
+                        grafik.DrawLine(stift, 329.04F, 0, 329.04F, 429)    '0,2
+                        grafik.DrawLine(stift, 372.1F, 0, 372.1F, 429)    '0,4
+                        grafik.DrawLine(stift, 397.28F, 0, 397.28F, 429)    '0,6
+                        grafik.DrawLine(stift, 415.14F, 0, 415.14F, 429)    '0,8
 
                         stift.Width = 2
                         grafik.DrawLine(stift, 143, 0, 143, 429)    '0,01
@@ -1063,9 +1063,9 @@ Partial Public Class frmLogarithmus
                     Case "5"
                         ' Spacing "5" keeps one line per decade, at 99.96 + 143 * d for d = 0, 1,
                         ' 2.
-                        grafik.DrawLine(stift, 99.96, 0, 99.96, 429)    '0,005
-                        grafik.DrawLine(stift, 242.96, 0, 242.96, 429)    '0,05
-                        grafik.DrawLine(stift, 385.96, 0, 385.96, 429)    '0,5
+                        grafik.DrawLine(stift, 99.96F, 0, 99.96F, 429)    '0,005
+                        grafik.DrawLine(stift, 242.96F, 0, 242.96F, 429)    '0,05
+                        grafik.DrawLine(stift, 385.96F, 0, 385.96F, 429)    '0,5
 
                         stift.Width = 2
                         grafik.DrawLine(stift, 143, 0, 143, 429)    '0,01
@@ -1095,36 +1095,36 @@ Partial Public Class frmLogarithmus
                 stift.Width = 1
                 Select Case txtXA.Text
                     Case "1"
-                        grafik.DrawLine(stift, 43.04, 0, 43.04, 429)    '0,02
-                        grafik.DrawLine(stift, 68.22, 0, 68.22, 429)    '0,03
+                        grafik.DrawLine(stift, 43.04F, 0, 43.04F, 429)    '0,02
+                        grafik.DrawLine(stift, 68.22F, 0, 68.22F, 429)    '0,03
 
-                        grafik.DrawLine(stift, 86.1, 0, 86.1, 429)    '0,04
-                        grafik.DrawLine(stift, 99.96, 0, 99.96, 429)    '0,05
-                        grafik.DrawLine(stift, 111.28, 0, 111.28, 429)    '0,06
-                        grafik.DrawLine(stift, 120.85, 0, 120.85, 429)    '0,07
-                        grafik.DrawLine(stift, 129.14, 0, 129.14, 429)    '0,08
-                        grafik.DrawLine(stift, 136.45, 0, 136.45, 429)    '0,09
+                        grafik.DrawLine(stift, 86.1F, 0, 86.1F, 429)    '0,04
+                        grafik.DrawLine(stift, 99.96F, 0, 99.96F, 429)    '0,05
+                        grafik.DrawLine(stift, 111.28F, 0, 111.28F, 429)    '0,06
+                        grafik.DrawLine(stift, 120.85F, 0, 120.85F, 429)    '0,07
+                        grafik.DrawLine(stift, 129.14F, 0, 129.14F, 429)    '0,08
+                        grafik.DrawLine(stift, 136.45F, 0, 136.45F, 429)    '0,09
 
-                        grafik.DrawLine(stift, 186.04, 0, 186.04, 429)    '0,2
-                        grafik.DrawLine(stift, 211.22, 0, 211.22, 429)    '0,3
+                        grafik.DrawLine(stift, 186.04F, 0, 186.04F, 429)    '0,2
+                        grafik.DrawLine(stift, 211.22F, 0, 211.22F, 429)    '0,3
 
-                        grafik.DrawLine(stift, 229.1, 0, 229.1, 429)    '0,4
-                        grafik.DrawLine(stift, 242.96, 0, 242.96, 429)    '0,5
-                        grafik.DrawLine(stift, 254.28, 0, 254.28, 429)    '0,6
-                        grafik.DrawLine(stift, 263.85, 0, 263.85, 429)    '0,7
-                        grafik.DrawLine(stift, 272.14, 0, 272.14, 429)    '0,8
-                        grafik.DrawLine(stift, 279.45, 0, 279.45, 429)    '0,9
+                        grafik.DrawLine(stift, 229.1F, 0, 229.1F, 429)    '0,4
+                        grafik.DrawLine(stift, 242.96F, 0, 242.96F, 429)    '0,5
+                        grafik.DrawLine(stift, 254.28F, 0, 254.28F, 429)    '0,6
+                        grafik.DrawLine(stift, 263.85F, 0, 263.85F, 429)    '0,7
+                        grafik.DrawLine(stift, 272.14F, 0, 272.14F, 429)    '0,8
+                        grafik.DrawLine(stift, 279.45F, 0, 279.45F, 429)    '0,9
 
 
-                        grafik.DrawLine(stift, 329.04, 0, 329.04, 429)    '2
-                        grafik.DrawLine(stift, 354.22, 0, 354.22, 429)    '3
+                        grafik.DrawLine(stift, 329.04F, 0, 329.04F, 429)    '2
+                        grafik.DrawLine(stift, 354.22F, 0, 354.22F, 429)    '3
 
-                        grafik.DrawLine(stift, 372.1, 0, 372.1, 429)    '4
-                        grafik.DrawLine(stift, 385.96, 0, 385.96, 429)    '5
-                        grafik.DrawLine(stift, 397.28, 0, 397.28, 429)    '6
-                        grafik.DrawLine(stift, 406.85, 0, 406.85, 429)    '7
-                        grafik.DrawLine(stift, 415.14, 0, 415.14, 429)    '8
-                        grafik.DrawLine(stift, 422.45, 0, 422.45, 429)    '9
+                        grafik.DrawLine(stift, 372.1F, 0, 372.1F, 429)    '4
+                        grafik.DrawLine(stift, 385.96F, 0, 385.96F, 429)    '5
+                        grafik.DrawLine(stift, 397.28F, 0, 397.28F, 429)    '6
+                        grafik.DrawLine(stift, 406.85F, 0, 406.85F, 429)    '7
+                        grafik.DrawLine(stift, 415.14F, 0, 415.14F, 429)    '8
+                        grafik.DrawLine(stift, 422.45F, 0, 422.45F, 429)    '9
 
                         stift.Width = 2
                         grafik.DrawLine(stift, 143, 0, 143, 429)    '0,1
@@ -1136,21 +1136,21 @@ Partial Public Class frmLogarithmus
                         lblX23.Text = "1"
                         lblXmax.Text = "10"
                     Case "2"
-                        grafik.DrawLine(stift, 43.04, 0, 43.04, 429)     '0,02
-                        grafik.DrawLine(stift, 86.1, 0, 86.1, 429)    '0,04
-                        grafik.DrawLine(stift, 111.28, 0, 111.28, 429)    '0,06
-                        grafik.DrawLine(stift, 129.14, 0, 129.14, 429)    '0,08
+                        grafik.DrawLine(stift, 43.04F, 0, 43.04F, 429)     '0,02
+                        grafik.DrawLine(stift, 86.1F, 0, 86.1F, 429)    '0,04
+                        grafik.DrawLine(stift, 111.28F, 0, 111.28F, 429)    '0,06
+                        grafik.DrawLine(stift, 129.14F, 0, 129.14F, 429)    '0,08
 
-                        grafik.DrawLine(stift, 186.04, 0, 186.04, 429)    '0,2
-                        grafik.DrawLine(stift, 229.1, 0, 229.1, 429)   '0,4
-                        grafik.DrawLine(stift, 254.28, 0, 254.28, 429)    '0,6
-                        grafik.DrawLine(stift, 272.14, 0, 272.14, 429)    '0,8
+                        grafik.DrawLine(stift, 186.04F, 0, 186.04F, 429)    '0,2
+                        grafik.DrawLine(stift, 229.1F, 0, 229.1F, 429)   '0,4
+                        grafik.DrawLine(stift, 254.28F, 0, 254.28F, 429)    '0,6
+                        grafik.DrawLine(stift, 272.14F, 0, 272.14F, 429)    '0,8
 
 
-                        grafik.DrawLine(stift, 329.04, 0, 329.04, 429)    '2
-                        grafik.DrawLine(stift, 372.1, 0, 372.1, 429)    '4
-                        grafik.DrawLine(stift, 397.28, 0, 397.28, 429)    '6
-                        grafik.DrawLine(stift, 415.14, 0, 415.14, 429)    '8
+                        grafik.DrawLine(stift, 329.04F, 0, 329.04F, 429)    '2
+                        grafik.DrawLine(stift, 372.1F, 0, 372.1F, 429)    '4
+                        grafik.DrawLine(stift, 397.28F, 0, 397.28F, 429)    '6
+                        grafik.DrawLine(stift, 415.14F, 0, 415.14F, 429)    '8
 
                         stift.Width = 2
                         grafik.DrawLine(stift, 143, 0, 143, 429)    '0,1
@@ -1162,9 +1162,9 @@ Partial Public Class frmLogarithmus
                         lblX23.Text = "1"
                         lblXmax.Text = "10"
                     Case "5"
-                        grafik.DrawLine(stift, 99.96, 0, 99.96, 429)    '0,05
-                        grafik.DrawLine(stift, 242.96, 0, 242.96, 429)    '0,5
-                        grafik.DrawLine(stift, 385.96, 0, 385.96, 429)    '5
+                        grafik.DrawLine(stift, 99.96F, 0, 99.96F, 429)    '0,05
+                        grafik.DrawLine(stift, 242.96F, 0, 242.96F, 429)    '0,5
+                        grafik.DrawLine(stift, 385.96F, 0, 385.96F, 429)    '5
 
                         stift.Width = 2
                         grafik.DrawLine(stift, 143, 0, 143, 429)    '0,1
@@ -1192,36 +1192,36 @@ Partial Public Class frmLogarithmus
                 stift.Width = 1
                 Select Case txtXA.Text
                     Case "1"
-                        grafik.DrawLine(stift, 43.04, 0, 43.04, 429)    '0,2
-                        grafik.DrawLine(stift, 68.22, 0, 68.22, 429)    '0,3
+                        grafik.DrawLine(stift, 43.04F, 0, 43.04F, 429)    '0,2
+                        grafik.DrawLine(stift, 68.22F, 0, 68.22F, 429)    '0,3
 
-                        grafik.DrawLine(stift, 86.1, 0, 86.1, 429)    '0,4
-                        grafik.DrawLine(stift, 99.96, 0, 99.96, 429)    '0,5
-                        grafik.DrawLine(stift, 111.28, 0, 111.28, 429)    '0,6
-                        grafik.DrawLine(stift, 120.85, 0, 120.85, 429)    '0,7
-                        grafik.DrawLine(stift, 129.14, 0, 129.14, 429)    '0,8
-                        grafik.DrawLine(stift, 136.45, 0, 136.45, 429)    '0,9
+                        grafik.DrawLine(stift, 86.1F, 0, 86.1F, 429)    '0,4
+                        grafik.DrawLine(stift, 99.96F, 0, 99.96F, 429)    '0,5
+                        grafik.DrawLine(stift, 111.28F, 0, 111.28F, 429)    '0,6
+                        grafik.DrawLine(stift, 120.85F, 0, 120.85F, 429)    '0,7
+                        grafik.DrawLine(stift, 129.14F, 0, 129.14F, 429)    '0,8
+                        grafik.DrawLine(stift, 136.45F, 0, 136.45F, 429)    '0,9
 
-                        grafik.DrawLine(stift, 186.04, 0, 186.04, 429)    '2
-                        grafik.DrawLine(stift, 211.22, 0, 211.22, 429)    '3
+                        grafik.DrawLine(stift, 186.04F, 0, 186.04F, 429)    '2
+                        grafik.DrawLine(stift, 211.22F, 0, 211.22F, 429)    '3
 
-                        grafik.DrawLine(stift, 229.1, 0, 229.1, 429)    '4
-                        grafik.DrawLine(stift, 242.96, 0, 242.96, 429)    '5
-                        grafik.DrawLine(stift, 254.28, 0, 254.28, 429)    '6
-                        grafik.DrawLine(stift, 263.85, 0, 263.85, 429)    '7
-                        grafik.DrawLine(stift, 272.14, 0, 272.14, 429)    '8
-                        grafik.DrawLine(stift, 279.45, 0, 279.45, 429)    '9
+                        grafik.DrawLine(stift, 229.1F, 0, 229.1F, 429)    '4
+                        grafik.DrawLine(stift, 242.96F, 0, 242.96F, 429)    '5
+                        grafik.DrawLine(stift, 254.28F, 0, 254.28F, 429)    '6
+                        grafik.DrawLine(stift, 263.85F, 0, 263.85F, 429)    '7
+                        grafik.DrawLine(stift, 272.14F, 0, 272.14F, 429)    '8
+                        grafik.DrawLine(stift, 279.45F, 0, 279.45F, 429)    '9
 
 
-                        grafik.DrawLine(stift, 329.04, 0, 329.04, 429)    '20
-                        grafik.DrawLine(stift, 354.22, 0, 354.22, 429)    '30
+                        grafik.DrawLine(stift, 329.04F, 0, 329.04F, 429)    '20
+                        grafik.DrawLine(stift, 354.22F, 0, 354.22F, 429)    '30
 
-                        grafik.DrawLine(stift, 372.1, 0, 372.1, 429)    '40
-                        grafik.DrawLine(stift, 385.96, 0, 385.96, 429)    '50
-                        grafik.DrawLine(stift, 397.28, 0, 397.28, 429)    '60
-                        grafik.DrawLine(stift, 406.85, 0, 406.85, 429)    '70
-                        grafik.DrawLine(stift, 415.14, 0, 415.14, 429)    '80
-                        grafik.DrawLine(stift, 422.45, 0, 422.45, 429)    '90
+                        grafik.DrawLine(stift, 372.1F, 0, 372.1F, 429)    '40
+                        grafik.DrawLine(stift, 385.96F, 0, 385.96F, 429)    '50
+                        grafik.DrawLine(stift, 397.28F, 0, 397.28F, 429)    '60
+                        grafik.DrawLine(stift, 406.85F, 0, 406.85F, 429)    '70
+                        grafik.DrawLine(stift, 415.14F, 0, 415.14F, 429)    '80
+                        grafik.DrawLine(stift, 422.45F, 0, 422.45F, 429)    '90
 
                         stift.Width = 2
                         grafik.DrawLine(stift, 143, 0, 143, 429)    '1
@@ -1233,21 +1233,21 @@ Partial Public Class frmLogarithmus
                         lblX23.Text = "10"
                         lblXmax.Text = "100"
                     Case "2"
-                        grafik.DrawLine(stift, 43.04, 0, 43.04, 429)     '0,2
-                        grafik.DrawLine(stift, 86.1, 0, 86.1, 429)    '0,4
-                        grafik.DrawLine(stift, 111.28, 0, 111.28, 429)    '0,6
-                        grafik.DrawLine(stift, 129.14, 0, 129.14, 429)    '0,8
+                        grafik.DrawLine(stift, 43.04F, 0, 43.04F, 429)     '0,2
+                        grafik.DrawLine(stift, 86.1F, 0, 86.1F, 429)    '0,4
+                        grafik.DrawLine(stift, 111.28F, 0, 111.28F, 429)    '0,6
+                        grafik.DrawLine(stift, 129.14F, 0, 129.14F, 429)    '0,8
 
-                        grafik.DrawLine(stift, 186.04, 0, 186.04, 429)    '2
-                        grafik.DrawLine(stift, 229.1, 0, 229.1, 429)   '4
-                        grafik.DrawLine(stift, 254.28, 0, 254.28, 429)    '6
-                        grafik.DrawLine(stift, 272.14, 0, 272.14, 429)    '8
+                        grafik.DrawLine(stift, 186.04F, 0, 186.04F, 429)    '2
+                        grafik.DrawLine(stift, 229.1F, 0, 229.1F, 429)   '4
+                        grafik.DrawLine(stift, 254.28F, 0, 254.28F, 429)    '6
+                        grafik.DrawLine(stift, 272.14F, 0, 272.14F, 429)    '8
 
 
-                        grafik.DrawLine(stift, 329.04, 0, 329.04, 429)    '20
-                        grafik.DrawLine(stift, 372.1, 0, 372.1, 429)    '40
-                        grafik.DrawLine(stift, 397.28, 0, 397.28, 429)    '60
-                        grafik.DrawLine(stift, 415.14, 0, 415.14, 429)    '80
+                        grafik.DrawLine(stift, 329.04F, 0, 329.04F, 429)    '20
+                        grafik.DrawLine(stift, 372.1F, 0, 372.1F, 429)    '40
+                        grafik.DrawLine(stift, 397.28F, 0, 397.28F, 429)    '60
+                        grafik.DrawLine(stift, 415.14F, 0, 415.14F, 429)    '80
 
                         stift.Width = 2
                         grafik.DrawLine(stift, 143, 0, 143, 429)    '1
@@ -1259,9 +1259,9 @@ Partial Public Class frmLogarithmus
                         lblX23.Text = "10"
                         lblXmax.Text = "100"
                     Case "5"
-                        grafik.DrawLine(stift, 99.96, 0, 99.96, 429)    '0,5
-                        grafik.DrawLine(stift, 242.96, 0, 242.96, 429)    '5
-                        grafik.DrawLine(stift, 385.96, 0, 385.96, 429)    '50
+                        grafik.DrawLine(stift, 99.96F, 0, 99.96F, 429)    '0,5
+                        grafik.DrawLine(stift, 242.96F, 0, 242.96F, 429)    '5
+                        grafik.DrawLine(stift, 385.96F, 0, 385.96F, 429)    '50
 
                         stift.Width = 2
                         grafik.DrawLine(stift, 143, 0, 143, 429)    '1
@@ -1289,36 +1289,36 @@ Partial Public Class frmLogarithmus
                 stift.Width = 1
                 Select Case txtXA.Text
                     Case "1"
-                        grafik.DrawLine(stift, 43.04, 0, 43.04, 429)    '2
-                        grafik.DrawLine(stift, 68.22, 0, 68.22, 429)    '3
+                        grafik.DrawLine(stift, 43.04F, 0, 43.04F, 429)    '2
+                        grafik.DrawLine(stift, 68.22F, 0, 68.22F, 429)    '3
 
-                        grafik.DrawLine(stift, 86.1, 0, 86.1, 429)    '4
-                        grafik.DrawLine(stift, 99.96, 0, 99.96, 429)    '5
-                        grafik.DrawLine(stift, 111.28, 0, 111.28, 429)    '6
-                        grafik.DrawLine(stift, 120.85, 0, 120.85, 429)    '7
-                        grafik.DrawLine(stift, 129.14, 0, 129.14, 429)    '8
-                        grafik.DrawLine(stift, 136.45, 0, 136.45, 429)    '9
+                        grafik.DrawLine(stift, 86.1F, 0, 86.1F, 429)    '4
+                        grafik.DrawLine(stift, 99.96F, 0, 99.96F, 429)    '5
+                        grafik.DrawLine(stift, 111.28F, 0, 111.28F, 429)    '6
+                        grafik.DrawLine(stift, 120.85F, 0, 120.85F, 429)    '7
+                        grafik.DrawLine(stift, 129.14F, 0, 129.14F, 429)    '8
+                        grafik.DrawLine(stift, 136.45F, 0, 136.45F, 429)    '9
 
-                        grafik.DrawLine(stift, 186.04, 0, 186.04, 429)    '20
-                        grafik.DrawLine(stift, 211.22, 0, 211.22, 429)    '30
+                        grafik.DrawLine(stift, 186.04F, 0, 186.04F, 429)    '20
+                        grafik.DrawLine(stift, 211.22F, 0, 211.22F, 429)    '30
 
-                        grafik.DrawLine(stift, 229.1, 0, 229.1, 429)    '40
-                        grafik.DrawLine(stift, 242.96, 0, 242.96, 429)    '50
-                        grafik.DrawLine(stift, 254.28, 0, 254.28, 429)    '60
-                        grafik.DrawLine(stift, 263.85, 0, 263.85, 429)    '70
-                        grafik.DrawLine(stift, 272.14, 0, 272.14, 429)    '80
-                        grafik.DrawLine(stift, 279.45, 0, 279.45, 429)    '90
+                        grafik.DrawLine(stift, 229.1F, 0, 229.1F, 429)    '40
+                        grafik.DrawLine(stift, 242.96F, 0, 242.96F, 429)    '50
+                        grafik.DrawLine(stift, 254.28F, 0, 254.28F, 429)    '60
+                        grafik.DrawLine(stift, 263.85F, 0, 263.85F, 429)    '70
+                        grafik.DrawLine(stift, 272.14F, 0, 272.14F, 429)    '80
+                        grafik.DrawLine(stift, 279.45F, 0, 279.45F, 429)    '90
 
 
-                        grafik.DrawLine(stift, 329.04, 0, 329.04, 429)    '200
-                        grafik.DrawLine(stift, 354.22, 0, 354.22, 429)    '300
+                        grafik.DrawLine(stift, 329.04F, 0, 329.04F, 429)    '200
+                        grafik.DrawLine(stift, 354.22F, 0, 354.22F, 429)    '300
 
-                        grafik.DrawLine(stift, 372.1, 0, 372.1, 429)    '400
-                        grafik.DrawLine(stift, 385.96, 0, 385.96, 429)    '500
-                        grafik.DrawLine(stift, 397.28, 0, 397.28, 429)    '600
-                        grafik.DrawLine(stift, 406.85, 0, 406.85, 429)    '700
-                        grafik.DrawLine(stift, 415.14, 0, 415.14, 429)    '800
-                        grafik.DrawLine(stift, 422.45, 0, 422.45, 429)    '900
+                        grafik.DrawLine(stift, 372.1F, 0, 372.1F, 429)    '400
+                        grafik.DrawLine(stift, 385.96F, 0, 385.96F, 429)    '500
+                        grafik.DrawLine(stift, 397.28F, 0, 397.28F, 429)    '600
+                        grafik.DrawLine(stift, 406.85F, 0, 406.85F, 429)    '700
+                        grafik.DrawLine(stift, 415.14F, 0, 415.14F, 429)    '800
+                        grafik.DrawLine(stift, 422.45F, 0, 422.45F, 429)    '900
 
                         stift.Width = 2
                         grafik.DrawLine(stift, 143, 0, 143, 429)    '10
@@ -1330,21 +1330,21 @@ Partial Public Class frmLogarithmus
                         lblX23.Text = "100"
                         lblXmax.Text = "1000"
                     Case "2"
-                        grafik.DrawLine(stift, 43.04, 0, 43.04, 429)     '2
-                        grafik.DrawLine(stift, 86.1, 0, 86.1, 429)    '4
-                        grafik.DrawLine(stift, 111.28, 0, 111.28, 429)    '6
-                        grafik.DrawLine(stift, 129.14, 0, 129.14, 429)    '8
+                        grafik.DrawLine(stift, 43.04F, 0, 43.04F, 429)     '2
+                        grafik.DrawLine(stift, 86.1F, 0, 86.1F, 429)    '4
+                        grafik.DrawLine(stift, 111.28F, 0, 111.28F, 429)    '6
+                        grafik.DrawLine(stift, 129.14F, 0, 129.14F, 429)    '8
 
-                        grafik.DrawLine(stift, 186.04, 0, 186.04, 429)    '20
-                        grafik.DrawLine(stift, 229.1, 0, 229.1, 429)   '40
-                        grafik.DrawLine(stift, 254.28, 0, 254.28, 429)    '60
-                        grafik.DrawLine(stift, 272.14, 0, 272.14, 429)    '80
+                        grafik.DrawLine(stift, 186.04F, 0, 186.04F, 429)    '20
+                        grafik.DrawLine(stift, 229.1F, 0, 229.1F, 429)   '40
+                        grafik.DrawLine(stift, 254.28F, 0, 254.28F, 429)    '60
+                        grafik.DrawLine(stift, 272.14F, 0, 272.14F, 429)    '80
 
 
-                        grafik.DrawLine(stift, 329.04, 0, 329.04, 429)    '200
-                        grafik.DrawLine(stift, 372.1, 0, 372.1, 429)    '400
-                        grafik.DrawLine(stift, 397.28, 0, 397.28, 429)    '600
-                        grafik.DrawLine(stift, 415.14, 0, 415.14, 429)    '800
+                        grafik.DrawLine(stift, 329.04F, 0, 329.04F, 429)    '200
+                        grafik.DrawLine(stift, 372.1F, 0, 372.1F, 429)    '400
+                        grafik.DrawLine(stift, 397.28F, 0, 397.28F, 429)    '600
+                        grafik.DrawLine(stift, 415.14F, 0, 415.14F, 429)    '800
 
                         stift.Width = 2
                         grafik.DrawLine(stift, 143, 0, 143, 429)    '10
@@ -1356,9 +1356,9 @@ Partial Public Class frmLogarithmus
                         lblX23.Text = "100"
                         lblXmax.Text = "1000"
                     Case "5"
-                        grafik.DrawLine(stift, 99.96, 0, 99.96, 429)    '5
-                        grafik.DrawLine(stift, 242.96, 0, 242.96, 429)    '50
-                        grafik.DrawLine(stift, 385.96, 0, 385.96, 429)    '500
+                        grafik.DrawLine(stift, 99.96F, 0, 99.96F, 429)    '5
+                        grafik.DrawLine(stift, 242.96F, 0, 242.96F, 429)    '50
+                        grafik.DrawLine(stift, 385.96F, 0, 385.96F, 429)    '500
 
                         stift.Width = 2
                         grafik.DrawLine(stift, 143, 0, 143, 429)    '10

@@ -11,6 +11,7 @@ Partial Public Class frmLogarithmus
         ' The refresh erases earlier drawing before the grid lines are drawn again. Any error
         ' during drawing is ignored.
         Me.Refresh()
+        Application.DoEvents()
 
         XLinien()
         YLinien()
@@ -26,6 +27,7 @@ XYEin_Err:
     Private Sub XYAus()
         ' The refresh also erases any curves drawn with CreateGraphics.
         Me.Refresh()
+        Application.DoEvents()
     End Sub
 
     Private Sub txtIX1_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles txtIX1.SelectedIndexChanged

@@ -186,7 +186,7 @@ Partial Public Class frmLogarithmus
         NebentastaturSchreibenLog(Math.PI)
     End Sub
     Private Sub btPId2_Click(sender As Object, e As EventArgs) Handles btPid2.Click
-        NebentastaturSchreiben(Math.PI / 2)
+        NebentastaturSchreibenLog(Math.PI / 2)
     End Sub
     Private Sub btPId3_Click(sender As Object, e As EventArgs) Handles btPid3.Click
         NebentastaturSchreibenLog(Math.PI / 3)
@@ -516,7 +516,7 @@ Errorhandler:
         ' array slot.
         iD = cbFunktionen.Items.IndexOf(cbFunktionen.Text)
 
-        iMsgBox = MsgBox("Wollen Sie wirklich die Funktion " & arrFKTP(iD, 1) & " löschen?", MsgBoxStyle.Critical + MsgBoxStyle.OkCancel, "Funktion löschen")
+        iMsgBox = MsgBox("Wollen Sie wirklich die Funktion " & arrFKT(iD, 1) & " löschen?", MsgBoxStyle.Critical + MsgBoxStyle.OkCancel, "Funktion löschen")
 
         ' 2 is the Cancel result of an OkCancel box.
         If iMsgBox = 2 Then Exit Sub
@@ -575,7 +575,7 @@ Errorhandler:
     ''' <summary>
     ''' Opens the help window without blocking this form.
     ''' </summary>
-    Private Sub btHelp_Click(sender As Object, e As EventArgs) Handles btHelp.Click
+    Private Sub btHelp_Click(sender As Object, e As EventArgs) Handles btHelp.Click, btHilfe.Click
         frmHelpLogarithmus.Show()
     End Sub
 
@@ -606,5 +606,10 @@ Errorhandler:
         Dim nAsc As Integer = Asc(e.KeyChar)
         nAsc = InputZahlenUndKomma(nAsc, txtPD.Text)
         e.KeyChar = Chr(nAsc)
+    End Sub
+    Private Sub lblErgebnis_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles lblErgebnis.DoubleClick
+        ' Double-clicking the result copies it into the variable field.
+        txtX.Text = lblErgebnis.Text
+        txtX.Select(Len(txtX.Text), 1)
     End Sub
 End Class

@@ -76,7 +76,7 @@ Partial Public Class frmParameter
         ' Steps left from X0 until a position is 0 or less; 99999 caps the number of steps.
         For i = 1 To 99999 Step 1
             ' Assigning to Long rounds the position to whole pixels.
-            Su1 = (X0 - i * InkrX)
+            Su1 = (modMain.X0 - i * InkrX)
             If Su1 > 0 Then
                 If Su1 < X0max Then
                     GRAP.DrawLine(fPen, Su1, 0, Su1, X0max)
@@ -88,7 +88,7 @@ Partial Public Class frmParameter
         For i = 1 To 99999 Step 1
             ' Positions at or below 0 are skipped rather than ending the loop, which stops only at
             ' the right edge X0max.
-            Su2 = (X0 + i * InkrX)
+            Su2 = (modMain.X0 + i * InkrX)
             If Su2 > 0 Then
                 If Su2 >= X0max Then
                     Exit For
@@ -99,7 +99,7 @@ Partial Public Class frmParameter
         Next i
 
         For i = 1 To 99999 Step 1
-            Sv1 = (Y0 - i * InkrY)
+            Sv1 = (modMain.Y0 - i * InkrY)
             If Sv1 > 0 Then
                 If Sv1 < X0max Then
                     GRAP.DrawLine(fPen, 0, Sv1, X0max, Sv1)
@@ -109,7 +109,7 @@ Partial Public Class frmParameter
             End If
         Next i
         For i = 1 To 99999 Step 1
-            Sv2 = (Y0 + i * InkrY)
+            Sv2 = (modMain.Y0 + i * InkrY)
             If Sv2 > 0 Then
                 If Sv2 >= X0max Then
                     Exit For
@@ -124,6 +124,7 @@ ende:
         ' Lines drawn with CreateGraphics are not kept, so Refresh repaints the control and erases
         ' them before Gitterkreuz runs.
         Refresh()
+        Application.DoEvents()
         Gitterkreuz()
     End Sub
     Private Sub txtIX1_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtIX1.SelectedIndexChanged

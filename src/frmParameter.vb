@@ -217,6 +217,7 @@ Fehler:
         ' Refresh clears everything drawn earlier with CreateGraphics, so the helper lines have to
         ' be redrawn after this.
         Refresh()
+        Application.DoEvents()
         ' Any empty range field skips drawing without a message. Non-numeric text makes CType fail
         ' and jumps to Fehler.
         If txtIX1.Text = "" Or txtIX2.Text = "" Or txtIY1.Text = "" Or txtIY2.Text = "" Then

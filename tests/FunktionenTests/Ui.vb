@@ -1,0 +1,189 @@
+Imports System.Drawing
+Imports System.Reflection
+Imports System.Threading
+Imports System.Windows.Forms
+Imports Xunit
+
+' The forms share default instances and live on one thread, so every test runs its steps there.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Friend Module Ui
+
+    Private ReadOnly Warteschlange As New System.Collections.Concurrent.BlockingCollection(Of Action)
+    Private Faden As Thread
+
+    ''' <summary>Runs the steps on the one thread that owns all forms and rethrows a failure.</summary>
+    Public Sub Run(ByVal Schritte As Action)
+        SyncLock Warteschlange
+            If Faden Is Nothing Then
+                Faden = New Thread(Sub()
+                                       For Each a In Warteschlange.GetConsumingEnumerable()
+                                           a()
+                                       Next
+                                   End Sub)
+                Faden.IsBackground = True
+                Faden.SetApartmentState(ApartmentState.STA)
+                Faden.Start()
+            End If
+        End SyncLock
+        Dim Fehler As Exception = Nothing
+        Using Fertig As New ManualResetEventSlim()
+            Warteschlange.Add(Sub()
+                                  Try
+                                      Schritte()
+                                  Catch ex As Exception
+                                      Fehler = ex
+                                  Finally
+                                      Fertig.Set()
+                                  End Try
+                              End Sub)
+            Fertig.Wait()
+        End Using
+        If Fehler IsNot Nothing Then Throw New Exception(Fehler.Message, Fehler)
+    End Sub
+
+    Public ReadOnly Property Forms As Funktionen.My.MyProject.MyForms
+        Get
+            Return Funktionen.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>Lets the message loop carry out pending paints, timers and clicks.</summary>
+    Public Sub Pump(Optional ByVal ms As Integer = 300)
+        Dim bis = DateTime.Now.AddMilliseconds(ms)
+        Do
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop While DateTime.Now < bis
+    End Sub
+
+    ''' <summary>Shows a fresh default instance of the form, in front and at the top left.</summary>
+    Public Function Oeffnen(Of T As Form)(ByVal Hole As Func(Of T)) As T
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not TypeOf f Is Funktionen.frmStart Then f.Close()
+        Next
+        Pump(100)
+        Dim frm As T = Hole()
+        frm.StartPosition = FormStartPosition.Manual
+        frm.Location = New Point(0, 0)
+        frm.Show()
+        frm.Activate()
+        Pump(1200)
+        Return frm
+    End Function
+
+    ''' <summary>Raises a protected On... event method of a control, as a user's action would.</summary>
+    Public Sub Ausloesen(ByVal c As Control, ByVal Ereignis As String, ByVal e As EventArgs)
+        c.GetType().GetMethod("On" & Ereignis, BindingFlags.Instance Or BindingFlags.NonPublic,
+                              Nothing, New Type() {e.GetType()}, Nothing).Invoke(c, New Object() {e})
+    End Sub
+
+    Public Sub Klick(ByVal c As Control)
+        Ausloesen(c, "Click", EventArgs.Empty)
+        Pump(100)
+    End Sub
+
+    Public Sub Doppelklick(ByVal c As Control)
+        Ausloesen(c, "DoubleClick", EventArgs.Empty)
+        Pump(50)
+    End Sub
+
+    Public Sub Maus(ByVal c As Control, ByVal Taste As MouseButtons, ByVal x As Integer, ByVal y As Integer)
+        Ausloesen(c, "MouseDown", New MouseEventArgs(Taste, 1, x, y, 0))
+        Pump(300)
+    End Sub
+
+    Public Sub Taste(ByVal c As Control, ByVal Zeichen As Char)
+        Ausloesen(c, "KeyPress", New KeyPressEventArgs(Zeichen))
+        Pump(50)
+    End Sub
+
+    ''' <summary>Reads what the screen shows inside the control.</summary>
+    Public Function Bild(ByVal c As Control) As Bitmap
+        Pump(300)
+        Dim b As New Bitmap(c.ClientSize.Width, c.ClientSize.Height)
+        Using g = Graphics.FromImage(b)
+            g.CopyFromScreen(c.PointToScreen(Point.Empty), Point.Empty, b.Size)
+        End Using
+        Return b
+    End Function
+
+    ''' <summary>Counts the pixels of the colour inside a rectangle of the picture.</summary>
+    Public Function Zaehle(ByVal b As Bitmap, ByVal Farbe As Color, ByVal r As Rectangle) As Integer
+        Dim n = 0
+        For x = Math.Max(r.Left, 0) To Math.Min(r.Right, b.Width) - 1
+            For y = Math.Max(r.Top, 0) To Math.Min(r.Bottom, b.Height) - 1
+                If b.GetPixel(x, y).ToArgb() = Farbe.ToArgb() Then n += 1
+            Next
+        Next
+        Return n
+    End Function
+
+    Public Function Zaehle(ByVal b As Bitmap, ByVal Farbe As Color) As Integer
+        Return Zaehle(b, Farbe, New Rectangle(0, 0, b.Width, b.Height))
+    End Function
+
+    ''' <summary>
+    ''' Answers the next modal dialog (message box, input box, colour dialog) while the action
+    ''' runs: Antwort gets the dialog's form and closes it. Returns the texts that the dialog showed.
+    ''' </summary>
+    Public Function Dialog(ByVal Aktion As Action, ByVal Antwort As Action(Of Form)) As String
+        Dim Texte As String = Nothing
+        Dim Vorher = Application.OpenForms.Cast(Of Form)().ToList()
+        Dim t As New System.Windows.Forms.Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               Dim d = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) Not Vorher.Contains(f) AndAlso f.Modal)
+                               If d Is Nothing Then Exit Sub
+                               t.Stop()
+                               Texte = d.Text & "|" & String.Join("|", Beschriftungen(d))
+                               Antwort(d)
+                           End Sub
+        t.Start()
+        Aktion()
+        t.Stop()
+        Pump(100)
+        Assert.NotNull(Texte)
+        Return Texte
+    End Function
+
+    Private Iterator Function Beschriftungen(ByVal d As Form) As IEnumerable(Of String)
+        For Each c As Control In d.Controls
+            Yield c.Text
+        Next
+        Dim t = d.GetType()
+        While t IsNot GetType(Form)
+            For Each f In t.GetFields(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.DeclaredOnly)
+                If f.FieldType Is GetType(String) Then Yield CStr(f.GetValue(d))
+            Next
+            t = t.BaseType
+        End While
+    End Function
+
+    Public Sub Ok(ByVal d As Form)
+        d.DialogResult = DialogResult.OK
+    End Sub
+
+    Public Sub Abbrechen(ByVal d As Form)
+        d.DialogResult = DialogResult.Cancel
+    End Sub
+
+    ''' <summary>Types the text into the input box's field and confirms it.</summary>
+    Public Function Eingabe(ByVal Text As String) As Action(Of Form)
+        Return Sub(d)
+                   For Each c As Control In Alle(d)
+                       If TypeOf c Is TextBox Then c.Text = Text
+                   Next
+                   d.DialogResult = DialogResult.OK
+               End Sub
+    End Function
+
+    Private Iterator Function Alle(ByVal c As Control) As IEnumerable(Of Control)
+        For Each k As Control In c.Controls
+            Yield k
+            For Each u In Alle(k)
+                Yield u
+            Next
+        Next
+    End Function
+
+End Module
