@@ -48,6 +48,11 @@ Friend Module Ui
         End Get
     End Property
 
+    ''' <summary>A file beside the program.</summary>
+    Public Function ImProgrammordner(ByVal Name As String) As String
+        Return System.IO.Path.Combine(System.IO.Path.GetDirectoryName(GetType(Funktionen.frmStart).Assembly.Location), Name)
+    End Function
+
     ''' <summary>Lets the message loop carry out pending paints, timers and clicks.</summary>
     Public Sub Pump(Optional ByVal ms As Integer = 300)
         Dim bis = DateTime.Now.AddMilliseconds(ms)
