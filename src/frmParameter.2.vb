@@ -219,7 +219,6 @@ ende:
     Private Sub txtIX1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtIX1.TextChanged
         If bolRefresh Then Exit Sub
         If bolZoom = 1 Then Exit Sub
-        bolRefresh = True
         If bolReset Then Exit Sub
         ' A lone comma becomes "0," so the field starts a number. Setting Text raises TextChanged
         ' again.

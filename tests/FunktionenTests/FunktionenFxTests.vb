@@ -11,14 +11,8 @@ Public Class FunktionenFxTests
         Return Oeffnen(Function() Forms.frmFunktionen)
     End Function
 
-    ''' <summary>Pixel of the point (x, y) at the form's current ranges.</summary>
     Private Shared Function Pixel(ByVal f As frmFunktionen, ByVal x As Double, ByVal y As Double) As Point
-        Dim ix1 = CDbl(f.txtIX1.Text), ix2 = CDbl(f.txtIX2.Text), iy1 = CDbl(f.txtIY1.Text), iy2 = CDbl(f.txtIY2.Text)
-        Return New Point(CInt((x - ix1) / (ix2 - ix1) * f.X0max), CInt((iy2 - y) / (iy2 - iy1) * f.X0max))
-    End Function
-
-    Private Shared Function Um(ByVal p As Point) As Rectangle
-        Return New Rectangle(p.X - 4, p.Y - 4, 9, 9)
+        Return Ui.Pixel(f, f.X0max, x, y)
     End Function
 
     Private Shared ReadOnly Property Felder(ByVal f As frmFunktionen) As TextBox()

@@ -113,6 +113,16 @@ Friend Module Ui
         Return b
     End Function
 
+    ''' <summary>Pixel of the point (x, y) at the form's current ranges (txtIX1 .. txtIY2) on a square of X0max.</summary>
+    Public Function Pixel(ByVal f As Form, ByVal X0max As Integer, ByVal x As Double, ByVal y As Double) As Point
+        Dim w = Function(n As String) CDbl(f.Controls.Find(n, True)(0).Text)
+        Return New Point(CInt((x - w("txtIX1")) / (w("txtIX2") - w("txtIX1")) * X0max), CInt((w("txtIY2") - y) / (w("txtIY2") - w("txtIY1")) * X0max))
+    End Function
+
+    Public Function Um(ByVal p As Point) As Rectangle
+        Return New Rectangle(p.X - 4, p.Y - 4, 9, 9)
+    End Function
+
     ''' <summary>Counts the pixels of the colour inside a rectangle of the picture.</summary>
     Public Function Zaehle(ByVal b As Bitmap, ByVal Farbe As Color, ByVal r As Rectangle) As Integer
         Dim n = 0
