@@ -11,6 +11,7 @@ Friend Module Ui
 
     Private ReadOnly Warteschlange As New System.Collections.Concurrent.BlockingCollection(Of Action)
     Private Faden As Thread
+    Private Antwortet As Boolean
 
     ''' <summary>Runs the steps on the one thread that owns all forms and rethrows a failure.</summary>
     Public Sub Run(ByVal Schritte As Action)
@@ -27,19 +28,32 @@ Friend Module Ui
             End If
         End SyncLock
         Dim Fehler As Exception = Nothing
+        Dim Unerwartet As String = Nothing
         Using Fertig As New ManualResetEventSlim()
             Warteschlange.Add(Sub()
+                                  ' A dialog that no step answers is closed after a while, and the test fails.
+                                  Dim Wache As New System.Windows.Forms.Timer With {.Interval = 5000}
+                                  AddHandler Wache.Tick, Sub()
+                                                             If Antwortet Then Exit Sub
+                                                             Dim d = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Modal)
+                                                             If d Is Nothing Then Exit Sub
+                                                             Unerwartet = String.Join("|", Beschriftungen(d))
+                                                             d.DialogResult = DialogResult.Cancel
+                                                         End Sub
+                                  Wache.Start()
                                   Try
                                       Schritte()
                                   Catch ex As Exception
                                       Fehler = ex
                                   Finally
+                                      Wache.Dispose()
                                       Fertig.Set()
                                   End Try
                               End Sub)
             Fertig.Wait()
         End Using
         If Fehler IsNot Nothing Then Throw New Exception(Fehler.Message, Fehler)
+        If Unerwartet IsNot Nothing Then Throw New Exception("Unerwartetes Fenster: " & Unerwartet)
     End Sub
 
     Public ReadOnly Property Forms As Funktionen.My.MyProject.MyForms
@@ -154,8 +168,13 @@ Friend Module Ui
                                Antwort(d)
                            End Sub
         t.Start()
-        Aktion()
-        t.Stop()
+        Antwortet = True
+        Try
+            Aktion()
+        Finally
+            Antwortet = False
+            t.Stop()
+        End Try
         Pump(100)
         Assert.NotNull(Texte)
         Return Texte
