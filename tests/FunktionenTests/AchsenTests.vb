@@ -4,21 +4,34 @@ Imports Xunit
 
 Public Class AchsenTests
 
-    ''' <summary>Each module draws its axes (frmLogarithmus: its grid) in lblFHA's colour when it opens.</summary>
+    ''' <summary>Each module, opened from frmStart, draws its axes (frmLogarithmus: its grid) in lblFHA's colour.</summary>
     <Fact>
     Public Sub OpeningEachModuleDrawsItsAxes()
         Ui.Run(Sub()
-                   Dim Module_ As New Dictionary(Of String, Func(Of Form)) From {
-                       {"frmFunktionen", Function() Forms.frmFunktionen},
-                       {"frmParameter", Function() Forms.frmParameter},
-                       {"frmKurvendiskussion", Function() Forms.frmKurvendiskussion},
-                       {"frmIntegral", Function() Forms.frmIntegral},
-                       {"frmLogarithmus", Function() Forms.frmLogarithmus}}
+                   Dim start = Forms.frmStart
+                   Dim Module_ As New Dictionary(Of Control, Func(Of Form)) From {
+                       {start.pbFvonX, Function() Forms.frmFunktionen},
+                       {start.pbFvonXY, Function() Forms.frmParameter},
+                       {start.pbKurvendiskussion, Function() Forms.frmKurvendiskussion},
+                       {start.pbIntegral, Function() Forms.frmIntegral},
+                       {start.pbLogarithmus, Function() Forms.frmLogarithmus}}
                    For Each m In Module_
-                       Dim f = Oeffnen(m.Value)
-                       Dim lblBG = f.Controls.Find("lblBG", True)(0)
-                       Dim Farbe = f.Controls.Find("lblFHA", True)(0).BackColor
-                       Assert.True(Zaehle(Bild(lblBG), Farbe) > 500, m.Key)
+                       For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                           If Not TypeOf f Is Funktionen.frmStart Then f.Close()
+                       Next
+                       start.Show()
+                       Pump()
+                       Klick(m.Key)
+                       Pump(1500)
+                       Dim Modul = m.Value.Invoke()
+                       Dim Farbe = Modul.Controls.Find("lblFHA", True)(0).BackColor
+                       Dim lblBG = Modul.Controls.Find("lblBG", True)(0)
+                       Dim Feld = Modul.GetType().GetField("X0max")
+                       Dim Seite = If(Feld Is Nothing, 429, CInt(Feld.GetValue(Modul)))
+                       Assert.True(Zaehle(Bild(lblBG, Seite), Farbe) > 3 * Seite, Modul.Name)
+                       ' CF redraws them.
+                       Klick(Modul.Controls.Find("btCFkt", True)(0))
+                       Assert.True(Zaehle(Bild(lblBG, Seite), Farbe) > 3 * Seite, Modul.Name & " CF")
                    Next
                End Sub)
     End Sub

@@ -39,7 +39,7 @@ Public Class FunktionenFxTests
                        f.txtPA.Text = CStr(i - 3)
                        Felder(f)(i).Text = "(X)*0+(A)"
                        Klick(Z(i))
-                       Dim b = Bild(f.lblBG)
+                       Dim b = Bild(f.lblBG, f.X0max)
                        Dim Farbe = Farben(f)(i).BackColor
                        Assert.True(Zaehle(b, Farbe, Um(Pixel(f, 5, i - 3))) > 0, "Z" & (i + 1))
                        Assert.Equal(0, Zaehle(b, Farbe, Um(Pixel(f, 5, i - 1))))
@@ -55,12 +55,12 @@ Public Class FunktionenFxTests
                        Felder(f)(i).Text = "(X)*0+" & (i - 3)
                    Next
                    Klick(f.btAlleZ)
-                   Dim b = Bild(f.lblBG)
+                   Dim b = Bild(f.lblBG, f.X0max)
                    For i = 0 To 5
                        Assert.True(Zaehle(b, Farben(f)(i).BackColor, Um(Pixel(f, -5, i - 3))) > 0, "Feld " & (i + 1))
                    Next
                    Klick(f.btCFkt)
-                   b = Bild(f.lblBG)
+                   b = Bild(f.lblBG, f.X0max)
                    For i = 0 To 5
                        Assert.Equal(0, Zaehle(b, Farben(f)(i).BackColor))
                    Next
@@ -80,7 +80,7 @@ Public Class FunktionenFxTests
                    f.txtFKT1.Text = "(A)*(X)"
                    t = Dialog(Sub() Klick(f.btF1), AddressOf Ok)
                    Assert.Contains("Parameter A ist gesetzt", t)
-                   Assert.Equal(0, Zaehle(Bild(f.lblBG), f.lblF1.BackColor))
+                   Assert.Equal(0, Zaehle(Bild(f.lblBG, f.X0max), f.lblF1.BackColor))
                End Sub)
     End Sub
 
@@ -107,18 +107,18 @@ Public Class FunktionenFxTests
         Ui.Run(Sub()
                    Dim f = Oeffne()
                    Dim Achse = f.lblFHA.BackColor
-                   Dim MitGitter = Zaehle(Bild(f.lblBG), Achse)
+                   Dim MitGitter = Zaehle(Bild(f.lblBG, f.X0max), Achse)
                    Klick(f.btHilfslinien)
                    Assert.Equal("Hilfslinien EIN", f.btHilfslinien.Text)
-                   Dim OhneGitter = Zaehle(Bild(f.lblBG), Achse)
+                   Dim OhneGitter = Zaehle(Bild(f.lblBG, f.X0max), Achse)
                    Assert.True(OhneGitter > 1000 And OhneGitter < MitGitter / 4, OhneGitter & " / " & MitGitter)
                    Klick(f.btHilfslinien)
-                   Assert.Equal(MitGitter, Zaehle(Bild(f.lblBG), Achse))
+                   Assert.Equal(MitGitter, Zaehle(Bild(f.lblBG, f.X0max), Achse))
                    ' Werteber. 0 .. 10: the x-axis lies on the bottom edge, the y-axis in the middle.
                    f.txtIY1.Text = "0"
                    Pump()
                    Dim Spalte = New Rectangle(f.X0max \ 2 - 1, 0, 3, f.X0max)
-                   Assert.True(Zaehle(Bild(f.lblBG), Achse, Spalte) > f.X0max, "y-Achse")
+                   Assert.True(Zaehle(Bild(f.lblBG, f.X0max), Achse, Spalte) > f.X0max, "y-Achse")
                    Klick(f.btReset)
                End Sub)
     End Sub
@@ -134,11 +134,11 @@ Public Class FunktionenFxTests
                    Dialog(Sub() Klick(f.cbBackC), Waehle(Color.Yellow))
                    Assert.Equal(Color.Yellow, f.lblBG.BackColor)
                    Dialog(Sub() Klick(f.cbAHC), Waehle(Color.Blue))
-                   Assert.True(Zaehle(Bild(f.lblBG), Color.Blue) > 1000)
+                   Assert.True(Zaehle(Bild(f.lblBG, f.X0max), Color.Blue) > 1000)
                    Dialog(Sub() Klick(f.lblF3), Waehle(Color.Cyan))
                    f.txtFKT3.Text = "(X)"
                    Klick(f.btF3)
-                   Assert.True(Zaehle(Bild(f.lblBG), Color.Cyan) > 100)
+                   Assert.True(Zaehle(Bild(f.lblBG, f.X0max), Color.Cyan) > 100)
                    Dialog(Sub() Klick(f.cbBackC), Waehle(Color.White))
                    Dialog(Sub() Klick(f.cbAHC), Waehle(Color.Black))
                    Dialog(Sub() Klick(f.lblF3), Waehle(Color.Green))

@@ -64,7 +64,7 @@ Public Class KurvendiskussionTests
                        For Each t In Felder : t.Text = "" : Next
                        Felder(i).Text = "(X)*0+" & (i - 2)
                        Klick(Z(i))
-                       Dim b = Bild(f.lblBG)
+                       Dim b = Bild(f.lblBG, f.X0max)
                        Assert.True(Zaehle(b, Farben(i).BackColor, Um(Pixel(f, f.X0max, 5, i - 2))) > 0, "Z" & (i + 1))
                        Assert.Equal(0, Zaehle(b, Farben(i).BackColor, Um(Pixel(f, f.X0max, 5, i))))
                    Next
@@ -73,12 +73,12 @@ Public Class KurvendiskussionTests
                    Next
                    Klick(f.btCFkt)
                    Klick(f.btAlleZ)
-                   Dim a = Bild(f.lblBG)
+                   Dim a = Bild(f.lblBG, f.X0max)
                    For i = 0 To 4
                        Assert.True(Zaehle(a, Farben(i).BackColor, Um(Pixel(f, f.X0max, -5, i - 2))) > 0, "aZ " & (i + 1))
                    Next
                    Klick(f.btCFkt)
-                   a = Bild(f.lblBG)
+                   a = Bild(f.lblBG, f.X0max)
                    For i = 0 To 4
                        Assert.Equal(0, Zaehle(a, Farben(i).BackColor))
                    Next
@@ -106,9 +106,9 @@ Public Class KurvendiskussionTests
     Public Sub GridSwitchesRangesRedrawAndColoursComeFromTheDialog()
         Ui.Run(Sub()
                    Dim f = Oeffne()
-                   Dim MitGitter = Zaehle(Bild(f.lblBG), f.lblFHA.BackColor)
+                   Dim MitGitter = Zaehle(Bild(f.lblBG, f.X0max), f.lblFHA.BackColor)
                    Klick(f.btHilfslinien)
-                   Assert.True(Zaehle(Bild(f.lblBG), f.lblFHA.BackColor) < MitGitter / 4)
+                   Assert.True(Zaehle(Bild(f.lblBG, f.X0max), f.lblFHA.BackColor) < MitGitter / 4)
                    Klick(f.btHilfslinien)
                    f.txtIX1.Text = "0"
                    Pump()
@@ -121,11 +121,11 @@ Public Class KurvendiskussionTests
                    Dialog(Sub() Klick(f.cbBackC), Waehle(Color.Yellow))
                    Assert.Equal(Color.Yellow, f.lblBG.BackColor)
                    Dialog(Sub() Klick(f.cbAHC), Waehle(Color.Blue))
-                   Assert.True(Zaehle(Bild(f.lblBG), Color.Blue) > 1000)
+                   Assert.True(Zaehle(Bild(f.lblBG, f.X0max), Color.Blue) > 1000)
                    Dialog(Sub() Klick(f.lblF2), Waehle(Color.Cyan))
                    f.txtFKT2.Text = "(X)"
                    Klick(f.btZ2)
-                   Assert.True(Zaehle(Bild(f.lblBG), Color.Cyan) > 100)
+                   Assert.True(Zaehle(Bild(f.lblBG, f.X0max), Color.Cyan) > 100)
                    Dialog(Sub() Klick(f.cbBackC), Waehle(Color.White))
                    Dialog(Sub() Klick(f.cbAHC), Waehle(Color.Black))
                End Sub)

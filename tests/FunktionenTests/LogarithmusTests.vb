@@ -30,14 +30,14 @@ Public Class LogarithmusTests
                    Waehle(f.txtIX1, "0  -  10     lin")
                    Assert.Equal("0||5||10", Beschriftung(f))
                    ' Linear: a line every 42,9 pixels.
-                   Dim b = Bild(f.lblBG)
+                   Dim b = Bild(f.lblBG, 429)
                    For k = 1 To 9
                        Assert.True(Zaehle(b, Raster, New Rectangle(CInt(42.9 * k) - 1, 0, 3, 429)) > 300, "lin " & k)
                    Next
                    Waehle(f.txtIX1, "1  - 10     log")
                    Assert.Equal("1||||10", Beschriftung(f))
                    ' Logarithmic: the line for 2 stands at log10(2) of the width.
-                   b = Bild(f.lblBG)
+                   b = Bild(f.lblBG, 429)
                    Assert.True(Zaehle(b, Raster, New Rectangle(CInt(429 * Math.Log10(2)) - 1, 0, 3, 429)) > 300, "log 2")
                    Assert.True(Zaehle(b, Raster, New Rectangle(CInt(42.9 * 5) - 1, 0, 3, 429)) < 100, "no line at 5,5")
                    Waehle(f.txtIX1, "0,1  -  1  -  10     log")
@@ -57,7 +57,7 @@ Public Class LogarithmusTests
                        For Each t In Felder : t.Text = "" : Next
                        Felder(i).Text = "(X)"
                        Klick(Z(i))
-                       Dim b = Bild(f.lblBG)
+                       Dim b = Bild(f.lblBG, 429)
                        For Each r In Diagonale
                            Assert.True(Zaehle(b, Farben(i).BackColor, r) > 0, "Z" & (i + 1) & " " & r.ToString())
                        Next
@@ -68,14 +68,14 @@ Public Class LogarithmusTests
                    Next
                    Klick(f.btCFkt)
                    Klick(f.btAlleZ)
-                   Dim a = Bild(f.lblBG)
+                   Dim a = Bild(f.lblBG, 429)
                    For i = 0 To 5
                        ' y = (i + 2) * x at x = 0,5.
                        Dim y = CInt(429 * (1 - Math.Log10((i + 2) * 0.5 / 0.1) / 2))
                        Assert.True(Zaehle(a, Farben(i).BackColor, New Rectangle(CInt(429 * Math.Log10(5) / 2) - 4, y - 4, 9, 9)) > 0, "aZ " & (i + 1))
                    Next
                    Klick(f.btCFkt)
-                   a = Bild(f.lblBG)
+                   a = Bild(f.lblBG, 429)
                    For i = 0 To 5
                        Assert.Equal(0, Zaehle(a, Farben(i).BackColor))
                    Next
@@ -92,7 +92,7 @@ Public Class LogarithmusTests
                    Dim t = Dialog(Sub() Klick(f.btF2), AddressOf Ok)
                    Assert.Contains("Formel enthält Fehler", t)
                    Assert.Equal("Formel enthält Fehler", f.lblErgebnis.Text)
-                   Assert.Equal(0, Zaehle(Bild(f.lblBG), f.lblF2.BackColor))
+                   Assert.Equal(0, Zaehle(Bild(f.lblBG, 429), f.lblF2.BackColor))
                    f.txtFKT2.Text = ""
                End Sub)
     End Sub
@@ -125,11 +125,11 @@ Public Class LogarithmusTests
                    Dialog(Sub() Klick(f.cbBackC), Nimm(Color.Yellow))
                    Assert.Equal(Color.Yellow, f.lblBG.BackColor)
                    Dialog(Sub() Klick(f.cbAHC), Nimm(Color.Blue))
-                   Assert.True(Zaehle(Bild(f.lblBG), Color.Blue) > 1000)
+                   Assert.True(Zaehle(Bild(f.lblBG, 429), Color.Blue) > 1000)
                    Dialog(Sub() Klick(f.lblF5), Nimm(Color.Cyan))
                    f.txtFKT5.Text = "(X)"
                    Klick(f.btF5)
-                   Assert.True(Zaehle(Bild(f.lblBG), Color.Cyan) > 100)
+                   Assert.True(Zaehle(Bild(f.lblBG, 429), Color.Cyan) > 100)
                    Dialog(Sub() Klick(f.cbBackC), Nimm(Color.White))
                    Dialog(Sub() Klick(f.cbAHC), Nimm(Color.Black))
                    f.txtFKT5.Text = ""

@@ -34,7 +34,7 @@ Public Class ParameterTests
                        Felder(f)(2 * i).Text = "(A)*COS((T))"
                        Felder(f)(2 * i + 1).Text = "(A)*SIN((T))"
                        Klick(Z(i))
-                       Dim b = Bild(f.lblBG)
+                       Dim b = Bild(f.lblBG, f.X0max)
                        Dim Farbe = Farben(i).BackColor
                        For Each p In {New PointF(5, 0), New PointF(0, 5), New PointF(-5, 0), New PointF(0, -5), New PointF(3, 4)}
                            Assert.True(Sieht(f, b, Farbe, p.X, p.Y), "Kurve " & (i + 1) & " bei " & p.ToString())
@@ -54,14 +54,14 @@ Public Class ParameterTests
                    f.cbF1.Checked = True
                    f.txtZ1p.Text = "1"
                    Klick(f.btCFkt) : Klick(f.btFKT1P)
-                   Dim b = Bild(f.lblBG)
+                   Dim b = Bild(f.lblBG, f.X0max)
                    ' T from 0 to 2 Pi.
                    Assert.True(Sieht(f, b, f.lblF1p.BackColor, 5.5, 1))
                    Assert.False(Sieht(f, b, f.lblF1p.BackColor, -2, 1))
                    f.cbF1.Checked = False
                    f.txtZ1p.Text = "1,5"
                    Klick(f.btCFkt) : Klick(f.btFKT1P)
-                   b = Bild(f.lblBG)
+                   b = Bild(f.lblBG, f.X0max)
                    ' T from -1,5 Pi to 1,5 Pi.
                    Assert.True(Sieht(f, b, f.lblF1p.BackColor, -4.4, 1))
                    Assert.False(Sieht(f, b, f.lblF1p.BackColor, -5.5, 1))
@@ -79,7 +79,7 @@ Public Class ParameterTests
                    Klick(f.btCFkt)
                    Dim t = Dialog(Sub() Klick(f.btFKT2p), AddressOf Ok)
                    Assert.Contains("Parameter B ist in Formel2", t)
-                   Assert.Equal(0, Zaehle(Bild(f.lblBG), f.lblF2p.BackColor))
+                   Assert.Equal(0, Zaehle(Bild(f.lblBG, f.X0max), f.lblF2p.BackColor))
                End Sub)
     End Sub
 
@@ -93,12 +93,12 @@ Public Class ParameterTests
                        Felder(f)(2 * i + 1).Text = "(T)*0+" & (i * 2 - 4)
                    Next
                    Klick(f.btAlleZ)
-                   Dim b = Bild(f.lblBG)
+                   Dim b = Bild(f.lblBG, f.X0max)
                    For i = 0 To 3
                        Assert.True(Sieht(f, b, Farben(i).BackColor, 1, i * 2 - 4), "Kurve " & (i + 1))
                    Next
                    Klick(f.btCFkt)
-                   b = Bild(f.lblBG)
+                   b = Bild(f.lblBG, f.X0max)
                    For i = 0 To 3
                        Assert.Equal(0, Zaehle(b, Farben(i).BackColor))
                    Next
@@ -115,7 +115,7 @@ Public Class ParameterTests
                    Dim f = Oeffne()
                    Dim Achse = f.lblFHA.BackColor
                    Dim Schritt = f.X0max / 20
-                   Dim b = Bild(f.lblBG)
+                   Dim b = Bild(f.lblBG, f.X0max)
                    For k = -3 To 3
                        Dim x = CInt(modMain.X0 + k * Schritt)
                        Assert.True(Zaehle(b, Achse, New Rectangle(x - 1, 0, 3, f.X0max)) > f.X0max * 0.8, "senkrecht " & k)
@@ -124,13 +124,13 @@ Public Class ParameterTests
                    Next
                    Dim MitGitter = Zaehle(b, Achse)
                    Klick(f.btHilfslinien)
-                   Assert.True(Zaehle(Bild(f.lblBG), Achse) < MitGitter / 4)
+                   Assert.True(Zaehle(Bild(f.lblBG, f.X0max), Achse) < MitGitter / 4)
                    Klick(f.btHilfslinien)
                    ' A new range moves the axes: with x from 0 to 20 the y-axis is at the left edge.
                    f.txtIX1.Text = "0" : f.txtIX2.Text = "20"
                    Pump()
                    Assert.Equal(0L, modMain.X0)
-                   Assert.True(Zaehle(Bild(f.lblBG), Achse, New Rectangle(f.X0max \ 2 - 1, 0, 3, f.X0max)) > f.X0max * 0.8)
+                   Assert.True(Zaehle(Bild(f.lblBG, f.X0max), Achse, New Rectangle(f.X0max \ 2 - 1, 0, 3, f.X0max)) > f.X0max * 0.8)
                    Klick(f.btReset)
                End Sub)
     End Sub
@@ -156,11 +156,11 @@ Public Class ParameterTests
                    Dialog(Sub() Klick(f.cbBackC), Waehle(Color.Yellow))
                    Assert.Equal(Color.Yellow, f.lblBG.BackColor)
                    Dialog(Sub() Klick(f.cbAHC), Waehle(Color.Blue))
-                   Assert.True(Zaehle(Bild(f.lblBG), Color.Blue) > 1000)
+                   Assert.True(Zaehle(Bild(f.lblBG, f.X0max), Color.Blue) > 1000)
                    Dialog(Sub() Klick(f.lblF4p), Waehle(Color.Cyan))
                    f.txtFkt4xp.Text = "(T)" : f.txtFkt4yp.Text = "(T)"
                    Klick(f.btFKT4p)
-                   Assert.True(Zaehle(Bild(f.lblBG), Color.Cyan) > 100)
+                   Assert.True(Zaehle(Bild(f.lblBG, f.X0max), Color.Cyan) > 100)
                    Dialog(Sub() Klick(f.cbBackC), Waehle(Color.White))
                    Dialog(Sub() Klick(f.cbAHC), Waehle(Color.Black))
                End Sub)

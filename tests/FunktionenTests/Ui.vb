@@ -9,28 +9,38 @@ Imports Xunit
 
 Friend Module Ui
 
-    Private ReadOnly Warteschlange As New System.Collections.Concurrent.BlockingCollection(Of Action)
-    Private Faden As Thread
+    Private Bote As Control
     Private Antwortet As Boolean
 
-    ''' <summary>Runs the steps on the one thread that owns all forms and rethrows a failure.</summary>
+    ''' <summary>
+    ''' Runs the steps on the one thread that owns all forms, inside the message loop that
+    ''' Application.Run keeps there as in the program, and rethrows a failure.
+    ''' </summary>
     Public Sub Run(ByVal Schritte As Action)
-        SyncLock Warteschlange
-            If Faden Is Nothing Then
-                Faden = New Thread(Sub()
-                                       For Each a In Warteschlange.GetConsumingEnumerable()
-                                           a()
-                                       Next
-                                   End Sub)
-                Faden.IsBackground = True
-                Faden.SetApartmentState(ApartmentState.STA)
-                Faden.Start()
+        SyncLock GetType(Ui)
+            If Bote Is Nothing Then
+                Using Bereit As New ManualResetEventSlim()
+                    Dim Faden As New Thread(Sub()
+                                                ' As the program's own start (My.Application) does.
+                                                Application.EnableVisualStyles()
+                                                ' The pointer rests in a corner, so that no tooltip covers a drawing.
+                                                Cursor.Position = New Point(Screen.PrimaryScreen.Bounds.Right - 1, Screen.PrimaryScreen.Bounds.Bottom - 1)
+                                                Bote = New Control()
+                                                Bote.CreateControl()
+                                                Bereit.Set()
+                                                Application.Run()
+                                            End Sub)
+                    Faden.IsBackground = True
+                    Faden.SetApartmentState(ApartmentState.STA)
+                    Faden.Start()
+                    Bereit.Wait()
+                End Using
             End If
         End SyncLock
         Dim Fehler As Exception = Nothing
         Dim Unerwartet As String = Nothing
         Using Fertig As New ManualResetEventSlim()
-            Warteschlange.Add(Sub()
+            Bote.BeginInvoke(New Action(Sub()
                                   ' A dialog that no step answers is closed after a while, and the test fails.
                                   Dim Wache As New System.Windows.Forms.Timer With {.Interval = 5000}
                                   AddHandler Wache.Tick, Sub()
@@ -49,7 +59,7 @@ Friend Module Ui
                                       Wache.Dispose()
                                       Fertig.Set()
                                   End Try
-                              End Sub)
+                              End Sub))
             Fertig.Wait()
         End Using
         If Fehler IsNot Nothing Then Throw New Exception(Fehler.Message, Fehler)
@@ -117,10 +127,10 @@ Friend Module Ui
         Pump(50)
     End Sub
 
-    ''' <summary>Reads what the screen shows inside the control.</summary>
-    Public Function Bild(ByVal c As Control) As Bitmap
+    ''' <summary>Reads what the screen shows in the top left square of the control, the drawing area.</summary>
+    Public Function Bild(ByVal c As Control, ByVal Seite As Integer) As Bitmap
         Pump(300)
-        Dim b As New Bitmap(c.ClientSize.Width, c.ClientSize.Height)
+        Dim b As New Bitmap(Seite, Seite)
         Using g = Graphics.FromImage(b)
             g.CopyFromScreen(c.PointToScreen(Point.Empty), Point.Empty, b.Size)
         End Using
