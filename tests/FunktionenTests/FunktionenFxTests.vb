@@ -155,10 +155,16 @@ Public Class FunktionenFxTests
                    Klick(f.btGleich)
                    Assert.Equal("6,25", f.lblErgebnis.Text)
                    Assert.Equal("6,25", f.txtX.Text)
-                   ' An error in the formula shows ERROR.
-                   f.txtF.Text = "SQR(-1)"
+                   ' ^ binds tighter than the sign, and its exponent may carry one.
+                   f.txtF.Text = "-2^2+2^-1"
                    Klick(f.btGleich)
-                   Assert.Equal("ERROR", f.lblErgebnis.Text)
+                   Assert.Equal("-3,5", f.lblErgebnis.Text)
+                   ' An invalid call or a division by zero shows ERROR.
+                   For Each Formel In {"SQR(-1)", "1/(2-2)"}
+                       f.txtF.Text = Formel
+                       Klick(f.btGleich)
+                       Assert.Equal("ERROR", f.lblErgebnis.Text)
+                   Next
                End Sub)
     End Sub
 
