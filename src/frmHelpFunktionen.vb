@@ -4,10 +4,17 @@ Public Class frmHelpFunktionen
 
         strPath = My.Application.Info.DirectoryPath
 
-        ' Shows Funktionen.pdf from the program directory inside the browser control.
-        WebBrowser1.Navigate(New Uri(strPath & "\Funktionen.pdf"))
+        ' Shows the help PDF (Funktionen.pdf here) from the program directory inside the browser control.
+        WebBrowser1.Navigate(New Uri(strPath & "\" & Datei))
 
     End Sub
+
+    ''' <summary>The help PDF that this window shows; the other modules' help windows name their own.</summary>
+    Protected Overridable ReadOnly Property Datei As String
+        Get
+            Return "Funktionen.pdf"
+        End Get
+    End Property
 
     Private Sub frmHelpFunktionen_ResizeEnd(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
         ' Keeps the browser 120 pixels smaller than the window in width and height.

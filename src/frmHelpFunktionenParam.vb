@@ -1,17 +1,16 @@
+''' <summary>
+''' The help window of frmParameter: frmHelpFunktionen's window, showing FunktionenParam.pdf.
+''' </summary>
 Public Class frmHelpFunktionenParam
-    Private Sub frmHelpFunktionenParam_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim strPath As String
+    Inherits frmHelpFunktionen
 
-        strPath = My.Application.Info.DirectoryPath
-
-        ' Shows FunktionenParam.pdf from the program directory inside the browser control.
-        WebBrowser1.Navigate(New Uri(strPath & "\FunktionenParam.pdf"))
-
+    Public Sub New()
+        Me.Text = "Hilfe für Funktionen in Parameterform"
     End Sub
 
-    Private Sub frmHelpFunktionenParam_ResizeEnd(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
-        ' Keeps the browser 120 pixels smaller than the window in width and height.
-        WebBrowser1.Width = Me.Width - 120
-        WebBrowser1.Height = Me.Height - 120
-    End Sub
+    Protected Overrides ReadOnly Property Datei As String
+        Get
+            Return "FunktionenParam.pdf"
+        End Get
+    End Property
 End Class

@@ -1,17 +1,16 @@
+''' <summary>
+''' The help window of frmKurvendiskussion: frmHelpFunktionen's window, showing Kurvendiskussion.pdf.
+''' </summary>
 Public Class frmHelpKD
-    Private Sub frmHelpKD_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim strPath As String
+    Inherits frmHelpFunktionen
 
-        strPath = My.Application.Info.DirectoryPath
-
-        ' Shows Kurvendiskussion.pdf from the program directory inside the browser control.
-        WebBrowser1.Navigate(New Uri(strPath & "\Kurvendiskussion.pdf"))
-
+    Public Sub New()
+        Me.Text = "Hilfe für Kurvendiskussion"
     End Sub
 
-    Private Sub frmHelpKD_ResizeEnd(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
-        ' Keeps the browser 120 pixels smaller than the window in width and height.
-        WebBrowser1.Width = Me.Width - 120
-        WebBrowser1.Height = Me.Height - 120
-    End Sub
+    Protected Overrides ReadOnly Property Datei As String
+        Get
+            Return "Kurvendiskussion.pdf"
+        End Get
+    End Property
 End Class

@@ -1,17 +1,16 @@
+''' <summary>
+''' The help window of frmLogarithmus: frmHelpFunktionen's window, showing Logarithmus.pdf.
+''' </summary>
 Public Class frmHelpLogarithmus
-    Private Sub frmHelpLogarithmus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim strPath As String
+    Inherits frmHelpFunktionen
 
-        strPath = My.Application.Info.DirectoryPath
-
-        ' Shows Logarithmus.pdf from the program directory inside the browser control.
-        WebBrowser1.Navigate(New Uri(strPath & "\Logarithmus.pdf"))
-
+    Public Sub New()
+        Me.Text = "Hilfe für Funktionen mit logarithmischen Achsen"
     End Sub
 
-    Private Sub frmHelpLogarithmus_ResizeEnd(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.ResizeEnd
-        ' Keeps the browser 120 pixels smaller than the window in width and height.
-        WebBrowser1.Width = Me.Width - 120
-        WebBrowser1.Height = Me.Height - 120
-    End Sub
+    Protected Overrides ReadOnly Property Datei As String
+        Get
+            Return "Logarithmus.pdf"
+        End Get
+    End Property
 End Class
