@@ -127,21 +127,17 @@ Public Class FunktionenFxTests
     Public Sub ColoursComeFromTheColourDialog()
         Ui.Run(Sub()
                    Dim f = Oeffne()
-                   Dim Waehle = Function(c As Color) New Action(Of Form)(Sub(d)
-                                                                             f.ColorDialog.Color = c
-                                                                             Ok(d)
-                                                                         End Sub)
-                   Dialog(Sub() Klick(f.cbBackC), Waehle(Color.Yellow))
+                   Dialog(Sub() Klick(f.cbBackC), Farbe(f.ColorDialog, Color.Yellow))
                    Assert.Equal(Color.Yellow, f.lblBG.BackColor)
-                   Dialog(Sub() Klick(f.cbAHC), Waehle(Color.Blue))
+                   Dialog(Sub() Klick(f.cbAHC), Farbe(f.ColorDialog, Color.Blue))
                    Assert.True(Zaehle(Bild(f.lblBG, f.X0max), Color.Blue) > 1000)
-                   Dialog(Sub() Klick(f.lblF3), Waehle(Color.Cyan))
+                   Dialog(Sub() Klick(f.lblF3), Farbe(f.ColorDialog, Color.Cyan))
                    f.txtFKT3.Text = "(X)"
                    Klick(f.btF3)
                    Assert.True(Zaehle(Bild(f.lblBG, f.X0max), Color.Cyan) > 100)
-                   Dialog(Sub() Klick(f.cbBackC), Waehle(Color.White))
-                   Dialog(Sub() Klick(f.cbAHC), Waehle(Color.Black))
-                   Dialog(Sub() Klick(f.lblF3), Waehle(Color.Green))
+                   Dialog(Sub() Klick(f.cbBackC), Farbe(f.ColorDialog, Color.White))
+                   Dialog(Sub() Klick(f.cbAHC), Farbe(f.ColorDialog, Color.Black))
+                   Dialog(Sub() Klick(f.lblF3), Farbe(f.ColorDialog, Color.Green))
                    f.txtFKT3.Text = ""
                End Sub)
     End Sub
@@ -248,12 +244,7 @@ Public Class FunktionenFxTests
     Public Sub HelpAndQuestionMarkOpenTheHelpWindow()
         Ui.Run(Sub()
                    Dim f = Oeffne()
-                   For Each b In {f.btHelp, f.btHilfe}
-                       Klick(b)
-                       Assert.True(Forms.frmHelpFunktionen.Visible, b.Name)
-                       Forms.frmHelpFunktionen.Close()
-                   Next
-                   Assert.True(File.Exists(ImProgrammordner("Funktionen.pdf")))
+                   HilfeOeffnet(Function() Forms.frmHelpFunktionen, "Funktionen.pdf", f.btHelp, f.btHilfe)
                End Sub)
     End Sub
 

@@ -105,24 +105,20 @@ Public Class IntegralTests
                    Pump()
                    Assert.Equal(0L, modMain.X0)
                    Klick(f.btReset)
-                   Dim Waehle = Function(c As Color) New Action(Of Form)(Sub(d)
-                                                                             f.ColorDialog.Color = c
-                                                                             Ok(d)
-                                                                         End Sub)
-                   Dialog(Sub() Klick(f.cbBackC), Waehle(Color.Yellow))
+                   Dialog(Sub() Klick(f.cbBackC), Farbe(f.ColorDialog, Color.Yellow))
                    Assert.Equal(Color.Yellow, f.lblBG.BackColor)
-                   Dialog(Sub() Klick(f.cbAHC), Waehle(Color.Blue))
+                   Dialog(Sub() Klick(f.cbAHC), Farbe(f.ColorDialog, Color.Blue))
                    Assert.True(Zaehle(Bild(f.lblBG, f.X0max), Color.Blue) > 1000)
-                   Dialog(Sub() Klick(f.lblF1), Waehle(Color.Cyan))
-                   Dialog(Sub() Klick(f.lblFX0), Waehle(Color.Lime))
-                   Dialog(Sub() Klick(f.lblFX1), Waehle(Color.Orange))
+                   Dialog(Sub() Klick(f.lblF1), Farbe(f.ColorDialog, Color.Cyan))
+                   Dialog(Sub() Klick(f.lblFX0), Farbe(f.ColorDialog, Color.Lime))
+                   Dialog(Sub() Klick(f.lblFX1), Farbe(f.ColorDialog, Color.Orange))
                    Integriere(f, "(X)", "-3", "4")
                    Dim b = Bild(f.lblBG, f.X0max)
                    Assert.True(Zaehle(b, Color.Cyan) > 100)
                    Assert.True(Senkrecht(f, b, Color.Lime, -3) > f.X0max \ 2)
                    Assert.True(Senkrecht(f, b, Color.Orange, 4) > f.X0max \ 2)
-                   Dialog(Sub() Klick(f.cbBackC), Waehle(Color.White))
-                   Dialog(Sub() Klick(f.cbAHC), Waehle(Color.Black))
+                   Dialog(Sub() Klick(f.cbBackC), Farbe(f.ColorDialog, Color.White))
+                   Dialog(Sub() Klick(f.cbAHC), Farbe(f.ColorDialog, Color.Black))
                End Sub)
     End Sub
 
@@ -205,12 +201,7 @@ Public Class IntegralTests
     Public Sub HelpAndQuestionMarkOpenTheHelpWindow()
         Ui.Run(Sub()
                    Dim f = Oeffne()
-                   For Each b In {f.btHelp, f.btHilfe}
-                       Klick(b)
-                       Assert.True(Forms.frmHelpIntegral.Visible, b.Name)
-                       Forms.frmHelpIntegral.Close()
-                   Next
-                   Assert.True(File.Exists(ImProgrammordner("Integral.pdf")))
+                   HilfeOeffnet(Function() Forms.frmHelpIntegral, "Integral.pdf", f.btHelp, f.btHilfe)
                End Sub)
     End Sub
 

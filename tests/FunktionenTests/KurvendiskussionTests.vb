@@ -114,20 +114,16 @@ Public Class KurvendiskussionTests
                    Pump()
                    Assert.Equal(0L, modMain.X0)
                    Klick(f.btReset)
-                   Dim Waehle = Function(c As Color) New Action(Of Form)(Sub(d)
-                                                                             f.ColorDialog.Color = c
-                                                                             Ok(d)
-                                                                         End Sub)
-                   Dialog(Sub() Klick(f.cbBackC), Waehle(Color.Yellow))
+                   Dialog(Sub() Klick(f.cbBackC), Farbe(f.ColorDialog, Color.Yellow))
                    Assert.Equal(Color.Yellow, f.lblBG.BackColor)
-                   Dialog(Sub() Klick(f.cbAHC), Waehle(Color.Blue))
+                   Dialog(Sub() Klick(f.cbAHC), Farbe(f.ColorDialog, Color.Blue))
                    Assert.True(Zaehle(Bild(f.lblBG, f.X0max), Color.Blue) > 1000)
-                   Dialog(Sub() Klick(f.lblF2), Waehle(Color.Cyan))
+                   Dialog(Sub() Klick(f.lblF2), Farbe(f.ColorDialog, Color.Cyan))
                    f.txtFKT2.Text = "(X)"
                    Klick(f.btZ2)
                    Assert.True(Zaehle(Bild(f.lblBG, f.X0max), Color.Cyan) > 100)
-                   Dialog(Sub() Klick(f.cbBackC), Waehle(Color.White))
-                   Dialog(Sub() Klick(f.cbAHC), Waehle(Color.Black))
+                   Dialog(Sub() Klick(f.cbBackC), Farbe(f.ColorDialog, Color.White))
+                   Dialog(Sub() Klick(f.cbAHC), Farbe(f.ColorDialog, Color.Black))
                End Sub)
     End Sub
 
@@ -191,12 +187,7 @@ Public Class KurvendiskussionTests
     Public Sub HelpAndQuestionMarkOpenTheHelpWindow()
         Ui.Run(Sub()
                    Dim f = Oeffne()
-                   For Each b In {f.btHelp, f.btHilfe}
-                       Klick(b)
-                       Assert.True(Forms.frmHelpKD.Visible, b.Name)
-                       Forms.frmHelpKD.Close()
-                   Next
-                   Assert.True(File.Exists(ImProgrammordner("Kurvendiskussion.pdf")))
+                   HilfeOeffnet(Function() Forms.frmHelpKD, "Kurvendiskussion.pdf", f.btHelp, f.btHilfe)
                End Sub)
     End Sub
 

@@ -118,20 +118,16 @@ Public Class LogarithmusTests
     Public Sub ColoursComeFromTheColourDialog()
         Ui.Run(Sub()
                    Dim f = Oeffne()
-                   Dim Nimm = Function(c As Color) New Action(Of Form)(Sub(d)
-                                                                           f.ColorDialog.Color = c
-                                                                           Ok(d)
-                                                                       End Sub)
-                   Dialog(Sub() Klick(f.cbBackC), Nimm(Color.Yellow))
+                   Dialog(Sub() Klick(f.cbBackC), Farbe(f.ColorDialog, Color.Yellow))
                    Assert.Equal(Color.Yellow, f.lblBG.BackColor)
-                   Dialog(Sub() Klick(f.cbAHC), Nimm(Color.Blue))
+                   Dialog(Sub() Klick(f.cbAHC), Farbe(f.ColorDialog, Color.Blue))
                    Assert.True(Zaehle(Bild(f.lblBG, 429), Color.Blue) > 1000)
-                   Dialog(Sub() Klick(f.lblF5), Nimm(Color.Cyan))
+                   Dialog(Sub() Klick(f.lblF5), Farbe(f.ColorDialog, Color.Cyan))
                    f.txtFKT5.Text = "(X)"
                    Klick(f.btF5)
                    Assert.True(Zaehle(Bild(f.lblBG, 429), Color.Cyan) > 100)
-                   Dialog(Sub() Klick(f.cbBackC), Nimm(Color.White))
-                   Dialog(Sub() Klick(f.cbAHC), Nimm(Color.Black))
+                   Dialog(Sub() Klick(f.cbBackC), Farbe(f.ColorDialog, Color.White))
+                   Dialog(Sub() Klick(f.cbAHC), Farbe(f.ColorDialog, Color.Black))
                    f.txtFKT5.Text = ""
                End Sub)
     End Sub
@@ -224,12 +220,7 @@ Public Class LogarithmusTests
     Public Sub HelpAndQuestionMarkOpenTheHelpWindow()
         Ui.Run(Sub()
                    Dim f = Oeffne()
-                   For Each b In {f.btHelp, f.btHilfe}
-                       Klick(b)
-                       Assert.True(Forms.frmHelpLogarithmus.Visible, b.Name)
-                       Forms.frmHelpLogarithmus.Close()
-                   Next
-                   Assert.True(File.Exists(ImProgrammordner("Logarithmus.pdf")))
+                   HilfeOeffnet(Function() Forms.frmHelpLogarithmus, "Logarithmus.pdf", f.btHelp, f.btHilfe)
                End Sub)
     End Sub
 

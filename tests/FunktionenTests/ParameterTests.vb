@@ -149,20 +149,16 @@ Public Class ParameterTests
     Public Sub ColoursComeFromTheColourDialog()
         Ui.Run(Sub()
                    Dim f = Oeffne()
-                   Dim Waehle = Function(c As Color) New Action(Of Form)(Sub(d)
-                                                                             f.ColorDialog.Color = c
-                                                                             Ok(d)
-                                                                         End Sub)
-                   Dialog(Sub() Klick(f.cbBackC), Waehle(Color.Yellow))
+                   Dialog(Sub() Klick(f.cbBackC), Farbe(f.ColorDialog, Color.Yellow))
                    Assert.Equal(Color.Yellow, f.lblBG.BackColor)
-                   Dialog(Sub() Klick(f.cbAHC), Waehle(Color.Blue))
+                   Dialog(Sub() Klick(f.cbAHC), Farbe(f.ColorDialog, Color.Blue))
                    Assert.True(Zaehle(Bild(f.lblBG, f.X0max), Color.Blue) > 1000)
-                   Dialog(Sub() Klick(f.lblF4p), Waehle(Color.Cyan))
+                   Dialog(Sub() Klick(f.lblF4p), Farbe(f.ColorDialog, Color.Cyan))
                    f.txtFkt4xp.Text = "(T)" : f.txtFkt4yp.Text = "(T)"
                    Klick(f.btFKT4p)
                    Assert.True(Zaehle(Bild(f.lblBG, f.X0max), Color.Cyan) > 100)
-                   Dialog(Sub() Klick(f.cbBackC), Waehle(Color.White))
-                   Dialog(Sub() Klick(f.cbAHC), Waehle(Color.Black))
+                   Dialog(Sub() Klick(f.cbBackC), Farbe(f.ColorDialog, Color.White))
+                   Dialog(Sub() Klick(f.cbAHC), Farbe(f.ColorDialog, Color.Black))
                End Sub)
     End Sub
 
@@ -238,10 +234,7 @@ Public Class ParameterTests
     Public Sub HelpOpensItsWindow()
         Ui.Run(Sub()
                    Dim f = Oeffne()
-                   Klick(f.btHelp)
-                   Assert.True(Forms.frmHelpFunktionenParam.Visible)
-                   Forms.frmHelpFunktionenParam.Close()
-                   Assert.True(File.Exists(ImProgrammordner("FunktionenParam.pdf")))
+                   HilfeOeffnet(Function() Forms.frmHelpFunktionenParam, "FunktionenParam.pdf", f.btHelp)
                End Sub)
     End Sub
 

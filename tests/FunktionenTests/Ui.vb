@@ -211,6 +211,24 @@ Friend Module Ui
         d.DialogResult = DialogResult.Cancel
     End Sub
 
+    ''' <summary>Answers the colour dialog with the colour c, as a user who picks it and presses OK.</summary>
+    Public Function Farbe(ByVal Auswahl As ColorDialog, ByVal c As Color) As Action(Of Form)
+        Return Sub(d)
+                   Auswahl.Color = c
+                   Ok(d)
+               End Sub
+    End Function
+
+    ''' <summary>Each button opens the help window, and its PDF lies in the program folder.</summary>
+    Public Sub HilfeOeffnet(ByVal Hilfe As Func(Of Form), ByVal Pdf As String, ByVal ParamArray Tasten As Control())
+        For Each b In Tasten
+            Klick(b)
+            Assert.True(Hilfe.Invoke().Visible, b.Name)
+            Hilfe.Invoke().Close()
+        Next
+        Assert.True(System.IO.File.Exists(ImProgrammordner(Pdf)))
+    End Sub
+
     ''' <summary>Types the text into the input box's field and confirms it.</summary>
     Public Function Eingabe(ByVal Text As String) As Action(Of Form)
         Return Sub(d)
