@@ -21,9 +21,13 @@ Public Class AchsenTests
                        Next
                        start.Show()
                        Pump()
+                       ' The module's default instance opens at the top left, so that its drawing area is on the screen.
+                       Dim Modul = m.Value.Invoke()
+                       Modul.StartPosition = FormStartPosition.Manual
+                       Modul.Location = Point.Empty
                        Klick(m.Key)
                        Pump(1500)
-                       Dim Modul = m.Value.Invoke()
+                       Assert.True(Modul.Visible, Modul.Name)
                        Dim Farbe = Modul.Controls.Find("lblFHA", True)(0).BackColor
                        Dim lblBG = Modul.Controls.Find("lblBG", True)(0)
                        Dim Feld = Modul.GetType().GetField("X0max")
