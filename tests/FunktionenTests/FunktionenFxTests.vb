@@ -196,16 +196,8 @@ Public Class FunktionenFxTests
     Public Sub DoubleClickMovesFormulasAndCClearsAField()
         Ui.Run(Sub()
                    Dim f = Oeffne()
-                   f.obF4.Checked = True
-                   f.txtF.Text = "COS((X))"
-                   Doppelklick(f.txtF)
-                   Assert.Equal("COS((X))", f.txtFKT4.Text)
+                   DoppelklickUndC(f.txtF, f.obF4, f.txtFKT4, f.btCF4, "COS((X))")
                    Assert.Equal("", f.txtFKT1.Text)
-                   f.txtF.Text = ""
-                   Doppelklick(f.txtFKT4)
-                   Assert.Equal("COS((X))", f.txtF.Text)
-                   Klick(f.btCF4)
-                   Assert.Equal("", f.txtFKT4.Text)
                    f.obF1.Checked = True
                End Sub)
     End Sub
@@ -214,12 +206,7 @@ Public Class FunktionenFxTests
     Public Sub StoredFunctionsLiveInFunctionsTxt()
         Ui.Run(Sub()
                    Dim Datei = ImProgrammordner("Functions.txt")
-                   For Each fo As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                       If Not TypeOf fo Is frmStart Then fo.Close()
-                   Next
-                   File.Delete(Datei)
-                   Array.Clear(modMain.arrFKT, 0, modMain.arrFKT.Length)
-                   Dim f = Oeffne()
+                   Dim f = OhneDatei("Functions.txt", modMain.arrFKT, AddressOf Oeffne)
                    Assert.Equal({"oberer Halbkreis mit R=A|SQR((A)*(A)-((X)*(X)))"}, File.ReadAllLines(Datei))
                    Assert.Equal({"1|oberer Halbkreis mit R=A"}, f.cbFunktionen.Items.Cast(Of String)())
                    f.txtF.Text = "(X)^2"

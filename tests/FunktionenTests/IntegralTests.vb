@@ -179,10 +179,7 @@ Public Class IntegralTests
     Public Sub StoredFunctionsLiveInFunctionsTxt()
         Ui.Run(Sub()
                    Dim Datei = ImProgrammordner("Functions.txt")
-                   Oeffne().Close()
-                   File.Delete(Datei)
-                   Array.Clear(modMain.arrFKT, 0, modMain.arrFKT.Length)
-                   Dim f = Oeffne()
+                   Dim f = OhneDatei("Functions.txt", modMain.arrFKT, AddressOf Oeffne)
                    Assert.Equal({"oberer Halbkreis mit R=A|SQR((A)*(A)-((X)*(X)))"}, File.ReadAllLines(Datei))
                    f.txtF.Text = "EXP((X))"
                    Dialog(Sub() Klick(f.btFKTStore), Eingabe("e hoch x"))

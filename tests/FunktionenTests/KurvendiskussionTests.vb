@@ -173,12 +173,7 @@ Public Class KurvendiskussionTests
                    Assert.Equal("+4*(X)^3+3*(X)^2-14*(X)-1", f.txtF.Text)
                    Doppelklick(f.txtP01X)
                    Assert.Equal("P01X = -3", f.txtF.Text)
-                   f.obF4.Checked = True
-                   f.txtF.Text = "(X)^2"
-                   Doppelklick(f.txtF)
-                   Assert.Equal("(X)^2", f.txtFKT4.Text)
-                   Klick(f.btCF4)
-                   Assert.Equal("", f.txtFKT4.Text)
+                   DoppelklickUndC(f.txtF, f.obF4, f.txtFKT4, f.btCF4, "(X)^2")
                    f.obF1.Checked = True
                End Sub)
     End Sub

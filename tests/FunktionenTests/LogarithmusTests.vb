@@ -178,15 +178,7 @@ Public Class LogarithmusTests
     Public Sub DoubleClickMovesFormulasAndCClearsAField()
         Ui.Run(Sub()
                    Dim f = Oeffne()
-                   f.obF6.Checked = True
-                   f.txtF.Text = "SQR((X))"
-                   Doppelklick(f.txtF)
-                   Assert.Equal("SQR((X))", f.txtFKT6.Text)
-                   f.txtF.Text = ""
-                   Doppelklick(f.txtFKT6)
-                   Assert.Equal("SQR((X))", f.txtF.Text)
-                   Klick(f.btCF6)
-                   Assert.Equal("", f.txtFKT6.Text)
+                   DoppelklickUndC(f.txtF, f.obF6, f.txtFKT6, f.btCF6, "SQR((X))")
                    f.obF1.Checked = True
                End Sub)
     End Sub
@@ -195,10 +187,7 @@ Public Class LogarithmusTests
     Public Sub StoredFunctionsLiveInFunctionsLogTxt()
         Ui.Run(Sub()
                    Dim Datei = ImProgrammordner("FunctionsLog.txt")
-                   Oeffne().Close()
-                   File.Delete(Datei)
-                   Array.Clear(modMain.arrFKT, 0, modMain.arrFKT.Length)
-                   Dim f = Oeffne()
+                   Dim f = OhneDatei("FunctionsLog.txt", modMain.arrFKT, AddressOf Oeffne)
                    Assert.Equal({"oberer Halbkreis mit R=A|SQR((A)*(A)-((X)*(X)))", "unterer Halbkreis mit R=A|-SQR((A)*(A)-((X)*(X)))"}, File.ReadAllLines(Datei))
                    Assert.Equal(2, f.cbFunktionen.Items.Count)
                    f.txtF.Text = "(X)^3"

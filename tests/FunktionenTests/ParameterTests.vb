@@ -191,15 +191,7 @@ Public Class ParameterTests
     Public Sub DoubleClickMovesFormulasAndCClearsAField()
         Ui.Run(Sub()
                    Dim f = Oeffne()
-                   f.ob3yp.Checked = True
-                   f.txtF.Text = "SIN((T))"
-                   Doppelklick(f.txtF)
-                   Assert.Equal("SIN((T))", f.txtFkt3yp.Text)
-                   f.txtF.Text = ""
-                   Doppelklick(f.txtFkt3yp)
-                   Assert.Equal("SIN((T))", f.txtF.Text)
-                   Klick(f.btCF6)
-                   Assert.Equal("", f.txtFkt3yp.Text)
+                   DoppelklickUndC(f.txtF, f.ob3yp, f.txtFkt3yp, f.btCF6, "SIN((T))")
                End Sub)
     End Sub
 
@@ -207,10 +199,7 @@ Public Class ParameterTests
     Public Sub StoredFunctionsLiveInFunctionsParamTxt()
         Ui.Run(Sub()
                    Dim Datei = ImProgrammordner("FunctionsParam.txt")
-                   Oeffne().Close()
-                   File.Delete(Datei)
-                   Array.Clear(modMain.arrFKTP, 0, modMain.arrFKTP.Length)
-                   Dim f = Oeffne()
+                   Dim f = OhneDatei("FunctionsParam.txt", modMain.arrFKTP, AddressOf Oeffne)
                    Dim Zeilen = File.ReadAllLines(Datei)
                    Assert.Equal(2, Zeilen.Length)
                    Assert.StartsWith("Epizykloide mit R=A, r = B, a = C; x-Anteil|", Zeilen(0))

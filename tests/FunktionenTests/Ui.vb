@@ -229,6 +229,33 @@ Friend Module Ui
         Assert.True(System.IO.File.Exists(ImProgrammordner(Pdf)))
     End Sub
 
+    ''' <summary>
+    ''' Starts the module as a new user would, without its stored-functions file: the forms are
+    ''' closed, the file and the list it was read into are emptied, and the module opens again.
+    ''' </summary>
+    Public Function OhneDatei(Of T As Form)(ByVal Name As String, ByVal Liste As Array, ByVal Oeffne As Func(Of T)) As T
+        Oeffne.Invoke().Close()
+        System.IO.File.Delete(ImProgrammordner(Name))
+        Array.Clear(Liste, 0, Liste.Length)
+        Return Oeffne.Invoke()
+    End Function
+
+    ''' <summary>
+    ''' Double-click on txtF moves the formula into the field whose radio button is checked,
+    ''' double-click on the field moves it back, and the field's C clears it.
+    ''' </summary>
+    Public Sub DoppelklickUndC(ByVal txtF As TextBox, ByVal Wahl As RadioButton, ByVal Feld As TextBox, ByVal C As Control, ByVal Formel As String)
+        Wahl.Checked = True
+        txtF.Text = Formel
+        Doppelklick(txtF)
+        Assert.Equal(Formel, Feld.Text)
+        txtF.Text = ""
+        Doppelklick(Feld)
+        Assert.Equal(Formel, txtF.Text)
+        Klick(C)
+        Assert.Equal("", Feld.Text)
+    End Sub
+
     ''' <summary>Types the text into the input box's field and confirms it.</summary>
     Public Function Eingabe(ByVal Text As String) As Action(Of Form)
         Return Sub(d)
