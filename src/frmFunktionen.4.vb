@@ -387,8 +387,6 @@ errXYEin:
     End Sub
     Private Sub txtYA_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtYA.KeyPress
         Dim z As Integer
-        If bolRefresh = True Then Exit Sub
-        bolRefresh = True
         If CStr(e.KeyChar) = "-" Then e.KeyChar = Chr(0) : Exit Sub
         z = Asc(e.KeyChar)
         If z = 8 Then Exit Sub
@@ -424,7 +422,6 @@ errXYEin:
     Private Sub txtIX1_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txtIX1.TextChanged
         If bolRefresh = True Then Exit Sub
         If bolZoom = 1 Then Exit Sub
-        bolRefresh = True
 
 
         If bolReset = True Then Exit Sub

@@ -164,8 +164,6 @@ Fehler_Zeichnen:
     End Sub
     Private Sub txtYA_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtYA.KeyPress
         Dim intWert As Integer
-        If bolRefresh = True Then Exit Sub
-        bolRefresh = True
 
         If e.KeyChar = "-" Then
             e.KeyChar = Chr(0)
@@ -206,7 +204,6 @@ Fehler_Zeichnen:
     Private Sub txtIX1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtIX1.TextChanged
         If bolRefresh = True Then Exit Sub
         If bolZoom = 1 Then Exit Sub
-        bolRefresh = True
         If bolReset = True Then Exit Sub
         ' A lone comma or minus-comma is completed to text that converts to Double. Setting Text
         ' raises this event again.

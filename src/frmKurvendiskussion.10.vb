@@ -33,12 +33,12 @@ Partial Public Class frmKurvendiskussion
       '
       Variable_Loeschen()  'Variablen löschen
       'Prüfung A
-      If txtA Is Nothing Then 'Abfrage ob eine Zahl eingegeben wurde
+      If txtA.Text = "" Then 'Abfrage ob eine Zahl eingegeben wurde
          dA = 0
          sA = ""
       Else
-         ' An empty or non-numeric box makes CDbl raise. The handler then ends the routine
-         ' silently, and text boxes filled before that keep their new text.
+         ' A non-numeric box makes CDbl raise. The handler then ends the routine silently, and
+         ' text boxes filled before that keep their new text.
          dA = CDbl(txtA.Text)
          If dA > 0 Then
             sA = CStr(Format(dA, "0.########"))
@@ -50,7 +50,7 @@ Partial Public Class frmKurvendiskussion
          End If
       End If
       'Prüfung B
-      If txtB Is Nothing Then
+      If txtB.Text = "" Then
          dB = 0
          sB = "+"
       Else
@@ -65,7 +65,7 @@ Partial Public Class frmKurvendiskussion
          End If
       End If
       'Prüfung C
-      If txtC Is Nothing Then
+      If txtC.Text = "" Then
          dC = 0
          sC = "+"
       Else
@@ -81,7 +81,7 @@ Partial Public Class frmKurvendiskussion
          End If
       End If
       'Prüfung D
-      If txtD Is Nothing Then
+      If txtD.Text = "" Then
          dD = 0
          sD = ""
       Else
@@ -96,7 +96,7 @@ Partial Public Class frmKurvendiskussion
          End If
       End If
       'Prüfung E
-      If txtE.Text Is Nothing Then
+      If txtE.Text = "" Then
          dF = 0
          sE = ""
       Else

@@ -579,8 +579,6 @@ L0:
     End Sub
 
     Private Sub txtYA_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtYA.KeyPress
-        If bolRefresh = True Then Exit Sub
-        bolRefresh = True
 
         If CStr(e.KeyChar) = "-" Then e.KeyChar = Chr(0) : Exit Sub
 
@@ -649,7 +647,6 @@ L0:
         '        +++ Zoommode ??? +++
         '        +-----------------+
         If bolZoom = 1 Then Exit Sub
-        bolRefresh = True
 
         '--- >> +-----------------+
         '        +++ Fehlerüerprüfung +++
@@ -657,7 +654,7 @@ L0:
         If bolReset = True Then Exit Sub
 
         ' A leading comma is completed to "0," so the text stays convertible by CDbl. Setting Text
-        ' raises TextChanged again, which the bolRefresh check turns away.
+        ' raises TextChanged again.
         If txtIX1.Text = "," Then txtIX1.Text = "0," : Exit Sub
         If txtIX1.Text = "-," Then txtIX1.Text = "-0," : Exit Sub
         If txtIX1.Text = "" Or _

@@ -198,6 +198,8 @@ Fehler:
         txtX.Text = Replace(txtX.Text, ",", ".")
         ' Only "(X)" is substituted, so x must be written in parentheses.
         sMaske = Replace(sMaske, "(X)", "(" & txtX.Text & ")")
+        sMaske = Replace(sMaske, "(PI)", "(3.14159265358979)")
+        sMaske = Replace(sMaske, "(E)", "(2.71828182845905)")
 
         If sMaske = "" Then
             lblErgebnis.Text = "Eingabefeld ist leer"

@@ -617,19 +617,14 @@ Partial Public Class frmLogarithmus
                         lblX23.Text = ""
                         lblXmax.Text = "0,1"
                     Case "2"
-                        grafik.DrawLine(stift, 43.04F, 0, 43.04F, 429)
-                        grafik.DrawLine(stift, 86.1F, 0, 86.1F, 429)
-                        grafik.DrawLine(stift, 111.28F, 0, 111.28F, 429)
-                        grafik.DrawLine(stift, 129.14F, 0, 129.14F, 429)
-                        grafik.DrawLine(stift, 186.04F, 0, 186.04F, 429)
-                        grafik.DrawLine(stift, 229.1F, 0, 229.1F, 429)
-                        grafik.DrawLine(stift, 254.28F, 0, 254.28F, 429)
-                        grafik.DrawLine(stift, 272.14F, 0, 272.14F, 429)
-
-                        grafik.DrawLine(stift, 329.04F, 0, 329.04F, 429)
-                        grafik.DrawLine(stift, 372.1F, 0, 372.1F, 429)
-                        grafik.DrawLine(stift, 397.28F, 0, 397.28F, 429)
-                        grafik.DrawLine(stift, 415.14F, 0, 415.14F, 429)
+                        grafik.DrawLine(stift, 64.56F, 0, 64.56F, 429)    '0,002
+                        grafik.DrawLine(stift, 129.15F, 0, 129.15F, 429)    '0,004
+                        grafik.DrawLine(stift, 166.92F, 0, 166.92F, 429)    '0,006
+                        grafik.DrawLine(stift, 193.71F, 0, 193.71F, 429)    '0,008
+                        grafik.DrawLine(stift, 279.06F, 0, 279.06F, 429)    '0,02
+                        grafik.DrawLine(stift, 343.65F, 0, 343.65F, 429)    '0,04
+                        grafik.DrawLine(stift, 381.42F, 0, 381.42F, 429)    '0,06
+                        grafik.DrawLine(stift, 408.21F, 0, 408.21F, 429)    '0,08
 
                         stift.Width = 2
                         grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '0,01
@@ -642,9 +637,8 @@ Partial Public Class frmLogarithmus
                         lblXmax.Text = "0,1"
 
                     Case "5"
-                        grafik.DrawLine(stift, 99.96F, 0, 99.96F, 429)
-                        grafik.DrawLine(stift, 242.96F, 0, 242.96F, 429)
-                        grafik.DrawLine(stift, 385.96F, 0, 385.96F, 429)
+                        grafik.DrawLine(stift, 149.93F, 0, 149.93F, 429)    '0,005
+                        grafik.DrawLine(stift, 364.43F, 0, 364.43F, 429)    '0,05
 
                         stift.Width = 2
                         grafik.DrawLine(stift, 214.5F, 0, 214.5F, 429)    '0,01

@@ -180,8 +180,6 @@ ende:
     End Sub
     Private Sub txtYA_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtYA.KeyPress
         Dim z As Integer
-        If bolRefresh Then Exit Sub
-        bolRefresh = True
         If e.KeyChar = "-" Then
             e.KeyChar = vbNullChar
             Exit Sub

@@ -174,8 +174,8 @@ Partial Public Class frmParameter
                     If Err().Number = 5 Then GoTo Weiter
                     If Err().Number > 0 Then GoTo Fehler
                     Step1 = 0
-                    If Math.Abs(Y0wert1) > 1000000 Then GoTo Weiter
-                    If Y0wert1 < txtIY2.Text And Y0wert1 > txtIY1.Text Then
+                    If Math.Abs(tY) > 1000000 Then GoTo Weiter
+                    If tY < txtIY2.Text And tY > txtIY1.Text Then
                         Dim Rx As Double
                         ' Maps x linearly from IX1..IX2 onto 0..X0max pixels; with IX1 = -10,
                         ' IX2 = 10, X0max = 400, tX = 0 gives 200.

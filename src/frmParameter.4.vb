@@ -206,7 +206,7 @@ Partial Public Class frmParameter
 
                 l = 0 ' Fehler ist nicht bei der Rechnung aufgetreten
 
-                If h < CDbl(txtIY2.Text) And h > CDbl(txtIY1.Text) Then                       ' Ein Poloynom passt nie ganz
+                If y_0 < CDbl(txtIY2.Text) And y_0 > CDbl(txtIY1.Text) Then                       ' Ein Poloynom passt nie ganz
                     ' Plotbereich in Bildschirmauflösung wandeln (oberer Wert x0max muss übereinstimmen)
                     ' Werte Y0 und X0 in Pixel umrechnen
                     ' z.B.: Messwert 200 in einem Bereich(auf der y-Achse) von -100 bis +200 entspricht 100% des Bereiches und somit 100% Pixel

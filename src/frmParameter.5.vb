@@ -205,9 +205,7 @@ Partial Public Class frmParameter
                             Else
                                 errZ4y = 0
 
-                                ' z2y stays 0, so segments are drawn only while the y range from
-                                ' IY1 to IY2 contains 0.
-                                If z2y < (txtIY2.Text) And z2y > (txtIY1.Text) Then
+                                If z3y < (txtIY2.Text) And z3y > (txtIY1.Text) Then
                                     ' Maps x from IX1..IX2 onto 0..X0max pixels; with -10..10 and
                                     ' X0max=400, x=0 lands at 200.
                                     psysx = neaz5x + ((z3x - txtIX1.Text) / (txtIX2.Text - txtIX1.Text)) * X0max

@@ -197,7 +197,7 @@ Partial Public Class frmParameter
                 End If
                 Fehler2 = 0
 
-                If y4 < txtIY2.Text And y4 > txtIY1.Text Then
+                If erg2 < txtIY2.Text And erg2 > txtIY1.Text Then
                     ' This maps x from [IX1, IX2] onto 0..X0max pixels. With IX1 = -10, IX2 = 10
                     ' and X0max = 400, x = 5 lands at 300.
                     x42 = 0 + (erg1 - txtIX1.Text) / (txtIX2.Text - txtIX1.Text) * X0max

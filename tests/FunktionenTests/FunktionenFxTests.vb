@@ -120,6 +120,7 @@ Public Class FunktionenFxTests
                    Dim Spalte = New Rectangle(f.X0max \ 2 - 1, 0, 3, f.X0max)
                    Assert.True(Zaehle(Bild(f.lblBG, f.X0max), Achse, Spalte) > f.X0max, "y-Achse")
                    Klick(f.btReset)
+                   BereichNachYAbst(f, f.X0max, Achse)
                End Sub)
     End Sub
 

@@ -105,6 +105,7 @@ Public Class IntegralTests
                    Pump()
                    Assert.Equal(0L, modMain.X0)
                    Klick(f.btReset)
+                   BereichNachYAbst(f, f.X0max, f.lblFHA.BackColor)
                    Dialog(Sub() Klick(f.cbBackC), Farbe(f.ColorDialog, Color.Yellow))
                    Assert.Equal(Color.Yellow, f.lblBG.BackColor)
                    Dialog(Sub() Klick(f.cbAHC), Farbe(f.ColorDialog, Color.Blue))

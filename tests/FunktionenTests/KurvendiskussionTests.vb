@@ -49,6 +49,11 @@ Public Class KurvendiskussionTests
                    Diskutiere(f, "0", "0", "0", "2", "-4")
                    Assert.Equal("2,0000", f.txtP01X.Text)
                    Assert.Equal("(0; -4)", Punkt(f.txtPYX, f.txtPYY))
+                   ' Empty coefficients count as 0: x^2 - 1.
+                   Diskutiere(f, "", "", "1", "0", "-1")
+                   Assert.Equal({"1,0000", "-1,0000"}, {f.txtP01X.Text, f.txtP02X.Text})
+                   Assert.Equal("(0,0000; -1,0000) min", Punkt(f.txtPE1X, f.txtPE1Y, f.lblMMPE1))
+                   Assert.Equal("(0; -1)", Punkt(f.txtPYX, f.txtPYY))
                End Sub)
     End Sub
 
@@ -114,6 +119,7 @@ Public Class KurvendiskussionTests
                    Pump()
                    Assert.Equal(0L, modMain.X0)
                    Klick(f.btReset)
+                   BereichNachYAbst(f, f.X0max, f.lblFHA.BackColor)
                    Dialog(Sub() Klick(f.cbBackC), Farbe(f.ColorDialog, Color.Yellow))
                    Assert.Equal(Color.Yellow, f.lblBG.BackColor)
                    Dialog(Sub() Klick(f.cbAHC), Farbe(f.ColorDialog, Color.Blue))
@@ -142,6 +148,13 @@ Public Class KurvendiskussionTests
                    f.txtX.Text = ""
                    Doppelklick(f.lblErgebnis)
                    Assert.Equal("10", f.txtX.Text)
+                   Klick(f.btC)
+                   For Each b In {f.btPI, f.btMal, f.btVarX}
+                       Klick(b)
+                   Next
+                   f.txtX.Text = "2"
+                   Klick(f.btGleich)
+                   Assert.Equal("6,28318530717958", f.lblErgebnis.Text)
                    Klick(f.btC)
                    Assert.Equal("", f.txtF.Text)
                End Sub)

@@ -40,6 +40,12 @@ Public Class LogarithmusTests
                    b = Bild(f.lblBG, 429)
                    Assert.True(Zaehle(b, Raster, New Rectangle(CInt(429 * Math.Log10(2)) - 1, 0, 3, 429)) > 300, "log 2")
                    Assert.True(Zaehle(b, Raster, New Rectangle(CInt(42.9 * 5) - 1, 0, 3, 429)) < 100, "no line at 5,5")
+                   ' Two decades of 214,5 pixels, X-Abst. 2: a line at 0,002, none at 43 pixels.
+                   Waehle(f.txtIX1, "0,001  -  0,01  -  0,1     log")
+                   Waehle(f.txtXA, "2")
+                   b = Bild(f.lblBG, 429)
+                   Assert.True(Zaehle(b, Raster, New Rectangle(CInt(214.5 * Math.Log10(2)) - 1, 0, 3, 429)) > 300, "0,002")
+                   Assert.True(Zaehle(b, Raster, New Rectangle(42, 0, 3, 429)) < 100, "no line at 43")
                    Waehle(f.txtIX1, "0,1  -  1  -  10     log")
                End Sub)
     End Sub

@@ -42,6 +42,21 @@ Public Class ParameterTests
                        Assert.False(Sieht(f, b, Farbe, 0, 0))
                        Assert.False(Sieht(f, b, Farbe, 2, 2))
                    Next
+                   ' Werteber. 1 .. 10 leaves out 0: circles of radius 2 around (-8; 5), (-3; 5), (2; 5), (7; 5).
+                   f.txtIY1.Text = "1"
+                   Klick(f.btCFkt)
+                   For i = 0 To 3
+                       Felder(f)(2 * i).Text = (5 * i - 8) & "+2*COS((T))"
+                       Felder(f)(2 * i + 1).Text = "5+2*SIN((T))"
+                   Next
+                   Klick(f.btAlleZ)
+                   Dim Kreise = Bild(f.lblBG, f.X0max)
+                   For i = 0 To 3
+                       For Each p In {New PointF(5 * i - 6, 5), New PointF(5 * i - 8, 7), New PointF(5 * i - 8, 3)}
+                           Assert.True(Sieht(f, Kreise, Farben(i).BackColor, p.X, p.Y), "Kurve " & (i + 1) & " bei " & p.ToString())
+                       Next
+                   Next
+                   Klick(f.btReset)
                End Sub)
     End Sub
 
@@ -132,6 +147,7 @@ Public Class ParameterTests
                    Assert.Equal(0L, modMain.X0)
                    Assert.True(Zaehle(Bild(f.lblBG, f.X0max), Achse, New Rectangle(f.X0max \ 2 - 1, 0, 3, f.X0max)) > f.X0max * 0.8)
                    Klick(f.btReset)
+                   BereichNachYAbst(f, f.X0max, Achse)
                End Sub)
     End Sub
 

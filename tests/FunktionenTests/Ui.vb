@@ -256,6 +256,27 @@ Friend Module Ui
         Assert.Equal("", Feld.Text)
     End Sub
 
+    ''' <summary>
+    ''' Y-Abst. refuses letters, and after them, after Def.Bereich left is emptied and filled again,
+    ''' and after R, a new Def.Bereich right (-10 .. 20) moves the y-axis to a third of the drawing.
+    ''' </summary>
+    Public Sub BereichNachYAbst(ByVal f As Form, ByVal X0max As Integer, ByVal Achse As Color)
+        Dim Feld = Function(n As String) f.Controls.Find(n, True)(0)
+        For Each z In "xa"
+            Dim e As New KeyPressEventArgs(z)
+            Ausloesen(Feld("txtYA"), "KeyPress", e)
+            Assert.Equal(Chr(0), e.KeyChar)
+        Next
+        Feld("txtIX1").Text = ""
+        Feld("txtIX1").Text = "-10"
+        For Each Schritt In {"Y-Abst.", "R"}
+            Feld("txtIX2").Text = "20"
+            Dim x = Pixel(f, X0max, 0, 0).X
+            Assert.True(Zaehle(Bild(Feld("lblBG"), X0max), Achse, New Rectangle(x - 1, 0, 3, X0max)) > X0max * 1.5, "y-Achse nach " & Schritt)
+            Klick(Feld("btReset"))
+        Next
+    End Sub
+
     ''' <summary>Types the text into the input box's field and confirms it.</summary>
     Public Function Eingabe(ByVal Text As String) As Action(Of Form)
         Return Sub(d)
