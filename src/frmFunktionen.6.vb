@@ -26,7 +26,6 @@ Partial Public Class frmFunktionen
 
         Dim j As Integer
 
-        Dim Contree As Guid = New Guid("0E59F1D5-1FBE-11D0-8FF2-00A0D10038BC")
 
         ' The script engine is created anew on each click. Error 91 is reported below as a
         ' registration problem with msscript.ocx.
@@ -232,7 +231,6 @@ Fehler:
 
         Dim j As Integer
 
-        Dim Contree As Guid = New Guid("0E59F1D5-1FBE-11D0-8FF2-00A0D10038BC")
 
         Berechnung = New MSScriptControl.ScriptControl
 

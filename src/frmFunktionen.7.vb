@@ -29,7 +29,6 @@ Partial Public Class frmFunktionen
 		Dim anzahl As Integer
 		Dim p As Pen
 
-		Dim dwHostClsid As New System.Guid("0E59F1D5-1FBE-11D0-8FF2-00A0D10038BC")
 		' A new script engine is made on every click; its Language must be set before Eval.
 		Scriptmsg = New MSScriptControl.ScriptControl
 
@@ -203,7 +202,6 @@ ERROR1:
 		Dim anzahl As Integer
 		Dim p As Pen
 
-		Dim dwHostClsid As New System.Guid("0E59F1D5-1FBE-11D0-8FF2-00A0D10038BC")
 		Scriptmsg = New MSScriptControl.ScriptControl
 
 		Fkt = UCase(Me.txtFKT5.Text)

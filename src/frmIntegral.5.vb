@@ -30,7 +30,6 @@ Partial Public Class frmIntegral
 
         ' Parameter checken
         Dim myScript As MSScriptControl.ScriptControl
-        Dim CLSID As New Guid("0E59F1D5-1FBE-11D0-8FF2-00A0D10038BC")
         myScript = New MSScriptControl.ScriptControl
         ' The formula is upper-cased so that parameter, constant and X tokens match the "(A)",
         ' "(PI)" and "(X)" patterns below whatever case was typed.

@@ -196,7 +196,7 @@ Fehler:
         sMaske = MultiplikationszeichenEinfuegen(sMaske)
 
         txtX.Text = Replace(txtX.Text, ",", ".")
-        ' Only "(X)" is substituted, so x must be written in parentheses.
+        ' x is substituted only as "(X)", so it must be written in parentheses.
         sMaske = Replace(sMaske, "(X)", "(" & txtX.Text & ")")
         sMaske = Replace(sMaske, "(PI)", "(3.14159265358979)")
         sMaske = Replace(sMaske, "(E)", "(2.71828182845905)")

@@ -16,7 +16,6 @@ Partial Public Class frmKurvendiskussion
         Dim GleichungOhneX_1, GleichungOhneX_2, Funktion1_y1, Funktion1_y2, Funktion2_y1, Funktion2_y2 As Double
         Dim Hilfstext1, Hilfstext2, Hilfstext3 As String
         Dim ScriptEngine As MSScriptControl.ScriptControl
-        Dim ClassID As New Guid("0E59F1D5-1FBE-11D0-8FF2-00A0D10038BC")
         ' The engine is created anew on each click. If creation fails, Resume Next
         ' leaves ScriptEngine as Nothing, and every later member call on it raises error 91.
         ScriptEngine = New MSScriptControl.ScriptControl
@@ -159,7 +158,6 @@ FehlerBerechnungF3:
         Dim GleichungOhneX_1, GleichungOhneX_2, Funktion1_y1, Funktion1_y2, Funktion2_y1, Funktion2_y2 As Double
         Dim Hilfstext1, Hilfstext2, Hilfstext3 As String
         Dim ScriptEngine As MSScriptControl.ScriptControl
-        Dim ClassID As New Guid("0E59F1D5-1FBE-11D0-8FF2-00A0D10038BC")
         ScriptEngine = New MSScriptControl.ScriptControl
         Dim Formelx_1, Formelx_2, ueberpruefe As String
         Dim AnzeigeXErstellen As Integer
@@ -252,7 +250,6 @@ FehlerBerechnungF4:
         Dim GleichungOhneX_1, GleichungOhneX_2, Funktion1_y1, Funktion1_y2, Funktion2_y1, Funktion2_y2 As Double
         Dim Hilfstext1, Hilfstext2, Hilfstext3 As String
         Dim ScriptEngine As MSScriptControl.ScriptControl
-        Dim ClassID As New Guid("0E59F1D5-1FBE-11D0-8FF2-00A0D10038BC")
         ScriptEngine = New MSScriptControl.ScriptControl
         Dim Formelx_1, Formelx_2, ueberpruefe As String
         Dim AnzeigeXErstellen As Integer

@@ -5,7 +5,6 @@ Partial Public Class frmParameter
         ' With Resume Next a failing Eval does not stop the loop; it only sets Err, so each
         ' Eval is followed by its own Err check.
         On Error Resume Next
-        Dim Y0wert1 As Double
         Dim CalcStep As Integer
         Dim Step1 As Integer
         Dim sc As MSScriptControl.ScriptControl

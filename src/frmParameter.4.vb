@@ -5,7 +5,7 @@ Partial Public Class frmParameter
         ' Errors never throw here. Each Eval is followed by an Err.Number check, error 5 only
         ' skips the current segment, any other error ends the plot via fehler1.
         On Error Resume Next
-        Dim x0, y_0, x1, y1, t, h As Double
+        Dim x0, y_0, x1, y1, t As Double
         Dim Int1 As Integer
         Dim err_X As Integer
         Dim F_x, F_y, F_x_1, F_y_1 As String

@@ -11,7 +11,6 @@ Partial Public Class frmParameter
         Const neaz5x As Double = 0
         Const neaz5y As Double = 0
         Dim psysx As Double, psysy As Double, psysx2 As Double, psysy2 As Double
-        Dim z2y As Double
         Dim errZ4x As Integer, errZ4y As Integer
         Dim fkt3y As String, fkt3x As String
         Dim nfkt3y As String, nfkt3x As String, npfkt3y As String, npfkt3x As String

@@ -11,7 +11,7 @@ Partial Public Class frmParameter
         Dim g As Graphics
         Dim i As Integer
         Dim SP As Pen
-        Dim x4, x42, y42, x43, y43, y4 As Double
+        Dim x4, x42, y42, x43, y43 As Double
 
         ' No exception ever leaves this method. A failing statement is simply skipped, so
         ' Err.Number has to be tested after every Eval.
