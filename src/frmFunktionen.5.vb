@@ -219,9 +219,9 @@ lblBG_MouseDown_Error:
 
 btGleich_Click_Error:
 
-        ' Error 91 is reported as a registration problem with msscript.ocx. Any other error,
+        ' Error 429 is reported as a registration problem with msscript.ocx. Any other error,
         ' including a failing formula, shows ERROR.
-        If Err.Number = 91 Then
+        If Err.Number = 429 Then
             MsgBox("Fehler bei der Registrierung von msscript.ocx" & vbNewLine & Err.Number)
         Else
             lblErgebnis.Text = "ERROR"
@@ -351,9 +351,9 @@ btGleich_Click_Error:
             fNY = scBerechnung.Eval(strFV1)
             Dim fNY2 As Double = scBerechnung.Eval(strFV2)
 
-            ' Error 5 from Eval marks a point where the function is undefined, and that point is
-            ' skipped without drawing.
-            If Err.Number = 5 Then
+            ' Any error from Eval marks a point where the function cannot be evaluated, and that
+            ' point is skipped without drawing.
+            If Err.Number <> 0 Then
                 'Error Funktionswert nicht definiert!
                 Err.Number = 0
             Else
@@ -379,6 +379,8 @@ btGleich_Click_Error:
             Err.Number = 0
         Next
 
+        myPen.Dispose()
+        objGr.Dispose()
         lblWarten.Visible = False
         Exit Sub
 
