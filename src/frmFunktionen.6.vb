@@ -128,6 +128,12 @@ Partial Public Class frmFunktionen
 
             'Inervall Breite
             x2einzel = (txtIX2.Text - txtIX1.Text) / F
+            If x2einzel = 0 Then
+                XA.Dispose()
+                Stift1.Dispose()
+                lblWarten.Visible = False
+                Exit Sub
+            End If
 
 
             For X = x2 To x1max Step x2einzel
@@ -153,7 +159,7 @@ Partial Public Class frmFunktionen
                 If Err.Number = 5 Then
                     'Ungültige Prozedur-Argumente
                 Else
-                    If Err.Number > 0 And Err.Number <> 91 Then GoTo Fehler
+                    If Err.Number > 0 Then Stift1.Dispose() : XA.Dispose() : GoTo Fehler
 
 
                     If y1 < txtIY2.Text And y1 > txtIY1.Text Then
@@ -186,6 +192,8 @@ Partial Public Class frmFunktionen
                 Err.Number = 0
 
             Next
+            XA.Dispose()
+            Stift1.Dispose()
         End If
         lblWarten.Visible = False
         Exit Sub
@@ -321,6 +329,12 @@ Fehler:
 
             ''Inervall Breite
             x2einzel = (txtIX2.Text - txtIX1.Text) / F
+            If x2einzel = 0 Then
+                XA.Dispose()
+                Stift1.Dispose()
+                lblWarten.Visible = False
+                Exit Sub
+            End If
 
 
             ' Step width is (X2 - X1) / intervals, as for formula 2.
@@ -342,7 +356,7 @@ Fehler:
                 If Err.Number = 5 Then
                     ''Ungültige Prozedur-Argumente
                 Else
-                    If Err.Number > 0 And Err.Number <> 91 Then GoTo Fehler
+                    If Err.Number > 0 Then Stift1.Dispose() : XA.Dispose() : GoTo Fehler
 
 
                     If y1 < txtIY2.Text And y1 > txtIY1.Text Then
@@ -370,6 +384,8 @@ Fehler:
                 Err.Number = 0
 
             Next
+            XA.Dispose()
+            Stift1.Dispose()
         End If
         lblWarten.Visible = False
         Exit Sub
