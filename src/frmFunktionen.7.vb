@@ -120,10 +120,12 @@ Partial Public Class frmFunktionen
 
 				' Under On Error Resume Next, error 5 from Eval (for example Sqr or Log outside
 				' their domain) only skips this point and leaves a gap in the curve. Other errors
-				' except 91 stop the plot with a message.
+				' stop the plot with a message.
 				If Err.Number = 5 Then
 
-				ElseIf Err.Number > 0 And Err.Number <> 91 Then
+				ElseIf Err.Number > 0 Then
+					If p IsNot Nothing Then p.Dispose()
+					If gr IsNot Nothing Then gr.Dispose()
 					GoTo ERROR1
 				Else
 
@@ -154,6 +156,8 @@ Partial Public Class frmFunktionen
 				' otherwise one failed point would be seen by every later step.
 				Err.Number = 0
 			Next x
+			If p IsNot Nothing Then p.Dispose()
+			If gr IsNot Nothing Then gr.Dispose()
 
 		End If
 
@@ -281,7 +285,9 @@ ERROR1:
 
 				If Err.Number = 5 Then
 
-				ElseIf Err.Number > 0 And Err.Number <> 91 Then
+				ElseIf Err.Number > 0 Then
+					If p IsNot Nothing Then p.Dispose()
+					If gr IsNot Nothing Then gr.Dispose()
 					GoTo ERROR1
 				Else
 
@@ -303,6 +309,8 @@ ERROR1:
 				Fehler = 0
 				Err.Number = 0
 			Next x
+			If p IsNot Nothing Then p.Dispose()
+			If gr IsNot Nothing Then gr.Dispose()
 
 		End If
 
