@@ -134,10 +134,12 @@ Partial Public Class frmFunktionen
                 FA = msc.Eval(Formel1)
                 FB = msc.Eval(Formel2)
                 ' Error 5 is what VBScript raises for calls such as SQR of a negative or LOG of
-                ' zero. That segment is skipped and the loop goes on. Error 91 is not sent to the
-                ' handler from here and takes the drawing branch.
+                ' zero. That segment is skipped and the loop goes on. Any other error, including
+                ' 91, is sent to the handler.
                 If Err.Number = 5 Then          ' Tangente geht gegen Unendlich
-                ElseIf Err.Number > 0 And Err.Number <> 91 Then
+                ElseIf Err.Number > 0 Then
+                    stift.Dispose()
+                    g.Dispose()
                     GoTo Fehler_F6
                 Else        ' sonst alles OK
                     ' A segment is drawn only when its left value FA lies strictly between IY1 and
@@ -168,6 +170,8 @@ Partial Public Class frmFunktionen
                 Fehler = 0
                 Err.Number = 0
             Next XX
+            stift.Dispose()
+            g.Dispose()
         End If
         lblWarten.Visible = False
         Exit Sub
