@@ -241,6 +241,7 @@ Partial Public Class frmFunktionen
         If txtF.Text = "" Then Exit Sub
 
         strName = InputBox("Bitte geben Sie einen Namen für die Funktion ein.", "Funktion speichern")
+        If strName = "" Then Exit Sub
 
         ' Slots 0 to 300 are searched, and a slot counts as free while its name is Nothing. If all
         ' 301 are taken, the formula is not stored.

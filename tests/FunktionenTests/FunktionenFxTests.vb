@@ -211,6 +211,9 @@ Public Class FunktionenFxTests
                    Assert.Equal({"oberer Halbkreis mit R=A|SQR((A)*(A)-((X)*(X)))"}, File.ReadAllLines(Datei))
                    Assert.Equal({"1|oberer Halbkreis mit R=A"}, f.cbFunktionen.Items.Cast(Of String)())
                    f.txtF.Text = "(X)^2"
+                   ' Cancel on the name prompt stores nothing.
+                   Dialog(Sub() Klick(f.btFKTStore), AddressOf Abbrechen)
+                   Assert.Equal(1, File.ReadAllLines(Datei).Length)
                    Dim t = Dialog(Sub() Klick(f.btFKTStore), Eingabe("Parabel"))
                    Assert.Contains("Bitte geben Sie einen Namen", t)
                    Assert.Equal("Parabel|(X)^2", File.ReadAllLines(Datei)(1))
