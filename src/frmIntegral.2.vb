@@ -18,7 +18,7 @@ Partial Public Class frmIntegral
         Refresh()
         Application.DoEvents()
 
-        If txtIX1.Text = "" Or txtIX2.Text = "" Or txtIY1.Text = "" Or txtIY2.Text = "" Then Exit Sub
+        If txtIX1.Text = "" Or txtIX2.Text = "" Or txtIY1.Text = "" Or txtIY2.Text = "" Then GoTo CatchError
 
         ' Non-numeric text raises a conversion error and jumps to CatchError, leaving the canvas
         ' without axes.
@@ -42,8 +42,12 @@ Partial Public Class frmIntegral
         X0 = -1 * X1 * X0max / (X2 - X1)
         If (X0 > 0) And (X0 < X0max) Then Grafik.DrawLine(pen, CSng(X0), CSng(0), CSng(X0), CSng(X0max))
 
+        Grafik.Dispose()
+        pen.Dispose()
         Exit Sub
 CatchError:
+        Grafik.Dispose()
+        pen.Dispose()
 
     End Sub
 
@@ -86,8 +90,8 @@ CatchError:
             intStelle = InStr(1, Zeile, "|")
 
             ' Name is the text before the first "|". Example: "abc|X*X" gives intStelle=4 and
-            ' length 3, so "abc"; the formula is "X*X". A line without "|" gives the whole line
-            ' for both.
+            ' length 3, so "abc"; the formula is "X*X". A line without "|" makes Mid raise an
+            ' error, and loading ends at EndError.
             arrFKT(intZeile, 0) = Mid(Zeile, 1, Len(Zeile) - (Len(Zeile) - intStelle + 1))
             arrFKT(intZeile, 1) = Mid(Zeile, intStelle + 1, Len(Zeile) - intStelle)
 
@@ -109,6 +113,7 @@ CatchError:
         Exit Sub
 ' Any read error ends loading silently, but bolLoad is still reset.
 EndError:
+        If sr IsNot Nothing Then sr.Close()
         bolLoad = False
         Exit Sub
     End Sub
