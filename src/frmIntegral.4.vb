@@ -51,7 +51,7 @@ Partial Public Class frmIntegral
         sResult = Formeltest(sCheck, Muster)
         If sResult <> "OK" Then
             lblErgebnis.Text = sResult
-            txtFKT1.Focus()
+            txtF.Focus()
             Exit Sub
         End If
 
@@ -105,9 +105,10 @@ Ende:
 
     '###############################################################################
 
-    Private Sub cbSteps_KeyPress(KeyAscii As Integer)
+    Private Sub cbSteps_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles cbSteps.KeyPress
 
         Dim Strich As String
+        Dim KeyAscii As Integer = Asc(e.KeyChar)
 
         ' Backspace (8) is let through; every key that is not a digit is set to 0.
         If KeyAscii = 8 Then Exit Sub
@@ -128,6 +129,7 @@ Ende:
             Case Else
                 KeyAscii = 0
         End Select
+        e.KeyChar = Chr(KeyAscii)
 
     End Sub
 
@@ -247,6 +249,11 @@ Ende:
             Else
                 schritte = schritte - 1
                 cbSteps.Text = schritte
+            End If
+
+            If schritte < 2 Then
+                lblErgebnis.Text = " ### ERROR ###"
+                Exit Sub
             End If
 
             ' Abstand berechnen
@@ -395,6 +402,7 @@ Ende:
         unter = CDbl(Replace(txtX0.Text, ".", ","))
         ' A limit outside the plotted range txtIX1 to txtIX2 is not drawn.
         If unter < CDbl(txtIX1.Text) Or unter > CDbl(txtIX2.Text) Then
+            GrafikFreigeben(g, pen)
             Exit Sub
         End If
 
@@ -406,8 +414,10 @@ Ende:
         ' 200. X0max also sets the line height.
         g.DrawLine(pen, CInt(xdiff), 0, CInt(xdiff), X0max)
 
+        GrafikFreigeben(g, pen)
         Exit Sub
 Ende:
+        GrafikFreigeben(g, pen)
         MsgBox("Fehler bei der unteren Integrationsgrenze")
 
     End Sub
@@ -434,6 +444,7 @@ Ende:
         ' limit.
         unter = CDbl(Replace(txtX1.Text, ".", ","))
         If unter < CDbl(txtIX1.Text) Or unter > CDbl(txtIX2.Text) Then
+            GrafikFreigeben(g, pen)
             Exit Sub
         End If
 
@@ -443,10 +454,17 @@ Ende:
 
         g.DrawLine(pen, CInt(xdiff), 0, CInt(xdiff), X0max)
 
+        GrafikFreigeben(g, pen)
         Exit Sub
 Ende:
+        GrafikFreigeben(g, pen)
         MsgBox("Fehler bei der oberen Integrationsgrenze")
 
+    End Sub
+
+    Private Sub GrafikFreigeben(g As Graphics, pen As Pen)
+        If pen IsNot Nothing Then pen.Dispose()
+        If g IsNot Nothing Then g.Dispose()
     End Sub
 
 End Class
