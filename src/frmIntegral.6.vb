@@ -96,31 +96,31 @@ Partial Public Class frmIntegral
     End Sub
     Private Sub btR2G_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btR2G.Click
 
-        ' Radians to degrees: value * 180 / π, so 3,14159… becomes about 180. Empty fields are
-        ' skipped because CDbl cannot convert an empty string.
-        If rbA.Checked And txtPA.Text <> "" Then txtPA.Text = CDbl(txtPA.Text) * 180 / Math.PI
-        If rbB.Checked And txtPB.Text <> "" Then txtPB.Text = CDbl(txtPB.Text) * 180 / Math.PI
-        If rbC.Checked And txtPC.Text <> "" Then txtPC.Text = CDbl(txtPC.Text) * 180 / Math.PI
-        If rbD.Checked And txtPD.Text <> "" Then txtPD.Text = CDbl(txtPD.Text) * 180 / Math.PI
-        If rbF.Checked And txtPF.Text <> "" Then txtPF.Text = CDbl(txtPF.Text) * 180 / Math.PI
-        If rbG.Checked And txtPG.Text <> "" Then txtPG.Text = CDbl(txtPG.Text) * 180 / Math.PI
-        If rbX.Checked And txtX.Text <> "" Then txtX.Text = CDbl(txtX.Text) * 180 / Math.PI
-        If rbOG.Checked And txtX1.Text <> "" Then txtX1.Text = CDbl(txtX1.Text) * 180 / Math.PI
-        If rbUG.Checked And txtX0.Text <> "" Then txtX0.Text = CDbl(txtX0.Text) * 180 / Math.PI
+        ' Radians to degrees: value * 180 / π, so 3,14159… becomes about 180. Empty fields and a
+        ' lone "-" are skipped because CDbl cannot convert them.
+        If rbA.Checked And txtPA.Text <> "" And txtPA.Text <> "-" Then txtPA.Text = CDbl(txtPA.Text) * 180 / Math.PI
+        If rbB.Checked And txtPB.Text <> "" And txtPB.Text <> "-" Then txtPB.Text = CDbl(txtPB.Text) * 180 / Math.PI
+        If rbC.Checked And txtPC.Text <> "" And txtPC.Text <> "-" Then txtPC.Text = CDbl(txtPC.Text) * 180 / Math.PI
+        If rbD.Checked And txtPD.Text <> "" And txtPD.Text <> "-" Then txtPD.Text = CDbl(txtPD.Text) * 180 / Math.PI
+        If rbF.Checked And txtPF.Text <> "" And txtPF.Text <> "-" Then txtPF.Text = CDbl(txtPF.Text) * 180 / Math.PI
+        If rbG.Checked And txtPG.Text <> "" And txtPG.Text <> "-" Then txtPG.Text = CDbl(txtPG.Text) * 180 / Math.PI
+        If rbX.Checked And txtX.Text <> "" And txtX.Text <> "-" Then txtX.Text = CDbl(txtX.Text) * 180 / Math.PI
+        If rbOG.Checked And txtX1.Text <> "" And txtX1.Text <> "-" Then txtX1.Text = CDbl(txtX1.Text) * 180 / Math.PI
+        If rbUG.Checked And txtX0.Text <> "" And txtX0.Text <> "-" Then txtX0.Text = CDbl(txtX0.Text) * 180 / Math.PI
 
     End Sub
     Private Sub btG2R_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btG2R.Click
 
         ' Degrees to radians: value * π / 180, so 90 becomes 1,5707963…
-        If rbA.Checked And txtPA.Text <> "" Then txtPA.Text = CDbl(txtPA.Text) * Math.PI / 180
-        If rbB.Checked And txtPB.Text <> "" Then txtPB.Text = CDbl(txtPB.Text) * Math.PI / 180
-        If rbC.Checked And txtPC.Text <> "" Then txtPC.Text = CDbl(txtPC.Text) * Math.PI / 180
-        If rbD.Checked And txtPD.Text <> "" Then txtPD.Text = CDbl(txtPD.Text) * Math.PI / 180
-        If rbF.Checked And txtPF.Text <> "" Then txtPF.Text = CDbl(txtPF.Text) * Math.PI / 180
-        If rbG.Checked And txtPG.Text <> "" Then txtPG.Text = CDbl(txtPG.Text) * Math.PI / 180
-        If rbX.Checked And txtX.Text <> "" Then txtX.Text = CDbl(txtX.Text) * Math.PI / 180
-        If rbOG.Checked And txtX1.Text <> "" Then txtX1.Text = CDbl(txtX1.Text) * Math.PI / 180
-        If rbUG.Checked And txtX0.Text <> "" Then txtX0.Text = CDbl(txtX0.Text) * Math.PI / 180
+        If rbA.Checked And txtPA.Text <> "" And txtPA.Text <> "-" Then txtPA.Text = CDbl(txtPA.Text) * Math.PI / 180
+        If rbB.Checked And txtPB.Text <> "" And txtPB.Text <> "-" Then txtPB.Text = CDbl(txtPB.Text) * Math.PI / 180
+        If rbC.Checked And txtPC.Text <> "" And txtPC.Text <> "-" Then txtPC.Text = CDbl(txtPC.Text) * Math.PI / 180
+        If rbD.Checked And txtPD.Text <> "" And txtPD.Text <> "-" Then txtPD.Text = CDbl(txtPD.Text) * Math.PI / 180
+        If rbF.Checked And txtPF.Text <> "" And txtPF.Text <> "-" Then txtPF.Text = CDbl(txtPF.Text) * Math.PI / 180
+        If rbG.Checked And txtPG.Text <> "" And txtPG.Text <> "-" Then txtPG.Text = CDbl(txtPG.Text) * Math.PI / 180
+        If rbX.Checked And txtX.Text <> "" And txtX.Text <> "-" Then txtX.Text = CDbl(txtX.Text) * Math.PI / 180
+        If rbOG.Checked And txtX1.Text <> "" And txtX1.Text <> "-" Then txtX1.Text = CDbl(txtX1.Text) * Math.PI / 180
+        If rbUG.Checked And txtX0.Text <> "" And txtX0.Text <> "-" Then txtX0.Text = CDbl(txtX0.Text) * Math.PI / 180
 
     End Sub
 
@@ -283,9 +283,9 @@ Partial Public Class frmIntegral
 
     If txtF.Text = "" Then Exit Sub
 
-    ' InputBox returns an empty string on Cancel. Only Nothing marks a free row, so that empty
-    ' name is still stored.
+    ' InputBox returns an empty string on Cancel, and in that case nothing is stored.
     TextBoxValue = InputBox("Bitte geben Sie einen Namen für die Funktion ein.", "Funktion speichern")
+    If TextBoxValue = "" Then Exit Sub
 
     i = 0
     Do

@@ -173,6 +173,8 @@ Public Class IntegralTests
                    Assert.Equal(180.0, CDbl(f.txtPD.Text), 9)
                    Klick(f.btCD)
                    Assert.Equal("", f.txtPD.Text)
+                   Klick(f.btPM) : Klick(f.btR2G) : Klick(f.btG2R)
+                   Assert.Equal("-", f.txtPD.Text)
                End Sub)
     End Sub
 
@@ -183,6 +185,8 @@ Public Class IntegralTests
                    Dim f = OhneDatei("Functions.txt", modMain.arrFKT, AddressOf Oeffne)
                    Assert.Equal({"oberer Halbkreis mit R=A|SQR((A)*(A)-((X)*(X)))"}, File.ReadAllLines(Datei))
                    f.txtF.Text = "EXP((X))"
+                   Dialog(Sub() Klick(f.btFKTStore), AddressOf Abbrechen)
+                   Assert.Equal(1, File.ReadAllLines(Datei).Length)
                    Dialog(Sub() Klick(f.btFKTStore), Eingabe("e hoch x"))
                    Assert.Equal("e hoch x|EXP((X))", File.ReadAllLines(Datei)(1))
                    f.txtF.Text = ""
