@@ -91,11 +91,13 @@ Partial Public Class frmKurvendiskussion
                 Funktion2_y1 = ScriptEngine.Eval(Hilfstext2)
 
                 ' Error 5 skips only this segment, so gaps appear where the function is undefined.
-                ' Any other error except 91 leaves the loop, and the segments already drawn stay
+                ' Any other error leaves the loop, and the segments already drawn stay
                 ' on screen.
                 If Err.Number = 5 Then
                     GoTo LoopNummer1F3 'Dann fängt die nächste Berechnung an
-                ElseIf Err.Number > 0 And Err.Number <> 91 Then
+                ElseIf Err.Number > 0 Then
+                    FunktionZeichnen.Dispose()
+                    Zeichenstift.Dispose()
                     GoTo FehlerBerechnungF3
                 End If
 
@@ -129,6 +131,8 @@ LoopNummer1F3:
                 Err.Number = 0
 
             Next x
+            FunktionZeichnen.Dispose()
+            Zeichenstift.Dispose()
         End If
         ' Keeps the normal path from running into the error label.
         Exit Sub
@@ -204,7 +208,9 @@ FehlerBerechnungF3:
 
                 If Err.Number = 5 Then
                     GoTo LoopNummer1F4 'Dann fängt die nächste Berechnung an
-                ElseIf Err.Number > 0 And Err.Number <> 91 Then
+                ElseIf Err.Number > 0 Then
+                    FunktionZeichnen.Dispose()
+                    Zeichenstift.Dispose()
                     GoTo FehlerBerechnungF4
                 End If
 
@@ -225,6 +231,8 @@ LoopNummer1F4:
                 Err.Number = 0
 
             Next x
+            FunktionZeichnen.Dispose()
+            Zeichenstift.Dispose()
         End If
         Exit Sub
 
@@ -296,7 +304,9 @@ FehlerBerechnungF4:
 
                 If Err.Number = 5 Then
                     GoTo LoopNummer1F5 'Dann fängt die nächste Berechnung an
-                ElseIf Err.Number > 0 And Err.Number <> 91 Then
+                ElseIf Err.Number > 0 Then
+                    FunktionZeichnen.Dispose()
+                    Zeichenstift.Dispose()
                     GoTo FehlerBerechnungF5
                 End If
 
@@ -318,6 +328,8 @@ LoopNummer1F5:
                 Err.Number = 0
 
             Next x
+            FunktionZeichnen.Dispose()
+            Zeichenstift.Dispose()
         End If
         Exit Sub
 
