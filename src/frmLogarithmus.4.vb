@@ -270,7 +270,7 @@ Partial Public Class frmLogarithmus
                         Zeichnung.DrawLine(myPen, 0, 150.15F, 429, 150.15F)
                         Zeichnung.DrawLine(myPen, 0, 128.7F, 429, 128.7F)
                         Zeichnung.DrawLine(myPen, 0, 107.25F, 429, 107.25F)
-                        Zeichnung.DrawLine(myPen, 0, 85.68F, 429, 85.68F)
+                        Zeichnung.DrawLine(myPen, 0, 85.8F, 429, 85.8F)
                         Zeichnung.DrawLine(myPen, 0, 64.35F, 429, 64.35F)
                         Zeichnung.DrawLine(myPen, 0, 42.9F, 429, 42.9F)
                         Zeichnung.DrawLine(myPen, 0, 21.45F, 429, 21.45F)
@@ -295,7 +295,7 @@ Partial Public Class frmLogarithmus
                         Zeichnung.DrawLine(myPen, 0, 257.4F, 429, 257.4F)
                         Zeichnung.DrawLine(myPen, 0, 171.6F, 429, 171.6F)
                         Zeichnung.DrawLine(myPen, 0, 128.7F, 429, 128.7F)
-                        Zeichnung.DrawLine(myPen, 0, 85.68F, 429, 85.68F)
+                        Zeichnung.DrawLine(myPen, 0, 85.8F, 429, 85.8F)
                         Zeichnung.DrawLine(myPen, 0, 42.9F, 429, 42.9F)
                         myPen.Width = 3
                         Zeichnung.DrawLine(myPen, 0, 214.5F, 429, 214.5F)
@@ -1531,11 +1531,15 @@ Partial Public Class frmLogarithmus
                 lblYmax.Text = ""
                 ' Leaving here skips Lagefehler, so XminXmaxYminYmax is not called for an unknown
                 ' scale. dXmin, dXmax and bXlog keep the values just set.
+                myPen.Dispose()
+                Zeichnung.Dispose()
                 Exit Sub
         End Select
 ' Execution reaches this label in two ways: through On Error, and by falling through after any
 ' recognised scale. So the call below runs after a normal draw as well as after a failed one.
 Lagefehler:
         Call XminXmaxYminYmax()
+        myPen.Dispose()
+        Zeichnung.Dispose()
     End Sub
 End Class
