@@ -277,7 +277,7 @@ lblBG_MouseDown_Err:
         Dim strMeldung As String
         strMeldung = Formeltest(strEingabePruefung, Muster)
 
-        If strMeldung <> "OK" Then lblErgebnis.Text = strMeldung : txtFKT1.Focus() : Exit Sub
+        If strMeldung <> "OK" Then lblErgebnis.Text = strMeldung : txtF.Focus() : Exit Sub
 
         ' This runs only after Formeltest has returned "OK" on the same text.
         strEingabe = MultiplikationszeichenEinfuegen(strEingabe)
@@ -492,6 +492,10 @@ Kalkulieren_Err:
                 ffn2 = Replace(strEingabePruefung, "(X)", "(" & y2 & ")")
                 POne = uMobj.Eval(ffn1)
                 PTwo = uMobj.Eval(ffn2)
+                If Err.Number <> 0 And Err.Number <> 5 Then
+                    On Error GoTo F1_Err
+                    Err.Raise(Err.Number)
+                End If
 
                 ' Error 5 from either evaluation skips this segment. The reset below clears it so
                 ' it does not carry over to the next step.
@@ -530,6 +534,8 @@ Kalkulieren_Err:
         lblWarten.Visible = False
 
 F1_End:
+        If pen2 IsNot Nothing Then pen2.Dispose()
+        If gr IsNot Nothing Then gr.Dispose()
         Exit Sub
 
 F1_Err:
