@@ -163,10 +163,10 @@ Partial Public Class frmLogarithmus
                 yyFunktion = Replace(txtFX, "(X)", "(" & sX2 & ")")
                 ' Funktionswerte ermitteln
                 Y1 = CDbl(scScriptCTRL.Eval(xxFunktion))
-                ' An error number 5 from either Eval skips this column without drawing.
+                ' Any error number from either Eval skips this column without drawing.
                 Y2 = CDbl(scScriptCTRL.Eval(yyFunktion))
                 ' Welche Sache hat Rueckgabewert 5 ?
-                If Err.Number = 5 Then GoTo SKIP1
+                If Err.Number <> 0 Then GoTo SKIP1
                 ' Ist der Funktionswert unterhalb yMin oder groesser yMax, oder ist er gleich yMin oder yMax
                 If Y1 <= dYmax And Y1 >= dYmin Then
                     ' Ja
@@ -194,6 +194,7 @@ SKIP1:
                 ' Clearing Err here stops an error in one column from skipping every later column.
                 bFehler = 0 : Err.Number = 0
             Next
+            P.Dispose() : G.Dispose()
         End If
         ' This is also reached when the formula is empty, so the wait label is hidden on every
         ' normal path.
@@ -355,7 +356,7 @@ FEHLER:
                 Y1 = CDbl(scScriptCTRL.Eval(xxFunktion))
                 Y2 = CDbl(scScriptCTRL.Eval(yyFunktion))
                 ' Welche Sache hat Rueckgabewert 5 ?
-                If Err.Number = 5 Then GoTo SKIP1
+                If Err.Number <> 0 Then GoTo SKIP1
                 ' Ist der Funktionswert unterhalb yMin oder groesser yMax, oder ist er gleich yMin oder yMax
                 If Y1 <= dYmax And Y1 >= dYmin Then
                     ' Ja
@@ -373,6 +374,7 @@ FEHLER:
 SKIP1:
                 bFehler = 0 : Err.Number = 0
             Next
+            P.Dispose() : G.Dispose()
         End If
         lblWarten.Visible = False
 
@@ -533,7 +535,7 @@ FEHLER:
                 Y1 = CDbl(scScriptCTRL.Eval(xxFunktion))
                 Y2 = CDbl(scScriptCTRL.Eval(yyFunktion))
                 ' Welche Sache hat Rueckgabewert 5 ?
-                If Err.Number = 5 Then GoTo SKIP1
+                If Err.Number <> 0 Then GoTo SKIP1
                 ' Ist der Funktionswert unterhalb yMin oder groesser yMax, oder ist er gleich yMin oder yMax
                 If Y1 <= dYmax And Y1 >= dYmin Then
                     ' Ja
@@ -551,6 +553,7 @@ FEHLER:
 SKIP1:
                 bFehler = 0 : Err.Number = 0
             Next
+            P.Dispose() : G.Dispose()
         End If
         lblWarten.Visible = False
 
