@@ -157,10 +157,10 @@ Partial Public Class frmLogarithmus
                 dY1 = sc.Eval(xx)
                 dY2 = sc.Eval(yy)
 
-                ' Error 5 (invalid procedure call or argument, for example SQR of a negative
-                ' number or LOG of zero) skips only this segment. The curve goes on at the next
-                ' column.
-                If Err.Number = 5 Then
+                ' Any error, such as error 5 (invalid procedure call or argument, for example SQR of
+                ' a negative number or LOG of zero), skips only this segment. The curve goes on at
+                ' the next column.
+                If Err.Number <> 0 Then
                 Else
                     ' Only dY1 is tested against the Y range, so a segment is drawn when its left
                     ' end lies inside the chart.
@@ -191,6 +191,8 @@ Partial Public Class frmLogarithmus
                 ' the next one.
                 Err.Number = 0
             Next zug
+            BG.Dispose()
+            pen.Dispose()
         End If
         ' This line is also reached when the formula field is empty, so the waiting label is
         ' always hidden.
@@ -328,7 +330,7 @@ Partial Public Class frmLogarithmus
                 dY1 = sc.Eval(xx)
                 dY2 = sc.Eval(yy)
 
-                If Err.Number = 5 Then
+                If Err.Number <> 0 Then
                 Else
                     If dY1 <= dYmax And dY1 >= dYmin Then
                         If bYlog = 0 Then
@@ -347,6 +349,8 @@ Partial Public Class frmLogarithmus
                 i = 0
                 Err.Number = 0
             Next zug
+            BG.Dispose()
+            pen.Dispose()
         End If
         lblWarten.Visible = False
         Exit Sub
