@@ -147,6 +147,13 @@ Partial Public Class frmParameter
                 z1t = z3t * (-1)
             End If
 
+            If z3t = 0 Then
+                grStift.Dispose()
+                grN.Dispose()
+                lblWarten.Visible = False
+                Exit Sub
+            End If
+
             ' The step is z3t/interval, e.g. 6.283/100 = 0.0628. In the unchecked case the range
             ' is twice z3t, so it takes twice as many segments.
             For z2t = z1t To z3t Step z3t / zeicheneinwert
@@ -208,11 +215,12 @@ Partial Public Class frmParameter
                                     ' Maps x from IX1..IX2 onto 0..X0max pixels; with -10..10 and
                                     ' X0max=400, x=0 lands at 200.
                                     psysx = neaz5x + ((z3x - txtIX1.Text) / (txtIX2.Text - txtIX1.Text)) * X0max
-                                    psysx2 = neaz5y + ((z4x + ((txtIX2.Text - txtIX1.Text) / zeicheneinwert) - txtIX1.Text) / (txtIX2.Text - txtIX1.Text)) * X0max
+                                    psysx2 = neaz5y + ((z4x - txtIX1.Text) / (txtIX2.Text - txtIX1.Text)) * X0max
                                     ' Screen y grows downward, hence the subtraction from Y0. Both
                                     ' axes scale by X0max.
                                     psysy = Y0 - z3y * X0max / (txtIY2.Text - txtIY1.Text)
                                     psysy2 = Y0 - z4y * X0max / (txtIY2.Text - txtIY1.Text)
+                                    If Err.Number > 0 Then GoTo err1
                                     ' Only the start point is tested against the plot height.
                                     If psysy > 0 And psysy < X0max Then
                                         grN.DrawLine(grStift, CInt(psysx), CInt(psysy), CInt(psysx2), CInt(psysy2))
@@ -233,12 +241,18 @@ Partial Public Class frmParameter
 
             Next 'z2t
 
+            grStift.Dispose()
+            grN.Dispose()
+
         End If
         ' Also reached when either formula is empty, and nothing is drawn then.
         lblWarten.Visible = False
         Exit Sub
 
 err1:
+
+        grStift.Dispose()
+        grN.Dispose()
 
         If errZ4x = 1 Then
             MsgBox("Fehler im X-Teil der 3. Funktion" & vbCrLf & Err.Number, MsgBoxStyle.Critical)
