@@ -105,7 +105,7 @@ Partial Public Class frmParameter
 
         Exit Sub
 Fehler:
-
+        If sr IsNot Nothing Then sr.Close()
     End Sub
 
     Private Sub frmParameter_Resize(sender As Object, e As System.EventArgs) Handles Me.Resize
@@ -221,7 +221,7 @@ Fehler:
         ' Any empty range field skips drawing without a message. Non-numeric text makes CType fail
         ' and jumps to Fehler.
         If txtIX1.Text = "" Or txtIX2.Text = "" Or txtIY1.Text = "" Or txtIY2.Text = "" Then
-            Exit Sub
+            GoTo Fehler
         Else
             X0PX = CType(txtIX1.Text, Double)
             X2PX = CType(txtIX2.Text, Double)
@@ -230,11 +230,11 @@ Fehler:
         End If
         If X0PX >= X2PX Then
             MsgBox("Der linke Wert des Def.-Bereichs darf nicht größer oder gleich dem rechten Wert sein!", MsgBoxStyle.Critical)
-            Exit Sub
+            GoTo Fehler
         End If
         If Y0PX >= Y2PX Then
             MsgBox("Der linke Wert des Werte-Bereichs darf nicht größer oder gleich dem rechten Wert sein!", MsgBoxStyle.Critical)
-            Exit Sub
+            GoTo Fehler
         End If
         Stift.Width = 2
         Stift.Color = lblFHA.BackColor
@@ -254,7 +254,8 @@ Fehler:
             g.DrawLine(Stift, X0, 0, X0, X0max)
         End If
 
-        Exit Sub
 Fehler:
+        Stift.Dispose()
+        g.Dispose()
     End Sub
 End Class
