@@ -434,9 +434,9 @@ Partial Public Class frmLogarithmus
         ' An empty formula is never stored.
         If txtF.Text = "" Then Exit Sub
 
-        ' InputBox returns an empty string on Cancel, and that still occupies a slot, because only
-        ' Nothing marks a slot as free.
+        ' InputBox returns an empty string on Cancel, and in that case nothing is stored.
         sBez = InputBox("Bitte geben Sie einen Namen für die Funktion ein.", "Funktion speichern")
+        If sBez = "" Then Exit Sub
 
         ' Takes the first free slot among 0 to 300. If none is free, the loop runs out and nothing
         ' is stored.

@@ -350,6 +350,7 @@ Partial Public Class frmParameter
         End If
 
         Eingabe = InputBox("Bitte geben Sie einen Namen für die Funktion ein.", "Funktion speichern")
+        If Eingabe = "" Then Exit Sub
 
         i = 0
         Do

@@ -197,6 +197,8 @@ Public Class LogarithmusTests
                    Assert.Equal({"oberer Halbkreis mit R=A|SQR((A)*(A)-((X)*(X)))", "unterer Halbkreis mit R=A|-SQR((A)*(A)-((X)*(X)))"}, File.ReadAllLines(Datei))
                    Assert.Equal(2, f.cbFunktionen.Items.Count)
                    f.txtF.Text = "(X)^3"
+                   Dialog(Sub() Klick(f.btFKTStore), AddressOf Abbrechen)
+                   Assert.Equal(2, File.ReadAllLines(Datei).Length)
                    Dialog(Sub() Klick(f.btFKTStore), Eingabe("Kubik"))
                    Assert.Equal("Kubik|(X)^3", File.ReadAllLines(Datei)(2))
                    f.txtF.Text = ""

@@ -222,6 +222,8 @@ Public Class ParameterTests
                    Assert.StartsWith("Epizykloide mit R=A, r = B, a = C; y-Anteil|", Zeilen(1))
                    Assert.Equal(2, f.cbFunktionenP.Items.Count)
                    f.txtF.Text = "(T)^2"
+                   Dialog(Sub() Klick(f.cbSpeichernP), AddressOf Abbrechen)
+                   Assert.Equal(2, File.ReadAllLines(Datei).Length)
                    Dialog(Sub() Klick(f.cbSpeichernP), Eingabe("Quadrat"))
                    Assert.Equal("Quadrat|(T)^2", File.ReadAllLines(Datei)(2))
                    Assert.Equal("3|Quadrat", f.cbFunktionenP.Items(2))
