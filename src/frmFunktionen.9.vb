@@ -85,30 +85,30 @@ Partial Public Class frmFunktionen
 
     ''' <summary>
     ''' Converts radians to degrees as degrees = radians * 180 / PI, so 1 becomes about 57,2958.
-    ''' Empty boxes are skipped because converting "" to a number raises an error.
+    ''' Empty boxes and a lone "-" are skipped because converting them to a number raises an error.
     ''' </summary>
     Private Sub btR2G_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btR2G.Click
-        If rbA.Checked = True And txtPA.Text <> "" Then txtPA.Text = txtPA.Text * 180 / PI
-        If rbB.Checked = True And txtPB.Text <> "" Then txtPB.Text = txtPB.Text * 180 / PI
-        If rbC.Checked = True And txtPC.Text <> "" Then txtPC.Text = txtPC.Text * 180 / PI
-        If rbD.Checked = True And txtPD.Text <> "" Then txtPD.Text = txtPD.Text * 180 / PI
-        If rbF.Checked = True And txtPF.Text <> "" Then txtPF.Text = txtPF.Text * 180 / PI
-        If rbG.Checked = True And txtPG.Text <> "" Then txtPG.Text = txtPG.Text * 180 / PI
-        If rbX.Checked = True And txtX.Text <> "" Then txtX.Text = txtX.Text * 180 / PI
+        If rbA.Checked = True And txtPA.Text <> "" And txtPA.Text <> "-" Then txtPA.Text = txtPA.Text * 180 / PI
+        If rbB.Checked = True And txtPB.Text <> "" And txtPB.Text <> "-" Then txtPB.Text = txtPB.Text * 180 / PI
+        If rbC.Checked = True And txtPC.Text <> "" And txtPC.Text <> "-" Then txtPC.Text = txtPC.Text * 180 / PI
+        If rbD.Checked = True And txtPD.Text <> "" And txtPD.Text <> "-" Then txtPD.Text = txtPD.Text * 180 / PI
+        If rbF.Checked = True And txtPF.Text <> "" And txtPF.Text <> "-" Then txtPF.Text = txtPF.Text * 180 / PI
+        If rbG.Checked = True And txtPG.Text <> "" And txtPG.Text <> "-" Then txtPG.Text = txtPG.Text * 180 / PI
+        If rbX.Checked = True And txtX.Text <> "" And txtX.Text <> "-" Then txtX.Text = txtX.Text * 180 / PI
     End Sub
 
     ''' <summary>
     ''' Converts degrees to radians as radians = degrees * PI / 180, so 90 becomes about 1,5708.
-    ''' Empty boxes are skipped for the same reason.
+    ''' Empty boxes and a lone "-" are skipped for the same reason.
     ''' </summary>
     Private Sub btG2R_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btG2R.Click
-        If rbA.Checked = True And txtPA.Text <> "" Then txtPA.Text = txtPA.Text * PI / 180
-        If rbB.Checked = True And txtPB.Text <> "" Then txtPB.Text = txtPB.Text * PI / 180
-        If rbC.Checked = True And txtPC.Text <> "" Then txtPC.Text = txtPC.Text * PI / 180
-        If rbD.Checked = True And txtPD.Text <> "" Then txtPD.Text = txtPD.Text * PI / 180
-        If rbF.Checked = True And txtPF.Text <> "" Then txtPF.Text = txtPF.Text * PI / 180
-        If rbG.Checked = True And txtPG.Text <> "" Then txtPG.Text = txtPG.Text * PI / 180
-        If rbX.Checked = True And txtX.Text <> "" Then txtX.Text = txtX.Text * PI / 180
+        If rbA.Checked = True And txtPA.Text <> "" And txtPA.Text <> "-" Then txtPA.Text = txtPA.Text * PI / 180
+        If rbB.Checked = True And txtPB.Text <> "" And txtPB.Text <> "-" Then txtPB.Text = txtPB.Text * PI / 180
+        If rbC.Checked = True And txtPC.Text <> "" And txtPC.Text <> "-" Then txtPC.Text = txtPC.Text * PI / 180
+        If rbD.Checked = True And txtPD.Text <> "" And txtPD.Text <> "-" Then txtPD.Text = txtPD.Text * PI / 180
+        If rbF.Checked = True And txtPF.Text <> "" And txtPF.Text <> "-" Then txtPF.Text = txtPF.Text * PI / 180
+        If rbG.Checked = True And txtPG.Text <> "" And txtPG.Text <> "-" Then txtPG.Text = txtPG.Text * PI / 180
+        If rbX.Checked = True And txtX.Text <> "" And txtX.Text <> "-" Then txtX.Text = txtX.Text * PI / 180
     End Sub
 
     ''' <summary>

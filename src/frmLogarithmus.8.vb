@@ -272,25 +272,25 @@ Partial Public Class frmLogarithmus
     ''' becomes about 57,2957795130823. The string is converted through the current culture.
     ''' </summary>
     Private Sub btR2G_Click(sender As Object, e As EventArgs) Handles btR2G.Click
-        If rbA.Checked = True And txtPA.Text <> "" Then
+        If rbA.Checked = True And txtPA.Text <> "" And txtPA.Text <> "-" Then
             txtPA.Text = txtPA.Text * 180 / Math.PI
         End If
-        If rbB.Checked = True And txtPB.Text <> "" Then
+        If rbB.Checked = True And txtPB.Text <> "" And txtPB.Text <> "-" Then
             txtPB.Text = txtPB.Text * 180 / Math.PI
         End If
-        If rbC.Checked = True And txtPC.Text <> "" Then
+        If rbC.Checked = True And txtPC.Text <> "" And txtPC.Text <> "-" Then
             txtPC.Text = txtPC.Text * 180 / Math.PI
         End If
-        If rbD.Checked = True And txtPD.Text <> "" Then
+        If rbD.Checked = True And txtPD.Text <> "" And txtPD.Text <> "-" Then
             txtPD.Text = txtPD.Text * 180 / Math.PI
         End If
-        If rbF.Checked = True And txtPF.Text <> "" Then
+        If rbF.Checked = True And txtPF.Text <> "" And txtPF.Text <> "-" Then
             txtPF.Text = txtPF.Text * 180 / Math.PI
         End If
-        If rbG.Checked = True And txtPG.Text <> "" Then
+        If rbG.Checked = True And txtPG.Text <> "" And txtPG.Text <> "-" Then
             txtPG.Text = txtPG.Text * 180 / Math.PI
         End If
-        If rbX.Checked = True And txtX.Text <> "" Then
+        If rbX.Checked = True And txtX.Text <> "" And txtX.Text <> "-" Then
             txtX.Text = txtX.Text * 180 / Math.PI
         End If
     End Sub
@@ -299,25 +299,25 @@ Partial Public Class frmLogarithmus
     ''' becomes about 3,14159265358979.
     ''' </summary>
     Private Sub btG2R_Click(sender As Object, e As EventArgs) Handles btG2R.Click
-        If rbA.Checked = True And txtPA.Text <> "" Then
+        If rbA.Checked = True And txtPA.Text <> "" And txtPA.Text <> "-" Then
             txtPA.Text = txtPA.Text * Math.PI / 180
         End If
-        If rbB.Checked = True And txtPB.Text <> "" Then
+        If rbB.Checked = True And txtPB.Text <> "" And txtPB.Text <> "-" Then
             txtPB.Text = txtPB.Text * Math.PI / 180
         End If
-        If rbC.Checked = True And txtPC.Text <> "" Then
+        If rbC.Checked = True And txtPC.Text <> "" And txtPC.Text <> "-" Then
             txtPC.Text = txtPC.Text * Math.PI / 180
         End If
-        If rbD.Checked = True And txtPD.Text <> "" Then
+        If rbD.Checked = True And txtPD.Text <> "" And txtPD.Text <> "-" Then
             txtPD.Text = txtPD.Text * Math.PI / 180
         End If
-        If rbF.Checked = True And txtPF.Text <> "" Then
+        If rbF.Checked = True And txtPF.Text <> "" And txtPF.Text <> "-" Then
             txtPF.Text = txtPF.Text * Math.PI / 180
         End If
-        If rbG.Checked = True And txtPG.Text <> "" Then
+        If rbG.Checked = True And txtPG.Text <> "" And txtPG.Text <> "-" Then
             txtPG.Text = txtPG.Text * Math.PI / 180
         End If
-        If rbX.Checked = True And txtX.Text <> "" Then
+        If rbX.Checked = True And txtX.Text <> "" And txtX.Text <> "-" Then
             txtX.Text = txtX.Text * Math.PI / 180
         End If
     End Sub

@@ -190,6 +190,10 @@ Public Class FunktionenFxTests
                    f.txtPA.Text = "1"
                    Klick(f.btR2G)
                    Assert.Equal("57,2957795130823", f.txtPA.Text)
+                   ' A lone minus from ± on an empty field is left as it is.
+                   f.txtPA.Text = ""
+                   Klick(f.btPM) : Klick(f.btR2G) : Klick(f.btG2R)
+                   Assert.Equal("-", f.txtPA.Text)
                End Sub)
     End Sub
 

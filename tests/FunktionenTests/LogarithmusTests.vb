@@ -176,6 +176,8 @@ Public Class LogarithmusTests
                    Assert.Equal(CStr(Math.PI / 2), f.txtX.Text)
                    Klick(f.btCX)
                    Assert.Equal("", f.txtX.Text)
+                   Klick(f.btPM) : Klick(f.btR2G) : Klick(f.btG2R)
+                   Assert.Equal("-", f.txtX.Text)
                    f.rbA.Checked = True
                End Sub)
     End Sub
