@@ -93,8 +93,8 @@ Partial Public Class frmIntegral
         ' Errorhandling
         '//////////////////////////////////////////
 Ende:
-        ' Error 91 is reported as a registration problem of msscript.ocx, not as a formula error.
-        If Err.Number = 91 Then
+        ' Error 429 is reported as a registration problem of msscript.ocx, not as a formula error.
+        If Err.Number = 429 Then
             MsgBox("Fehler bei der Registrierung von msscript.ocx" & vbCrLf & Err.Number)
         Else
             lblErgebnis.Text = "ERROR"

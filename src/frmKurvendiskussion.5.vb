@@ -189,7 +189,7 @@ Fehler:
         Rueckgabe = Formeltest(sFormel, Muster)
         If Rueckgabe <> "OK" Then
             lblErgebnis.Text = Rueckgabe
-            txtFKT1.Focus()
+            txtF.Focus()
             Exit Sub
         End If
 
@@ -211,8 +211,8 @@ Fehler:
         Exit Sub
 
 Fehler:
-        ' Error 91 here is taken to mean the script control could not be created.
-        If Err.Number = 91 Then
+        ' Error 429 here is taken to mean the script control could not be created.
+        If Err.Number = 429 Then
             MsgBox("Fehler bei der Registrierung von msscript.ocx" & vbNewLine & Err.Number)
         Else
             lblErgebnis.Text = "ERROR"
@@ -391,9 +391,9 @@ Fehler:
                 FY2 = msc.Eval(sFormel1)
 
                 ' Error 5 (invalid procedure call or argument) skips just this point. Any other
-                ' error except 91 ends the plot through Fehler.
+                ' error ends the plot through Fehler.
                 If Err.Number <> 5 Then
-                    If Err.Number > 0 And Err.Number <> 91 Then GoTo Fehler
+                    If Err.Number > 0 Then GoTo Fehler
                     If FY1 < txtIY2.Text And FY1 > txtIY1.Text Then
                         CX1 = 0 + (z - txtIX1.Text) / (txtIX2.Text - txtIX1.Text) * X0max
                         CX2 = 0 + (z + (txtIX2.Text - txtIX1.Text) / Intervall - txtIX1.Text) / (txtIX2.Text - txtIX1.Text) * X0max

@@ -321,9 +321,9 @@ Kalkulieren_End:
 
 Kalkulieren_Err:
 
-        ' Error 91 is taken as a sign that the script control could not be created. Every other
+        ' Error 429 is taken as a sign that the script control could not be created. Every other
         ' error shows "ERROR" in the result box.
-        If Err.Number = 91 Then
+        If Err.Number = 429 Then
             MsgBox("Fehler bei der Registrierung von msscript.ocx" & vbCrLf & CStr(Err.Number))
         Else
             lblErgebnis.Text = "ERROR"
