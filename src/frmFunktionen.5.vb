@@ -337,6 +337,13 @@ btGleich_Click_Error:
         ' numbers in the current culture's format.
         stepXF = CDbl((txtIX2.Text - txtIX1.Text) / intAnzahlIntervalle)
 
+        If stepXF = 0 Then
+            myPen.Dispose()
+            objGr.Dispose()
+            lblWarten.Visible = False
+            Exit Sub
+        End If
+
         ' Each step draws one segment from fNX to fNX + step. For example, range -10..10 with 200
         ' intervals gives step 0.1.
         For fNX = ix1 To ix2 Step stepXF

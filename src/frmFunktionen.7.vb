@@ -103,6 +103,13 @@ Partial Public Class frmFunktionen
 
 			anzahl = Me.txtIntervall.Text
 
+			If CDbl(Me.txtIX2.Text) = CDbl(Me.txtIX1.Text) Then
+				p.Dispose()
+				gr.Dispose()
+				lblWarten.Visible = False
+				Exit Sub
+			End If
+
 			' The interval is cut into anzahl segments: IX1 = -5, IX2 = 5, anzahl = 100 gives step
 			' 0.1, and each segment runs from x to x + step.
 			For x = CDbl(Me.txtIX1.Text) To CDbl(Me.txtIX2.Text) Step (CDbl(Me.txtIX2.Text) - CDbl(Me.txtIX1.Text)) / anzahl
@@ -273,6 +280,13 @@ ERROR1:
 			p.Color = Me.lblF5.BackColor
 
 			anzahl = Me.txtIntervall.Text
+
+			If CDbl(Me.txtIX2.Text) = CDbl(Me.txtIX1.Text) Then
+				p.Dispose()
+				gr.Dispose()
+				lblWarten.Visible = False
+				Exit Sub
+			End If
 
 			For x = CDbl(Me.txtIX1.Text) To CDbl(Me.txtIX2.Text) Step (CDbl(Me.txtIX2.Text) - CDbl(Me.txtIX1.Text)) / anzahl
 				s1 = Replace(x, ",", ".")

@@ -117,6 +117,12 @@ Partial Public Class frmFunktionen
             ' for this graph.
             stift.Color = lblF6.BackColor
             AnzahlIntervalle = CInt(txtIntervall.Text)
+            If CDbl(txtIX2.Text) = CDbl(txtIX1.Text) Then
+                stift.Dispose()
+                g.Dispose()
+                lblWarten.Visible = False
+                Exit Sub
+            End If
             ' The interval is split into AnzahlIntervalle steps. Each pass evaluates X and X +
             ' step and joins the two points with one line. Example: IX1 = -5, IX2 = 5, 100
             ' intervals gives a step of 0.1. If IX2 < IX1 the step is negative and the loop runs

@@ -60,7 +60,8 @@ Friend Module Ui
                                       Fertig.Set()
                                   End Try
                               End Sub))
-            Fertig.Wait()
+            ' A step that never ends fails the test instead of holding up the run.
+            If Not Fertig.Wait(TimeSpan.FromMinutes(2)) Then Throw New TimeoutException("Der Schritt endet nicht.")
         End Using
         If Fehler IsNot Nothing Then Throw New Exception(Fehler.Message, Fehler)
         If Unerwartet IsNot Nothing Then Throw New Exception("Unerwartetes Fenster: " & Unerwartet)
@@ -163,8 +164,8 @@ Friend Module Ui
     End Function
 
     ''' <summary>
-    ''' Answers the next modal dialog (message box, input box, colour dialog) while the action
-    ''' runs: Antwort gets the dialog's form and closes it. Returns the texts that the dialog showed.
+    ''' Answers each modal dialog (message box, input box, colour dialog) while the action runs:
+    ''' Antwort gets the dialog's form and closes it. Returns the texts that the first dialog showed.
     ''' </summary>
     Public Function Dialog(ByVal Aktion As Action, ByVal Antwort As Action(Of Form)) As String
         Dim Texte As String = Nothing
@@ -173,8 +174,7 @@ Friend Module Ui
         AddHandler t.Tick, Sub()
                                Dim d = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) Not Vorher.Contains(f) AndAlso f.Modal)
                                If d Is Nothing Then Exit Sub
-                               t.Stop()
-                               Texte = d.Text & "|" & String.Join("|", Beschriftungen(d))
+                               If Texte Is Nothing Then Texte = d.Text & "|" & String.Join("|", Beschriftungen(d))
                                Antwort(d)
                            End Sub
         t.Start()
