@@ -138,6 +138,13 @@ Partial Public Class frmIntegral
             intervall = txtIntervall.Text
 
 
+            If txtIX2.Text - txtIX1.Text = 0 Then
+                g.Dispose()
+                myPen.Dispose()
+                lblWarten.Visible = False
+                Exit Sub
+            End If
+
             ' The step is (IX2 - IX1) / intervall. For example, IX1 = -10, IX2 = 10 and intervall
             ' = 200 give a step of 0.1 and sample points -10, -9.9, …, 10.
             For X = txtIX1.Text To txtIX2.Text Step (txtIX2.Text - txtIX1.Text) / intervall

@@ -277,6 +277,12 @@ Fehler:
 
             Intervall = txtIntervall.Text
 
+            If txtIX2.Text - txtIX1.Text = 0 Then
+                gr.Dispose()
+                stift.Dispose()
+                Exit Sub
+            End If
+
             ' The step is (X2-X1)/Intervall. For -10 to 10 with Intervall 200 the step is 0.1, and
             ' each pass draws one segment from z to z+step.
             For z = txtIX1.Text To txtIX2.Text Step (txtIX2.Text - txtIX1.Text) / Intervall
@@ -376,6 +382,12 @@ Fehler:
             Dim z As Double
 
             Intervall = txtIntervall.Text
+
+            If txtIX2.Text - txtIX1.Text = 0 Then
+                gr.Dispose()
+                stift.Dispose()
+                Exit Sub
+            End If
 
             For z = txtIX1.Text To txtIX2.Text Step (txtIX2.Text - txtIX1.Text) / Intervall
 

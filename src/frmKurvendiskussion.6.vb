@@ -64,6 +64,12 @@ Partial Public Class frmKurvendiskussion
             ' X1 = -5, X2 = 5 and Anzahl = 100 give a step of 0.1.
             Dim Anzahl As Integer = txtIntervall.Text
 
+            If txtIX2.Text - txtIX1.Text = 0 Then
+                FunktionZeichnen.Dispose()
+                Zeichenstift.Dispose()
+                Exit Sub
+            End If
+
             ' The bounds and step are read once from the combo texts as Double. The step and the
             ' pixel scale below both divide by Anzahl and by X2 - X1, so those must be non-zero.
             ' Summing a step like 0.1 builds up rounding, so the last sample may land just short
@@ -193,6 +199,12 @@ FehlerBerechnungF3:
             Zeichenstift.Color = lblF4.BackColor
             Dim Anzahl As Integer = txtIntervall.Text
 
+            If txtIX2.Text - txtIX1.Text = 0 Then
+                FunktionZeichnen.Dispose()
+                Zeichenstift.Dispose()
+                Exit Sub
+            End If
+
             For x As Double = txtIX1.Text To txtIX2.Text Step (txtIX2.Text - txtIX1.Text) / Anzahl
                 'Test, ob Fehler bei den Berechnungen entsteht, z.B. Wurzel (-1) o. LOG(0)
                 'Dadurch wird die gesamte Berechnung nicht gestoppt!
@@ -288,6 +300,12 @@ FehlerBerechnungF4:
             Zeichenstift.Width = CInt(txtStrich.Text)
             Zeichenstift.Color = lblF5.BackColor
             Dim Anzahl As Integer = txtIntervall.Text
+
+            If txtIX2.Text - txtIX1.Text = 0 Then
+                FunktionZeichnen.Dispose()
+                Zeichenstift.Dispose()
+                Exit Sub
+            End If
 
             For x As Double = txtIX1.Text To txtIX2.Text Step (txtIX2.Text - txtIX1.Text) / Anzahl
                 'Test, ob Fehler bei den Berechnungen entsteht, z.B. Wurzel (-1) o. LOG(0)

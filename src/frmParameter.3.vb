@@ -122,6 +122,13 @@ Partial Public Class frmParameter
                 x01 = Z2 * -1
             End If
 
+            If Z2 = 0 Then
+                gr.Dispose()
+                stift.Dispose()
+                lblWarten.Visible = False
+                Exit Sub
+            End If
+
             Dim i As Double
             For i = x01 To Z2 Step Z2 / intervall
 

@@ -159,6 +159,13 @@ Partial Public Class frmParameter
                 t = w * -1
             End If
 
+            If w = 0 Then
+                g.Dispose()
+                p.Dispose()
+                lblWarten.Visible = False
+                Exit Sub
+            End If
+
             ' Each pass draws one segment from x to x + w / Int1. Example: f = 1 unchecked gives w
             ' = 3.1416, range -3.1416 to 3.1416 with step 0.0314, so about 200 segments for Int1 =
             ' 100.

@@ -137,6 +137,13 @@ Partial Public Class frmParameter
                 t = x4 * (-1)
             End If
 
+            If x4 = 0 Then
+                g.Dispose()
+                SP.Dispose()
+                lblWarten.Visible = False
+                Exit Sub
+            End If
+
             For s1 = t To x4 Step x4 / i
 
                 ' The parentheses around T are kept, so with T = -2 a term (T)^2 evaluates as

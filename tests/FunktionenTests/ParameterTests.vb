@@ -112,6 +112,12 @@ Public Class ParameterTests
                    For i = 0 To 3
                        Assert.True(Sieht(f, b, Farben(i).BackColor, 1, i * 2 - 4), "Kurve " & (i + 1))
                    Next
+                   ' With 0 turns, aZ comes back without drawing.
+                   Dim Umlaeufe = {f.txtZ1p, f.txtZ2p, f.txtZ3p, f.txtZ4p}
+                   For Each z In Umlaeufe : z.Text = "0" : Next
+                   Klick(f.btAlleZ)
+                   Assert.False(f.lblWarten.Visible)
+                   For Each z In Umlaeufe : z.Text = "1" : Next
                    Klick(f.btCFkt)
                    b = Bild(f.lblBG, f.X0max)
                    For i = 0 To 3
