@@ -188,7 +188,7 @@ Partial Public Class frmParameter
                         Rx = 0 + ((tX - txtIX1.Text) / (txtIX2.Text - txtIX1.Text)) * X0max
 
                         Dim t2x_0 As Double
-                        t2x_0 = 0 + (((t2X + ((txtIX2.Text - txtIX1.Text) / intervall)) - txtIX1.Text) / (txtIX2.Text - txtIX1.Text)) * X0max
+                        t2x_0 = 0 + ((t2X - txtIX1.Text) / (txtIX2.Text - txtIX1.Text)) * X0max
 
                         Dim TY_0 As Double
                         ' Subtracted from Y0 because pixel rows grow downward.
@@ -196,6 +196,7 @@ Partial Public Class frmParameter
 
                         Dim TY2_0 As Double
                         TY2_0 = (Y0 - ((t2Y * X0max) / (txtIY2.Text - txtIY1.Text)))
+                        If Err().Number > 0 Then GoTo Fehler
                         ' Only the start point's vertical position is tested before drawing.
                         If TY_0 > 0 And TY_0 < X0max Then
                             gr.DrawLine(stift, CInt(Rx), CInt(TY_0), CInt(t2x_0), CInt(TY2_0))

@@ -219,10 +219,11 @@ Partial Public Class frmParameter
                     ' z.B.: Messwert 200 in einem Bereich(auf der y-Achse) von -100 bis +200 entspricht 100% des Bereiches und somit 100% Pixel
 
                     Dim pxlx1 As Double = (x0 - CDbl(txtIX1.Text)) / (CDbl(txtIX2.Text) - CDbl(txtIX1.Text)) * X0max
-                    Dim pxlx2 As Double = (x1 + (CDbl(txtIX2.Text) - CDbl(txtIX1.Text)) / Int1 - CDbl(txtIX1.Text)) / (CDbl(txtIX2.Text) - CDbl(txtIX1.Text)) * X0max
+                    Dim pxlx2 As Double = (x1 - CDbl(txtIX1.Text)) / (CDbl(txtIX2.Text) - CDbl(txtIX1.Text)) * X0max
 
                     Dim pxly1 As Double = Y0 - y_0 * X0max / (CDbl(txtIY2.Text) - CDbl(txtIY1.Text))
                     Dim pxly2 As Double = Y0 - y1 * X0max / (CDbl(txtIY2.Text) - CDbl(txtIY1.Text))
+                    If Err.Number > 0 Then GoTo fehler1
 
                     ' A segment is drawn only when its start point lies vertically inside 0 to
                     ' X0max.

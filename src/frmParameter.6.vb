@@ -208,12 +208,13 @@ Partial Public Class frmParameter
                     ' This maps x from [IX1, IX2] onto 0..X0max pixels. With IX1 = -10, IX2 = 10
                     ' and X0max = 400, x = 5 lands at 300.
                     x42 = 0 + (erg1 - txtIX1.Text) / (txtIX2.Text - txtIX1.Text) * X0max
-                    y42 = 0 + (erg3 + (txtIX2.Text - txtIX1.Text) / i - txtIX1.Text) / (txtIX2.Text - txtIX1.Text) * X0max
+                    y42 = 0 + (erg3 - txtIX1.Text) / (txtIX2.Text - txtIX1.Text) * X0max
                     ' Screen rows grow downwards, so the scaled y is subtracted from row Y0. With
                     ' Y0 = 200, X0max = 400 and a y range of 20, y = 5 lands at row 100. x42/x43
                     ' is the segment start and y42/y43 its end.
                     x43 = Y0 - erg2 * X0max / (txtIY2.Text - txtIY1.Text)
                     y43 = Y0 - erg4 * X0max / (txtIY2.Text - txtIY1.Text)
+                    If Err.Number > 0 Then GoTo ErrorHandling
                     ' Only the start row is tested against 0..X0max. A segment whose start row
                     ' lies outside is skipped whole.
                     If x43 > 0 And x43 < X0max Then g.DrawLine(SP, CInt(x42), CInt(x43), CInt(y42), CInt(y43))

@@ -57,6 +57,22 @@ Public Class ParameterTests
                        Next
                    Next
                    Klick(f.btReset)
+                   ' A segment ends where the curve is at the next t, so x = -3, -1, 1, 3 stay upright lines, also with 20 intervals.
+                   f.txtIntervall.Text = "20"
+                   Klick(f.btCFkt)
+                   For i = 0 To 3
+                       Felder(f)(2 * i).Text = (2 * i - 3) & "+(T)*0"
+                       Felder(f)(2 * i + 1).Text = "(T)"
+                   Next
+                   Klick(f.btAlleZ)
+                   Dim Senkrechte = Bild(f.lblBG, f.X0max)
+                   For i = 0 To 3
+                       Dim Oben = Pixel(f, f.X0max, 2 * i - 3, 1)
+                       Dim Hoehe = Pixel(f, f.X0max, 2 * i - 3, -1).Y - Oben.Y
+                       Assert.True(Zaehle(Senkrechte, Farben(i).BackColor, New Rectangle(Oben.X - 2, Oben.Y, 5, Hoehe)) > 0, "Kurve " & (i + 1))
+                       Assert.Equal(0, Zaehle(Senkrechte, Farben(i).BackColor, New Rectangle(Oben.X + 4, Oben.Y, 8, Hoehe)))
+                   Next
+                   f.txtIntervall.Text = "2000"
                End Sub)
     End Sub
 
