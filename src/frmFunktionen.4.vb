@@ -58,6 +58,7 @@ Partial Public Class frmFunktionen
 
         Exit Sub
 errLoad:
+        If lese IsNot Nothing Then lese.Close()
     End Sub
     Private Sub frmFunktionen_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
 
