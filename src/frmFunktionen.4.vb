@@ -199,8 +199,12 @@ errHilfslinien:
         X0 = CLng(-1 * (XMin * X0max / (XMax - XMin)))
         If X0 > 0 And X0 < X0max Then zeichnen.DrawLine(myPen, CSng(CDbl(X0)), CSng(0), CSng(CDbl(X0)), CSng(X0max))
 
+        zeichnen.Dispose()
+        myPen.Dispose()
         Exit Sub
 errGTK:
+        zeichnen.Dispose()
+        myPen.Dispose()
     End Sub
     ''' <summary>
     ''' Draws grid lines outward from the axis positions X0 and Y0. Gitterkreuz sets those, so it
@@ -323,14 +327,16 @@ errGTK:
             If Y <= 0 Then
 
             Else
-                ' This is the last loop, so Exit Sub ends it the same way Exit Do would.
-                If Y >= X0max Then Exit Sub
+                ' This is the last loop, so Exit Do leads straight to the end.
+                If Y >= X0max Then Exit Do
                 zeichnen.DrawLine(myPen, CSng(0), CSng(Y), CSng(X0max), CSng(Y))
             End If
             Dy = Dy + 1
         Loop
 
 errXYEin:
+        zeichnen.Dispose()
+        myPen.Dispose()
     End Sub
     Private Sub XYAus()
 

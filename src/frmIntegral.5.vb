@@ -199,6 +199,8 @@ x:
                 Err.Number = 0
 
             Next
+            g.Dispose()
+            myPen.Dispose()
         End If
         ' status = 1 means the limits were reversed, so the integral is skipped after the curve
         ' has been drawn.

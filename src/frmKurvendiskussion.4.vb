@@ -262,6 +262,8 @@ L0:
         End If
 
 L0:
+        gfxbg.Dispose()
+        HLColor.Dispose()
     End Sub
 
 #End Region
@@ -457,6 +459,8 @@ L0:
         Loop
 
 L0:
+        gfxbg.Dispose()
+        HLColor.Dispose()
     End Sub
 
 #End Region

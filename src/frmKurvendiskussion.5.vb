@@ -321,6 +321,8 @@ Fehler:
                 ' Clears the error so the check on the next pass is not affected by this one.
                 Err.Number = 0
             Next
+            gr.Dispose()
+            stift.Dispose()
         End If
 
         Exit Sub
@@ -420,6 +422,8 @@ Fehler:
                 Cnt = 0
                 Err.Number = 0
             Next
+            gr.Dispose()
+            stift.Dispose()
         End If
 
         Exit Sub

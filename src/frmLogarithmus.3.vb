@@ -1400,6 +1400,8 @@ Partial Public Class frmLogarithmus
 FEHLER:
         'berechnen, ob ganze und halbe Werte auf Achse stehen
         XminXmaxYminYmax()
+        grafik.Dispose()
+        stift.Dispose()
     End Sub
 
 End Class

@@ -119,6 +119,8 @@ Partial Public Class frmParameter
             End If
         Next i
 ende:
+        GRAP.Dispose()
+        fPen.Dispose()
     End Sub
     Private Sub XYAus()
         ' Lines drawn with CreateGraphics are not kept, so Refresh repaints the control and erases

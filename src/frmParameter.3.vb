@@ -210,6 +210,8 @@ Weiter:
                 ' checks.
                 Err().Number = 0
             Next
+            gr.Dispose()
+            stift.Dispose()
         End If
 
         lblWarten.Visible = False

@@ -238,6 +238,8 @@ fehler3:
                 ' Cleared so the next Eval check sees only its own error.
                 Err.Number = 0
             Next
+            g.Dispose()
+            p.Dispose()
         End If
         lblWarten.Visible = False
         Exit Sub

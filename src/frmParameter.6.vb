@@ -227,6 +227,8 @@ NaechsterSchritt:
                 ' abort.
                 Err.Number = 0
             Next s1
+            g.Dispose()
+            SP.Dispose()
         End If
         lblWarten.Visible = False
         ' This Exit Sub keeps the normal path from running into ErrorHandling.
