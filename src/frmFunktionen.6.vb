@@ -1,5 +1,3 @@
-Imports System.Runtime.InteropServices
-
 Partial Public Class frmFunktionen
     Inherits System.Windows.Forms.Form
 
