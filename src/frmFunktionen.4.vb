@@ -199,9 +199,6 @@ errHilfslinien:
         X0 = CLng(-1 * (XMin * X0max / (XMax - XMin)))
         If X0 > 0 And X0 < X0max Then zeichnen.DrawLine(myPen, CSng(CDbl(X0)), CSng(0), CSng(CDbl(X0)), CSng(X0max))
 
-        zeichnen.Dispose()
-        myPen.Dispose()
-        Exit Sub
 errGTK:
         zeichnen.Dispose()
         myPen.Dispose()

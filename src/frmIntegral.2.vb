@@ -42,9 +42,6 @@ Partial Public Class frmIntegral
         X0 = -1 * X1 * X0max / (X2 - X1)
         If (X0 > 0) And (X0 < X0max) Then Grafik.DrawLine(pen, CSng(X0), CSng(0), CSng(X0), CSng(X0max))
 
-        Grafik.Dispose()
-        pen.Dispose()
-        Exit Sub
 CatchError:
         Grafik.Dispose()
         pen.Dispose()

@@ -97,9 +97,6 @@ Partial Public Class frmIntegral
             If gy <= 0 Then Else If gy >= X0max Then Exit Do Else objGrafik.DrawLine(pen, 0, gy, X0max, gy)
             Zählung = Zählung + 1
         Loop
-        objGrafik.Dispose()
-        pen.Dispose()
-        Exit Sub
 Fehler_Zeichnen:
         objGrafik.Dispose()
         pen.Dispose()
