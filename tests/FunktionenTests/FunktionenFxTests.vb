@@ -59,12 +59,7 @@ Public Class FunktionenFxTests
                    For i = 0 To 5
                        Assert.True(Zaehle(b, Farben(f)(i).BackColor, Um(Pixel(f, -5, i - 3))) > 0, "Feld " & (i + 1))
                    Next
-                   ' With both ends of Def.Bereich alike, AZ comes back without drawing.
-                   Dim Rechts = f.txtIX2.Text
-                   Dialog(Sub() f.txtIX2.Text = f.txtIX1.Text, AddressOf Ok)
-                   Klick(f.btAlleZ)
-                   Assert.False(f.lblWarten.Visible)
-                   f.txtIX2.Text = Rechts
+                   GleicheEnden(f, f.btAlleZ)
                    Klick(f.btCFkt)
                    b = Bild(f.lblBG, f.X0max)
                    For i = 0 To 5

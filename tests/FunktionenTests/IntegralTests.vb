@@ -41,12 +41,7 @@ Public Class IntegralTests
                    f.cbAbsolut.Checked = False
                    Integriere(f, "SIN((X))", "0", "6,28318530717959")
                    Assert.Equal(0.0, CDbl(f.txtErgebnisIntegral.Text), 3)
-                   ' With both ends of Def.Bereich alike, Z comes back without drawing.
-                   Dim Rechts = f.txtIX2.Text
-                   Dialog(Sub() f.txtIX2.Text = f.txtIX1.Text, AddressOf Ok)
-                   Klick(f.btF1)
-                   Assert.False(f.lblWarten.Visible)
-                   f.txtIX2.Text = Rechts
+                   GleicheEnden(f, f.btF1)
                End Sub)
     End Sub
 

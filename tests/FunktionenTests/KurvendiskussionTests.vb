@@ -82,11 +82,7 @@ Public Class KurvendiskussionTests
                    For i = 0 To 4
                        Assert.True(Zaehle(a, Farben(i).BackColor, Um(Pixel(f, f.X0max, -5, i - 2))) > 0, "aZ " & (i + 1))
                    Next
-                   ' With both ends of Def.Bereich alike, aZ comes back without drawing.
-                   Dim Rechts = f.txtIX2.Text
-                   Dialog(Sub() f.txtIX2.Text = f.txtIX1.Text, AddressOf Ok)
-                   Klick(f.btAlleZ)
-                   f.txtIX2.Text = Rechts
+                   GleicheEnden(f, f.btAlleZ)
                    Klick(f.btCFkt)
                    a = Bild(f.lblBG, f.X0max)
                    For i = 0 To 4

@@ -277,6 +277,21 @@ Friend Module Ui
         Next
     End Sub
 
+    ''' <summary>
+    ''' With both ends of Def.Bereich alike (the range message answered), the plot button comes
+    ''' back without drawing and hides its wait label; Def.Bereich right is then set back.
+    ''' </summary>
+    Public Sub GleicheEnden(ByVal f As Form, ByVal Zeichnen As Control)
+        Dim Rechts = f.Controls.Find("txtIX2", True)(0)
+        Dim Alt = Rechts.Text
+        Dialog(Sub() Rechts.Text = f.Controls.Find("txtIX1", True)(0).Text, AddressOf Ok)
+        Klick(Zeichnen)
+        For Each Warten In f.Controls.Find("lblWarten", True)
+            Assert.False(Warten.Visible)
+        Next
+        Rechts.Text = Alt
+    End Sub
+
     ''' <summary>Types the text into the input box's field and confirms it.</summary>
     Public Function Eingabe(ByVal Text As String) As Action(Of Form)
         Return Sub(d)
