@@ -34,6 +34,16 @@ Friend Module Ui
                     Faden.SetApartmentState(ApartmentState.STA)
                     Faden.Start()
                     Bereit.Wait()
+                    ' When the run unloads the tests, the forms close and the loop ends first, so that no paint is cut off midway.
+                    AddHandler AppDomain.CurrentDomain.DomainUnload, Sub()
+                                                                         Bote.BeginInvoke(New Action(Sub()
+                                                                                                         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                                                                                             f.Close()
+                                                                                                         Next
+                                                                                                         Application.ExitThread()
+                                                                                                     End Sub))
+                                                                         Faden.Join(TimeSpan.FromSeconds(10))
+                                                                     End Sub
                 End Using
             End If
         End SyncLock
