@@ -217,7 +217,8 @@ Partial Public Class frmKurvendiskussion
         btF1_Click(sender, e)
 
         ' Third-degree case: the zeros come straight from KubGlei, the turning points from the
-        ' quadratic dB1 to dD1, and the min/max test uses the linear dB2*X + dC2.
+        ' quadratic dB1 to dD1, and the min/max test uses the linear dB2*X + dC2. Zeros and turning
+        ' points are written alike, so that a double zero is found again among the turning points.
         If dA = 0 And Not dB = 0 Then
             strX1A = KubGlei(dB, dC, dD, dF)
             X5 = InStr(1, strX1A, "|")
@@ -228,7 +229,7 @@ Partial Public Class frmKurvendiskussion
                 txtP01X.Text = ""
                 txtP01Y.Text = ""
             Else
-                txtP01X.Text = strX3A
+                txtP01X.Text = Format(CDbl(strX3A), "0.0000")
                 txtP01Y.Text = "0"
             End If
 
@@ -238,7 +239,7 @@ Partial Public Class frmKurvendiskussion
                 txtP02X.Text = ""
                 txtP02Y.Text = ""
             Else
-                txtP02X.Text = strX2A
+                txtP02X.Text = Format(CDbl(strX2A), "0.0000")
                 txtP02Y.Text = "0"
             End If
 
@@ -248,7 +249,7 @@ Partial Public Class frmKurvendiskussion
                 txtP03X.Text = ""
                 txtP03Y.Text = ""
             Else
-                txtP03X.Text = strX1A
+                txtP03X.Text = Format(CDbl(strX1A), "0.0000")
                 txtP03Y.Text = "0"
             End If
 

@@ -65,6 +65,7 @@ Partial Public Class frmFunktionen
             If xIntervall < 0.00001 Or yIntervall < 0.00001 Then
                 'Abbrechen
                 MsgBox("Vorgang abgebrochen!" & vbNewLine & "Eine weitere Vergrößerung macht keinen Sinn.", MsgBoxStyle.Information)
+                bolZoom = 0
                 Exit Sub
             End If
 
@@ -123,8 +124,10 @@ Partial Public Class frmFunktionen
 
         Exit Sub
 
-' Any error, such as non-numeric text in an axis box, ends the handler without a message.
+' Any error, such as non-numeric text in an axis box, ends the handler without a message and
+' lets the range fields redraw again.
 lblBG_MouseDown_Error:
+        bolZoom = 0
 
     End Sub
 

@@ -9,6 +9,8 @@ Partial Public Class frmFunktionen
     ''' that a negative number can be typed next, and a lone "-" is removed again.
     ''' </summary>
     Private Sub btPM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btPM.Click
+        ' Text that cannot be read as a number, such as a lone comma, stays as it is.
+        On Error Resume Next
         If rbA.Checked = True Then
             If txtPA.Text = "" Then
                 txtPA.Text = "-"
@@ -227,7 +229,7 @@ Partial Public Class frmFunktionen
 
     ''' <summary>
     ''' Stores the formula from F under a name in the first free slot of modMain.arrFKT, refills the
-    ''' list and rewrites Functions.txt. Any error closes the form.
+    ''' list and rewrites Functions.txt. Any error is reported and closes the form.
     ''' </summary>
     Private Sub btFKTStore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btFKTStore.Click
 
@@ -290,6 +292,7 @@ Partial Public Class frmFunktionen
         Exit Sub
 
 Fehler:
+        MsgBox("Fehler beim Speichern der Funktionen" & vbNewLine & Err.Description, MsgBoxStyle.Critical)
         Me.Close()
 
     End Sub
@@ -319,7 +322,7 @@ Fehler:
 
     ''' <summary>
     ''' Deletes the selected formula, closes the gap in the array, then refills the list and
-    ''' rewrites Functions.txt. Any error closes the form.
+    ''' rewrites Functions.txt. Any error is reported and closes the form.
     ''' </summary>
     Private Sub btCFKTStore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCFKTStore.Click
 
@@ -392,6 +395,7 @@ Fehler:
         Exit Sub
 
 Fehler:
+        MsgBox("Fehler beim Speichern der Funktionen" & vbNewLine & Err.Description, MsgBoxStyle.Critical)
         Me.Close()
 
     End Sub

@@ -61,6 +61,8 @@ Partial Public Class frmIntegral
         'Einteilung Label auf X-Achse (0    und 1,  0,25 etc)
         XAA = X0max / (XDe - XDa) * XA
         YEE = X0max / (YDe - YDa) * YA
+        ' A zero written another way, such as "0,0", is caught here.
+        If XAA <= 0 Or YEE <= 0 Then GoTo Fehler_Zeichnen
         'NUR X-Achse
         'Hilfslinien nach 0
         Zählung = 1
@@ -375,6 +377,7 @@ Fehler_Zeichnen:
             ' Stops once a step is below 0.00001; the fields stay unchanged.
             If XA < 0.00001 Or YA < 0.00001 Then
                 MsgBox("Vorgang abgebrochen!" & Chr(13) & Chr(10) & "Eine weitere Vergrößerung macht keinen Sinn.", MsgBoxStyle.Information + MsgBoxStyle.OkOnly)
+                bolZoom = 0
                 Exit Sub
             End If
             If FF <> 0 Then

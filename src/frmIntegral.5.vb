@@ -164,10 +164,10 @@ Partial Public Class frmIntegral
                 yneu = myScript.Eval(htmlcode1)
                 yneu1 = myScript.Eval(htmlcode2)
 
-                ' VBScript error 5 (invalid procedure call or argument, for example SQR of a
-                ' negative number or LOG of 0) makes the loop skip this segment. Err is cleared at
-                ' label x.
-                If Err.Number = 5 Then
+                ' A point that cannot be evaluated (error 5, for example SQR of a negative number
+                ' or LOG of 0, or a division by zero) makes the loop skip this segment. Err is
+                ' cleared at label x.
+                If Err.Number <> 0 Then
                     GoTo x
                 End If
 
@@ -193,7 +193,7 @@ Partial Public Class frmIntegral
                     If Y0 > 0 And Y0 < X0max Then g.DrawLine(myPen, CInt(X0), CInt(Y0), CInt(xneu1), CInt(yneu))
                 End If
 x:
-                ' The loop jumps to label x after an error 5 and also arrives here normally. In
+                ' The loop jumps to label x after an error and also arrives here normally. In
                 ' both cases the flag and Err are reset, so the next sample starts clean.
                 ix = 0
                 Err.Number = 0

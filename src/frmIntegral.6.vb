@@ -7,6 +7,8 @@ Partial Public Class frmIntegral
     ''' user can start typing a negative number, and a lone "-" is removed again.
     ''' </summary>
     Private Sub btPM_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPM.Click
+        ' Text that cannot be read as a number, such as a lone comma, stays as it is.
+        On Error Resume Next
 
         If rbA.Checked Then
             If txtPA.Text = "" Then
@@ -276,7 +278,7 @@ Partial Public Class frmIntegral
 
   Private Sub btFKTStore_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btFKTStore.Click
 
-    ' Any runtime error in this handler closes the form instead of showing a message.
+    ' Any runtime error in this handler is reported and closes the form.
     On Error GoTo Fehler
     Dim text As String, TextBoxValue As String
     Dim i As Integer = 0
@@ -340,6 +342,7 @@ Partial Public Class frmIntegral
 
 Fehler:
 
+    MsgBox("Fehler beim Speichern der Funktionen" & vbNewLine & Err.Description, MsgBoxStyle.Critical)
     Close()
 
   End Sub
@@ -366,7 +369,7 @@ Fehler:
 
   Private Sub btCFKTStore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btCFKTStore.Click
 
-    ' As in storing, any error here closes the form.
+    ' As in storing, any error here is reported and closes the form.
     On Error GoTo Fehler
     Dim i As Integer
     Dim index As Integer
@@ -428,6 +431,7 @@ Fehler:
 
 Fehler:
 
+    MsgBox("Fehler beim Speichern der Funktionen" & vbNewLine & Err.Description, MsgBoxStyle.Critical)
     Close()
 
   End Sub

@@ -404,7 +404,7 @@ errhandler:
       Dim PQ2 As Double
 
       If A = 0 And B <> 0 Then
-         PQ1 = C / B
+         PQ1 = -C / B
          QuadGlei = CStr(PQ1) & "|"
       Else
          If B = 0 Then
@@ -601,9 +601,8 @@ errhandler:
             Else
                dx2rem = 0
             End If
-            ' The repeated root is not returned. The result has the same "x1||" shape as the
-            ' one-root case.
-            Return (CStr(dx1reo) & "||")
+            ' The repeated root dx2reo follows the single one: "x1|x2|".
+            Return (CStr(dx1reo) & "|" & CStr(dx2reo) & "|")
             ' endif für (dQs = 0 )
          Else
 

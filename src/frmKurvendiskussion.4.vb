@@ -388,6 +388,8 @@ L0:
         ' at 50, 100, ... pixels from X0.
         XMAC = (X0max / (XI2 - XI1)) * XA
         YMAC = (Y0max / (YI2 - YI1)) * YA
+        ' A zero written another way, such as "0,0", is caught here.
+        If XMAC <= 0 Or YMAC <= 0 Then GoTo L0
 
         '--- > +------------------+
         '    +++ Links von X0 auf X +++

@@ -48,7 +48,8 @@ Partial Public Class frmKurvendiskussion
     End Sub
 
     Private Sub lblBG_MouseDown(sender As Object, e As MouseEventArgs) Handles lblBG.MouseDown
-        ' Any parse failure, for example an empty bound, ends the handler without a message.
+        ' Any parse failure, for example an empty bound, ends the handler without a message and
+        ' lets the range fields redraw again.
         On Error GoTo Fehler
         Dim XP, YP As Double
         Dim X1, X2, Y1, Y2 As Double
@@ -117,6 +118,7 @@ Partial Public Class frmKurvendiskussion
             ' Stops zooming once either grid step drops below 0.00001.
             If XA < 0.00001 Or YA < 0.00001 Then
                 MsgBox("Vorgang abgebrochen!" & vbNewLine & "Eine weitere Vergrößerung macht keinen Sinn.", vbInformation + vbOKOnly)
+                bolZoom = 0
                 Exit Sub
             End If
 
@@ -170,6 +172,7 @@ Partial Public Class frmKurvendiskussion
         Exit Sub
 
 Fehler:
+        bolZoom = 0
     End Sub
 
     Private Sub btGleich_Click(sender As Object, e As EventArgs) Handles btGleich.Click
@@ -230,7 +233,7 @@ Fehler:
     End Sub
 
     Private Sub btF1_Click(sender As Object, e As EventArgs) Handles btF1.Click
-        On Error GoTo Fehler
+        On Error Resume Next
         Dim sFormel1 As String
         Dim CX1, CX2, CY1, CY2 As Double
         Dim FY1, FY2 As Double
@@ -301,6 +304,7 @@ Fehler:
                 FY2 = msc.Eval(sFormel1)
 
                 If Err.Number <> 5 Then
+                    If Err.Number > 0 Then GoTo Fehler
                     ' A segment is drawn only if its start value lies strictly inside Y1..Y2.
                     If FY1 < txtIY2.Text And FY1 > txtIY1.Text Then
                         CX1 = 0 + (z - txtIX1.Text) / (txtIX2.Text - txtIX1.Text) * X0max
@@ -331,7 +335,7 @@ Fehler:
         If Err.Number = 429 Then
             MsgBox("Fehler bei der Registrierung von msscript.ocx" & vbNewLine & Err.Number)
         Else
-            ' Errors raised outside the loop, while Cnt is 0, end the handler silently.
+            ' Only the loop comes here, with Cnt 1, for an evaluation error other than 5.
             If Cnt = 1 Then
                 MsgBox("Fehler in der 1. Funktion" & vbNewLine & Err.Number, vbOKOnly + vbCritical)
                 Cnt = 0

@@ -202,6 +202,8 @@ Partial Public Class frmLogarithmus
         ' An empty field becomes a lone "-" so that a negative number can be typed after it, and a
         ' lone "-" toggles back to empty. Any other text is converted to a number and negated
         ' through the current culture, for example "2,5" becomes "-2,5".
+        ' Text that cannot be read as a number, such as a lone comma, stays as it is.
+        On Error Resume Next
         If rbA.Checked = True Then
             If txtPA.Text = "" Then
                 txtPA.Text = "-"
@@ -481,9 +483,10 @@ Partial Public Class frmLogarithmus
             sw.Close()
         End Using
         Exit Sub
-' Any runtime error in this handler, including a file write failure, closes the form rather than
-' reporting the error.
+' Any runtime error in this handler, including a file write failure, is reported and closes the
+' form.
 Errorhandler:
+        MsgBox("Fehler beim Speichern der Funktionen" & vbNewLine & Err.Description, MsgBoxStyle.Critical)
         Me.Close()
     End Sub
     ''' <summary>
@@ -567,8 +570,9 @@ Errorhandler:
             sw.Close()
         End Using
         Exit Sub
-' Any runtime error here, including a file write failure, closes the form.
+' Any runtime error here, including a file write failure, is reported and closes the form.
 Errorhandler:
+        MsgBox("Fehler beim Speichern der Funktionen" & vbNewLine & Err.Description, MsgBoxStyle.Critical)
         Me.Close()
     End Sub
 

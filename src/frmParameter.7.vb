@@ -244,6 +244,8 @@ Partial Public Class frmParameter
     ''' Toggles the sign of each parameter whose option button is checked.
     ''' </summary>
     Private Sub btPM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btPM.Click
+        ' Text that cannot be read as a number, such as a lone comma, stays as it is.
+        On Error Resume Next
         If Me.rbA.Checked = True Then
             ' An empty box gets a lone "-" so the user can start typing a negative number.
             ' Pressing again on a lone "-" removes it.
@@ -253,8 +255,7 @@ Partial Public Class frmParameter
                 Me.txtPAp.Text = ""
             Else
                 ' CDbl follows the current culture, so under a German locale "2,5" becomes "-2,5".
-                ' Example: "3" becomes "-3" and "-3" becomes "3". Text that CDbl cannot parse
-                ' throws here, and this handler has no error trap.
+                ' Example: "3" becomes "-3" and "-3" becomes "3".
                 Me.txtPAp.Text = -1 * CDbl(Me.txtPAp.Text)
             End If
         End If
@@ -337,7 +338,7 @@ Partial Public Class frmParameter
     ''' <summary>
     ''' Asks for a name, puts it with the expression from txtF into the first free slot of arrFKTP,
     ''' rebuilds the list and rewrites the whole file. Does nothing when txtF is empty. Any run-time
-    ''' error closes the form.
+    ''' error is reported and closes the form.
     ''' </summary>
     Private Sub btFKTStore_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbSpeichernP.Click
         On Error GoTo fehler
@@ -400,6 +401,7 @@ Partial Public Class frmParameter
 
 Exit Sub
 fehler:
+        MsgBox("Fehler beim Speichern der Funktionen" & vbNewLine & Err.Description, MsgBoxStyle.Critical)
         Me.Close()
     End Sub
 
@@ -483,6 +485,7 @@ fehler:
 
         Exit Sub
 fehler:
+        MsgBox("Fehler beim Speichern der Funktionen" & vbNewLine & Err.Description, MsgBoxStyle.Critical)
         Me.Close()
     End Sub
 

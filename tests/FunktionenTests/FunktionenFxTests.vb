@@ -100,6 +100,7 @@ Public Class FunktionenFxTests
                    Klick(f.btReset)
                    Assert.Equal({"-10", "10", "-10", "10", "1", "1", "1"},
                                 {f.txtIX1.Text, f.txtIX2.Text, f.txtIY1.Text, f.txtIY2.Text, f.txtXA.Text, f.txtYA.Text, f.lblZoom.Text})
+                   ZoomAmEndeUndOhneSchritt(f)
                End Sub)
     End Sub
 
@@ -195,6 +196,10 @@ Public Class FunktionenFxTests
                    f.txtPA.Text = ""
                    Klick(f.btPM) : Klick(f.btR2G) : Klick(f.btG2R)
                    Assert.Equal("-", f.txtPA.Text)
+                   ' A lone comma is no number, and ± leaves it.
+                   f.txtPA.Text = ","
+                   Klick(f.btPM)
+                   Assert.Equal(",", f.txtPA.Text)
                End Sub)
     End Sub
 
@@ -233,6 +238,7 @@ Public Class FunktionenFxTests
                    Assert.Contains("Wollen Sie wirklich die Funktion (X)^2 löschen?", t)
                    Assert.Equal({"oberer Halbkreis mit R=A|SQR((A)*(A)-((X)*(X)))"}, File.ReadAllLines(Datei))
                    Assert.Equal(1, f.cbFunktionen.Items.Count)
+                   SpeichernScheitert("Functions.txt", modMain.arrFKT, f.btFKTStore)
                End Sub)
     End Sub
 

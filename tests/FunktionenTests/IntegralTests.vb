@@ -41,6 +41,12 @@ Public Class IntegralTests
                    f.cbAbsolut.Checked = False
                    Integriere(f, "SIN((X))", "0", "6,28318530717959")
                    Assert.Equal(0.0, CDbl(f.txtErgebnisIntegral.Text), 3)
+                   ' 1/x leaves a gap at x = 0, not a level line from the point before.
+                   Klick(f.btCFkt)
+                   f.txtIntervall.Text = "40"
+                   Integriere(f, "1/(X)", "1", "2")
+                   Assert.Equal(0, Zaehle(Bild(f.lblBG, f.X0max), f.lblF1.BackColor, Um(Pixel(f, f.X0max, -0.2, -2))))
+                   f.txtIntervall.Text = "200"
                    GleicheEnden(f, f.btF1)
                End Sub)
     End Sub
@@ -91,6 +97,7 @@ Public Class IntegralTests
                    Klick(f.btReset)
                    Assert.Equal({"-10", "10", "-10", "10", "1", "1", "1"},
                                 {f.txtIX1.Text, f.txtIX2.Text, f.txtIY1.Text, f.txtIY2.Text, f.txtXA.Text, f.txtYA.Text, f.lblZoom.Text})
+                   ZoomAmEndeUndOhneSchritt(f)
                End Sub)
     End Sub
 
@@ -106,6 +113,10 @@ Public Class IntegralTests
                    Pump()
                    Assert.Equal(0L, modMain.X0)
                    Klick(f.btReset)
+                   ' A step written as 0,0 draws no grid and does not hang.
+                   f.txtXA.Text = "0,0"
+                   Klick(f.btHilfslinien) : Klick(f.btHilfslinien)
+                   f.txtXA.Text = "1"
                    BereichNachYAbst(f, f.X0max, f.lblFHA.BackColor)
                    Dialog(Sub() Klick(f.cbBackC), Farbe(f.ColorDialog, Color.Yellow))
                    Assert.Equal(Color.Yellow, f.lblBG.BackColor)
@@ -176,6 +187,9 @@ Public Class IntegralTests
                    Assert.Equal("", f.txtPD.Text)
                    Klick(f.btPM) : Klick(f.btR2G) : Klick(f.btG2R)
                    Assert.Equal("-", f.txtPD.Text)
+                   f.txtPD.Text = ","
+                   Klick(f.btPM)
+                   Assert.Equal(",", f.txtPD.Text)
                End Sub)
     End Sub
 
@@ -197,6 +211,7 @@ Public Class IntegralTests
                    Assert.Contains("Wollen Sie wirklich die Funktion EXP((X)) löschen?", t)
                    Assert.Equal(1, File.ReadAllLines(Datei).Length)
                    Assert.Equal(1, f.cbFunktionen.Items.Count)
+                   SpeichernScheitert("Functions.txt", modMain.arrFKT, f.btFKTStore)
                End Sub)
     End Sub
 

@@ -39,9 +39,12 @@ Public Class KurvendiskussionTests
         Ui.Run(Sub()
                    Dim f = Oeffne()
                    Diskutiere(f, "0", "1", "0", "-1", "0")
-                   Assert.Equal({"1", "-1", "0"}, {f.txtP01X.Text, f.txtP02X.Text, f.txtP03X.Text})
+                   Assert.Equal({"1,0000", "-1,0000", "0,0000"}, {f.txtP01X.Text, f.txtP02X.Text, f.txtP03X.Text})
                    Assert.Equal({"(0,5774; -0,3849) min", "(-0,5774; 0,3849) max"},
                                 {Punkt(f.txtPE1X, f.txtPE1Y, f.lblMMPE1), Punkt(f.txtPE2X, f.txtPE2Y, f.lblMMPE2)})
+                   ' A cubic's double zero stands beside its single zero.
+                   Diskutiere(f, "0", "1", "0", "-3", "2")
+                   Assert.Equal({"-2,0000", "1,0000", ""}, {f.txtP01X.Text, f.txtP02X.Text, f.txtP03X.Text})
                    ' A quadratic without real zeros still has its extremum.
                    Diskutiere(f, "0", "0", "1", "0", "1")
                    Assert.Equal("", f.txtP01X.Text)
@@ -88,6 +91,10 @@ Public Class KurvendiskussionTests
                    For i = 0 To 4
                        Assert.Equal(0, Zaehle(a, Farben(i).BackColor))
                    Next
+                   ' A root is drawn where it is defined; the points left of 0 are passed over.
+                   f.txtFKT1.Text = "SQR((X))"
+                   Klick(f.btF1)
+                   Assert.True(Zaehle(Bild(f.lblBG, f.X0max), f.lblF1.BackColor, Um(Pixel(f, f.X0max, 4, 2))) > 0)
                End Sub)
     End Sub
 
@@ -105,6 +112,7 @@ Public Class KurvendiskussionTests
                    Klick(f.btReset)
                    Assert.Equal({"-10", "10", "-10", "10", "1", "1", "1"},
                                 {f.txtIX1.Text, f.txtIX2.Text, f.txtIY1.Text, f.txtIY2.Text, f.txtXA.Text, f.txtYA.Text, f.lblZoom.Text})
+                   ZoomAmEndeUndOhneSchritt(f)
                End Sub)
     End Sub
 
@@ -120,6 +128,10 @@ Public Class KurvendiskussionTests
                    Pump()
                    Assert.Equal(0L, modMain.X0)
                    Klick(f.btReset)
+                   ' A step written as 0,0 draws no grid and does not hang.
+                   f.txtXA.Text = "0,0"
+                   Klick(f.btHilfslinien) : Klick(f.btHilfslinien)
+                   f.txtXA.Text = "1"
                    BereichNachYAbst(f, f.X0max, f.lblFHA.BackColor)
                    Dialog(Sub() Klick(f.cbBackC), Farbe(f.ColorDialog, Color.Yellow))
                    Assert.Equal(Color.Yellow, f.lblBG.BackColor)

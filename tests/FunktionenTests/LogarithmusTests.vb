@@ -179,6 +179,9 @@ Public Class LogarithmusTests
                    Klick(f.btPM) : Klick(f.btR2G) : Klick(f.btG2R)
                    Assert.Equal("-", f.txtX.Text)
                    f.rbA.Checked = True
+                   f.txtPA.Text = ","
+                   Klick(f.btPM)
+                   Assert.Equal(",", f.txtPA.Text)
                End Sub)
     End Sub
 
@@ -212,6 +215,7 @@ Public Class LogarithmusTests
                    Assert.Contains("Wollen Sie wirklich die Funktion (X)^3 löschen?", t)
                    Assert.Equal(2, File.ReadAllLines(Datei).Length)
                    Assert.Equal(2, f.cbFunktionen.Items.Count)
+                   SpeichernScheitert("FunctionsLog.txt", modMain.arrFKT, f.btFKTStore)
                End Sub)
     End Sub
 

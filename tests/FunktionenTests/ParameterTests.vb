@@ -221,6 +221,9 @@ Public Class ParameterTests
                    Assert.Equal("", f.txtF.Text)
                    Klick(f.btCC)
                    Assert.Equal("", f.txtPCp.Text)
+                   f.txtPCp.Text = ","
+                   Klick(f.btPM)
+                   Assert.Equal(",", f.txtPCp.Text)
                    f.rbC.Checked = False
                End Sub)
     End Sub
@@ -256,6 +259,7 @@ Public Class ParameterTests
                    Assert.Contains("Wollen Sie wirklich die Funktion (T)^2 löschen?", t)
                    Assert.Equal(Zeilen, File.ReadAllLines(Datei))
                    Assert.Equal(2, f.cbFunktionenP.Items.Count)
+                   SpeichernScheitert("FunctionsParam.txt", modMain.arrFKTP, f.cbSpeichernP)
                End Sub)
     End Sub
 

@@ -175,7 +175,7 @@ Friend Module Ui
 
     ''' <summary>
     ''' Answers each modal dialog (message box, input box, colour dialog) while the action runs:
-    ''' Antwort gets the dialog's form and closes it. Returns the texts that the first dialog showed.
+    ''' Antwort gets the dialog's form and closes it. Returns the texts that the dialogs showed.
     ''' </summary>
     Public Function Dialog(ByVal Aktion As Action, ByVal Antwort As Action(Of Form)) As String
         Dim Texte As String = Nothing
@@ -184,7 +184,7 @@ Friend Module Ui
         AddHandler t.Tick, Sub()
                                Dim d = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) Not Vorher.Contains(f) AndAlso f.Modal)
                                If d Is Nothing Then Exit Sub
-                               If Texte Is Nothing Then Texte = d.Text & "|" & String.Join("|", Beschriftungen(d))
+                               Texte &= d.Text & "|" & String.Join("|", Beschriftungen(d)) & "|"
                                Antwort(d)
                            End Sub
         t.Start()
@@ -300,6 +300,45 @@ Friend Module Ui
             Assert.False(Warten.Visible)
         Next
         Rechts.Text = Alt
+    End Sub
+
+    ''' <summary>
+    ''' A right-click at the smallest grid step is refused with a message, and one with an empty
+    ''' y step does nothing; after either, a new Def.Bereich left still moves the y-axis.
+    ''' </summary>
+    Public Sub ZoomAmEndeUndOhneSchritt(ByVal f As Form)
+        Dim Feld = Function(n As String) f.Controls.Find(n, True)(0)
+        Dim Versetzt = Sub(Fall As String)
+                           Feld("txtIX1").Text = "0"
+                           Pump()
+                           Assert.True(Funktionen.modMain.X0 = 0, Fall)
+                           Klick(Feld("btReset"))
+                       End Sub
+        Feld("txtXA").Text = "0,000001"
+        Assert.Contains("Eine weitere Vergrößerung macht keinen Sinn.", Dialog(Sub() Maus(Feld("lblBG"), MouseButtons.Right, 100, 100), AddressOf Ok))
+        Feld("txtXA").Text = "1"
+        Versetzt("kleinster Schritt")
+        Feld("txtYA").Text = ""
+        Maus(Feld("lblBG"), MouseButtons.Right, 100, 100)
+        Feld("txtYA").Text = "1"
+        Versetzt("leerer Schritt")
+    End Sub
+
+    ''' <summary>
+    ''' Where the stored-functions file cannot be written (a folder stands in its place), storing
+    ''' says so. Then the folder goes and the list is emptied, so that the module starts afresh.
+    ''' </summary>
+    Public Sub SpeichernScheitert(ByVal Name As String, ByVal Liste As Array, ByVal Speichern As Control)
+        Dim Datei = ImProgrammordner(Name)
+        System.IO.File.Delete(Datei)
+        System.IO.Directory.CreateDirectory(Datei)
+        Speichern.FindForm().Controls.Find("txtF", True)(0).Text = "(X)"
+        Try
+            Assert.Contains("Fehler beim Speichern der Funktionen", Dialog(Sub() Klick(Speichern), Eingabe("verloren")))
+        Finally
+            System.IO.Directory.Delete(Datei)
+            Array.Clear(Liste, 0, Liste.Length)
+        End Try
     End Sub
 
     ''' <summary>Types the text into the input box's field and confirms it.</summary>
